@@ -1,0 +1,34 @@
+Public Class fBase
+    Dim mFormName As String
+
+
+    ''' <summary>
+    ''' Display to the left up corner of the client area
+    ''' </summary>
+    Private Sub fBase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Or evaluates both sides; a form opening partly above or left of the screen is moved to
+        ' the top-left corner.
+        If Me.Location.X < 0 Or Me.Location.Y < 0 Then
+            Me.Location = New Point(0, 0)
+        End If
+      
+
+    End Sub
+
+    ''' <summary>
+    ''' Skips unknown setting names and properties that are already bound, since a second binding
+    ''' for the same property throws.
+    ''' </summary>
+    Private Sub bindData(ByVal settingName As String, ByVal bindingName As String)
+        If My.Settings.Properties(settingName) Is Nothing Then
+            Exit Sub
+        End If
+        If Me.DataBindings.Item(bindingName) IsNot Nothing Then
+            Exit Sub
+        End If
+        Me.DataBindings.Add(New System.Windows.Forms.Binding(bindingName, My.Settings, settingName, True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+
+    End Sub
+
+   
+End Class
