@@ -35,6 +35,27 @@ Public Class ucTaskPanel
         Me.New(t, False, False, Nothing, Nothing)
     End Sub
 
+    ''' <summary>
+    ''' With useDates the counters show the time not billed between fromDate and toDate;
+    ''' otherwise they show the task's whole time.
+    ''' </summary>
+    Public Sub New(ByVal t As cTask, ByVal showProjectName As Boolean, ByVal useDates As Boolean, ByVal fromDate As Date, ByVal toDate As Date)
+        MyBase.New()
+        InitializeComponent()
+
+        mTask = t
+        Me.showProjectName = showProjectName
+        mTaskImage = New PictureBox
+        mLabelName = New CustomLabel
+        mLabelActualCounter = New CustomLabel
+        mLabelRoundedCounter = New CustomLabel
+        mLabelRate = New CustomLabel
+
+        SetLayout()
+        RefreshTask(useDates, fromDate, toDate)
+        SetToolTip()
+    End Sub
+
     Private Sub SetToolTip()
         ' No tooltip is made when the task has no notes; otherwise each call adds a new ToolTip to
         ' this panel and every child.
