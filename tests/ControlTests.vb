@@ -1,0 +1,112 @@
+Imports System.Data.SQLite
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' The date range combo, a task panel's counters over a date range, and fProject's activity
+''' dialog. Friend members of stt (mGlobal, designer controls, default form instances) are reached
+''' by reflection.
+''' </summary>
+Public Class ControlTests
+
+    Private Shared ReadOnly mGlobalType As Type = GetType(cTask).Assembly.GetType("stt.mGlobal")
+
+    <Fact>
+    Public Sub DateRangeLastMonthSetsThePickersFromItsFirstDayToTheEndOfItsLastDay()
+        Dim combo As New ucComboBoxDateRange
+        Dim fromPicker As New DateTimePicker
+        Dim toPicker As New DateTimePicker
+        combo.SetDateTimePickers(fromPicker, toPicker)
+
+        combo.SelectedItem = "Last month"
+
+        Dim firstOfThisMonth As New Date(Today.Year, Today.Month, 1)
+        Assert.Equal(firstOfThisMonth.AddMonths(-1), fromPicker.Value)
+        Assert.Equal(firstOfThisMonth.AddSeconds(-1), toPicker.Value)
+        Assert.False(combo.IsAll)
+    End Sub
+
+    <Fact>
+    Public Sub TaskPanelWithDatesCountsOnlyUnbilledActivityOfTheRange()
+        Dim conn As SQLiteConnection = UseFreshDatabase()
+        Dim check As New cSystemCheck()
+        Dim cmd As New SQLiteCommand( _
+            "insert into project (project_id, status_id, cust_id, name, created_dt) values (@id, 1, 1, 'Site', @d1); " & _
+            "insert into task (task_id, icon_id, name, default_rate, default_rate_type_id, default_round_id, is_active, stop_if_idle_min, order_nr) " & _
+            "  values (@id, 1, 'Design', 10, 'HR', 'N', 1, 0, 1); " & _
+            "insert into project_task (project_task_id, project_id, task_id, round_id, rate_type_id, rate, name, progress) " & _
+            "  values (@id, @id, @id, 'N', 'HR', 10, '', 0); " & _
+            "insert into project_activity (project_task_id, start_dt, end_dt) values (@id, @d1, @e1); " & _
+            "insert into project_activity (project_task_id, start_dt, end_dt, invoice_detail_id) values (@id, @d2, @e2, 1); " & _
+            "insert into project_activity (project_task_id, start_dt, end_dt) values (@id, @d3, @e3);", conn)
+        ' In March: 2 h unbilled and 5 h billed; in April: 3 h unbilled.
+        cmd.Parameters.Add(New SQLiteParameter("@id", 1))
+        cmd.Parameters.Add(New SQLiteParameter("@d1", New Date(2020, 3, 10, 9, 0, 0)))
+        cmd.Parameters.Add(New SQLiteParameter("@e1", New Date(2020, 3, 10, 11, 0, 0)))
+        cmd.Parameters.Add(New SQLiteParameter("@d2", New Date(2020, 3, 11, 9, 0, 0)))
+        cmd.Parameters.Add(New SQLiteParameter("@e2", New Date(2020, 3, 11, 14, 0, 0)))
+        cmd.Parameters.Add(New SQLiteParameter("@d3", New Date(2020, 4, 10, 9, 0, 0)))
+        cmd.Parameters.Add(New SQLiteParameter("@e3", New Date(2020, 4, 10, 12, 0, 0)))
+        cmd.ExecuteNonQuery()
+
+        Dim panel As New ucTaskPanel(New cTask(1), True, True, New Date(2020, 3, 1), New Date(2020, 3, 31))
+
+        Assert.Equal(TimeSpan.FromHours(2), panel.CurrentCounter)
+        Assert.Equal("02:00:00", panel.Counter)
+        Assert.Equal(20.0, panel.CurrentAmt)
+    End Sub
+
+    <Fact>
+    Public Sub ActivityEnteredInTheDialogIsAddedToTheTaskAndListedOnItsDay()
+        Dim f As New fProject
+        Dim ds As dsMain = Friendly(f, "DsMain")
+        ds.round_time.Addround_timeRow("N", 0, "No rounding", "")
+        ds.project_task.Addproject_taskRow(7, 1, 1, "N", "HR", 10, Nothing, "", 0, "")
+
+        Dim forms As Object = GetType(fProject).Assembly.GetType("stt.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim dialog As fActivityUpdate = forms.GetType().GetProperty("fActivityUpdate").GetValue(forms)
+        Dim enter As EventHandler = Sub(s, e)
+                                        Friendly(dialog, "DateTimePickerTime").Value = Today.AddHours(9).AddMinutes(15)
+                                        Friendly(dialog, "NumericUpDownHours").Value = 1
+                                        Friendly(dialog, "NumericUpDownMin").Value = 30
+                                        Friendly(dialog, "ButtonOk").PerformClick()
+                                    End Sub
+        AddHandler dialog.Shown, enter
+        ' Add activity: fProject fills the dialog, shows it and keeps what it returns.
+        GetType(fProject).GetMethod("UpdateActivity", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing})
+        RemoveHandler dialog.Shown, enter
+
+        Dim row As DataRow = ds.project_activity.Rows(0)
+        Assert.Equal(7L, row("project_task_id"))
+        Assert.Equal(Today.AddHours(9).AddMinutes(15), row("start_dt"))
+        Assert.Equal(Today.AddHours(10).AddMinutes(45), row("end_dt"))
+        Dim days As ListView = Friendly(f, "ListViewActivityDaySum")
+        Assert.Equal("01:30:00", days.Items(0).SubItems(1).Text)
+    End Sub
+
+    ''' <summary>
+    ''' A designer control or component, which the designer declares Friend.
+    ''' </summary>
+    Private Shared Function Friendly(ByVal owner As Object, ByVal name As String) As Object
+        Return owner.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
+    End Function
+
+    ''' <summary>
+    ''' Copies the stt.db built from stt.sql to a temp file, points gDBFile at it, drops the cached
+    ''' connection (gConnection is WithEvents, so it is a property) and returns a new one.
+    ''' </summary>
+    Private Shared Function UseFreshDatabase() As SQLiteConnection
+        Dim dbFile As String = Path.GetTempFileName()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "stt.db"), dbFile, True)
+
+        Dim connProp As PropertyInfo = mGlobalType.GetProperty("gConnection", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim oldConn As SQLiteConnection = CType(connProp.GetValue(Nothing), SQLiteConnection)
+        If oldConn IsNot Nothing Then oldConn.Close()
+        connProp.SetValue(Nothing, Nothing)
+
+        mGlobalType.GetField("gDBFile").SetValue(Nothing, dbFile)
+        Return CType(mGlobalType.GetMethod("gGetConn").Invoke(Nothing, Nothing), SQLiteConnection)
+    End Function
+
+End Class
