@@ -70,7 +70,9 @@ Public Class LocalReport
         lines.Add("Report: " & ReportEmbeddedResource)
         For Each p As KeyValuePair(Of String, String) In mParameters
             ' A value of several lines goes on indented lines.
-            lines.AddRange((p.Key & ": " & p.Value).Replace(vbCrLf, vbLf).Replace(vbLf, vbLf & "    ").Split(ChrW(10)))
+            Dim valueLines As String() = (p.Key & ": " & p.Value).Split({vbCr(0), vbLf(0)}, StringSplitOptions.RemoveEmptyEntries)
+            lines.Add(valueLines(0))
+            lines.AddRange(valueLines.Skip(1).Select(Function(l) "    " & l))
         Next
         For Each ds As ReportDataSource In DataSources
             lines.Add("")
@@ -100,19 +102,35 @@ Public Class LocalReport
                 Continue For
             End If
 
+            ' A last row holds the sums of the fractional number columns (amounts, hours).
+            Dim numeric(columns.Count - 1) As Boolean
+            Dim sums(columns.Count - 1) As String
+            For i As Integer = 0 To columns.Count - 1
+                Dim c As PropertyDescriptor = columns(i)
+                Dim code As TypeCode = Type.GetTypeCode(If(Nullable.GetUnderlyingType(c.PropertyType), c.PropertyType))
+                numeric(i) = code >= TypeCode.SByte AndAlso code <= TypeCode.Decimal
+                If code >= TypeCode.Single AndAlso code <= TypeCode.Decimal Then
+                    sums(i) = CellText(rows.Cast(Of Object)().Sum(Function(row) If(TypeOf c.GetValue(row) Is DBNull, 0.0, Convert.ToDouble(c.GetValue(row)))))
+                End If
+            Next
+            Dim hasSums As Boolean = sums.Any(Function(v) v IsNot Nothing)
+            If hasSums Then
+                If sums(0) Is Nothing Then sums(0) = "Sum"
+                cells.Add(sums.Select(Function(v) If(v, "")).ToArray())
+            End If
+
             Const maxWidth As Integer = 30
             Dim widths(columns.Count - 1) As Integer
-            Dim numeric(columns.Count - 1) As Boolean
             For i As Integer = 0 To columns.Count - 1
                 Dim col As Integer = i
                 widths(i) = Math.Min(maxWidth, Math.Max(columns(i).Name.Length, cells.Max(Function(r) r(col).Length)))
-                Dim t As Type = If(Nullable.GetUnderlyingType(columns(i).PropertyType), columns(i).PropertyType)
-                numeric(i) = Type.GetTypeCode(t) >= TypeCode.SByte AndAlso Type.GetTypeCode(t) <= TypeCode.Decimal
             Next
-            lines.Add(String.Join("  ", columns.Select(Function(c, i) Fit(c.Name, widths(i), numeric(i)))))
-            lines.Add(String.Join("  ", widths.Select(Function(w) New String("-"c, w))))
-            For Each r As String() In cells
-                lines.Add(String.Join("  ", r.Select(Function(s, i) Fit(s, widths(i), numeric(i)))).TrimEnd())
+            Dim rule As String = String.Join("  ", widths.Select(Function(w) New String("-"c, w)))
+            lines.Add(String.Join("  ", columns.Select(Function(c, i) Fit(c.Name, widths(i), numeric(i)))).TrimEnd())
+            lines.Add(rule)
+            For k As Integer = 0 To cells.Count - 1
+                If hasSums AndAlso k = cells.Count - 1 Then lines.Add(rule)
+                lines.Add(String.Join("  ", cells(k).Select(Function(v, i) Fit(v, widths(i), numeric(i)))).TrimEnd())
             Next
         Next
         Return lines
@@ -120,13 +138,13 @@ Public Class LocalReport
 
     Private Shared Function CellText(ByVal value As Object) As String
         If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
-        If TypeOf value Is Double OrElse TypeOf value Is Single Then Return CDbl(value).ToString("0.##")
+        If TypeOf value Is Double OrElse TypeOf value Is Single OrElse TypeOf value Is Decimal Then Return Convert.ToDouble(value).ToString("0.00")
         If TypeOf value Is Date Then
             Dim d As Date = CDate(value)
             If d.TimeOfDay = TimeSpan.Zero Then Return d.ToShortDateString()
             Return d.ToString("g")
         End If
-        Return value.ToString().Replace(vbCrLf, " / ").Replace(vbLf, " / ").Replace(vbCr, " / ").Replace(vbTab, " ")
+        Return String.Join(" / ", value.ToString().Replace(vbTab, " ").Split({vbCr(0), vbLf(0)}, StringSplitOptions.RemoveEmptyEntries))
     End Function
 
     Private Shared Function Fit(ByVal s As String, ByVal width As Integer, ByVal alignRight As Boolean) As String
