@@ -1,0 +1,57 @@
+Imports System.Reflection
+
+Public Class ReportTests
+
+    ''' <summary>
+    ''' Points the program at a new database made from src/stt.sql in a temp file and returns its
+    ''' connection (mGlobal is not visible to the tests, so through reflection).
+    ''' </summary>
+    Private Shared Function UseFreshDb() As SQLite.SQLiteConnection
+        Dim g As Type = GetType(cLicense).Assembly.GetType("stt.mGlobal")
+        Dim conn As PropertyInfo = g.GetProperty("gConnection", BindingFlags.NonPublic Or BindingFlags.Static)
+        If conn.GetValue(Nothing) IsNot Nothing Then CType(conn.GetValue(Nothing), SQLite.SQLiteConnection).Close()
+        conn.SetValue(Nothing, Nothing)
+        g.GetField("gDBFile").SetValue(Nothing, IO.Path.GetTempFileName())
+        Dim db = CType(g.GetMethod("gGetConn").Invoke(Nothing, Nothing), SQLite.SQLiteConnection)
+        Dim sqlFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/stt.sql")
+        Using cmd As New SQLite.SQLiteCommand(IO.File.ReadAllText(sqlFile), db)
+            cmd.ExecuteNonQuery()
+        End Using
+        Return db
+    End Function
+
+    ' Job 16: the invoice print window loads a saved invoice and Save as PDF writes its lines.
+    <Fact>
+    Public Sub ExportReportAsPDF_WritesTheInvoiceLines()
+        Dim db = UseFreshDb()
+        Using cmd As New SQLite.SQLiteCommand("insert into invoice (cust_id, invoice_nr, invoice_dt, due_dt) values (@cust, @nr, @dt, @dt)", db)
+            cmd.Parameters.AddWithValue("@cust", 1)
+            cmd.Parameters.AddWithValue("@nr", 7)
+            cmd.Parameters.AddWithValue("@dt", New Date(2024, 3, 1))
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim invoiceId = CLng(New SQLite.SQLiteCommand("select max(invoice_id) from invoice", db).ExecuteScalar())
+        Using cmd As New SQLite.SQLiteCommand("insert into invoice_detail (invoice_id, item_desc, qty, unit_price, order_nr) values (@inv, @desc, @qty, @price, 1)", db)
+            cmd.Parameters.AddWithValue("@inv", invoiceId)
+            cmd.Parameters.AddWithValue("@desc", "Logo design")
+            cmd.Parameters.AddWithValue("@qty", 2)
+            cmd.Parameters.AddWithValue("@price", 40.25)
+            cmd.ExecuteNonQuery()
+        End Using
+
+        Dim form As New fInvoicer2Print
+        form.SetInvoiceId(invoiceId)
+        GetType(fInvoicer2Print).GetMethod("fInvoicer2Print_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+        Dim viewer = GetType(fInvoicer2Print).GetProperty("ReportViewerInvoice", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+        Dim pdfFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "stt-invoice-test.pdf")
+
+        Call New cExportData().ExportReportAsPDF(viewer.LocalReport, pdfFile)
+
+        Dim pdf As String = IO.File.ReadAllText(pdfFile, Text.Encoding.GetEncoding(1252))
+        form.Dispose()
+        Assert.StartsWith("%PDF-", pdf)
+        Assert.Contains("Logo design", pdf)
+        Assert.Contains("80.50", pdf)
+    End Sub
+
+End Class
