@@ -3,20 +3,20 @@ Imports System.Reflection
 Public Class ReportTests
 
     ''' <summary>
-    ''' Points the program at a new database made from src/stt.sql in a temp file and returns its
-    ''' connection (mGlobal is not visible to the tests, so through reflection).
+    ''' Points the program at a copy of the stt.db the build makes from stt.sql, upgraded by
+    ''' cSystemCheck as at a first start, and returns its connection (mGlobal is not visible to the
+    ''' tests, so through reflection; gConnection is WithEvents, so a property).
     ''' </summary>
     Private Shared Function UseFreshDb() As SQLite.SQLiteConnection
         Dim g As Type = GetType(cLicense).Assembly.GetType("stt.mGlobal")
+        Dim dbFile As String = IO.Path.GetTempFileName()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "stt.db"), dbFile, True)
         Dim conn As PropertyInfo = g.GetProperty("gConnection", BindingFlags.NonPublic Or BindingFlags.Static)
         If conn.GetValue(Nothing) IsNot Nothing Then CType(conn.GetValue(Nothing), SQLite.SQLiteConnection).Close()
         conn.SetValue(Nothing, Nothing)
-        g.GetField("gDBFile").SetValue(Nothing, IO.Path.GetTempFileName())
+        g.GetField("gDBFile").SetValue(Nothing, dbFile)
         Dim db = CType(g.GetMethod("gGetConn").Invoke(Nothing, Nothing), SQLite.SQLiteConnection)
-        Dim sqlFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/stt.sql")
-        Using cmd As New SQLite.SQLiteCommand(IO.File.ReadAllText(sqlFile), db)
-            cmd.ExecuteNonQuery()
-        End Using
+        Dim check As New cSystemCheck()
         Return db
     End Function
 
