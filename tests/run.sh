@@ -8,7 +8,7 @@ out=tests/bin/Debug/net48
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 export MONO_IOMAP=all
 run() { if [ -z "$DISPLAY" ]; then xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; else "$@"; fi; }
-run mono "$runner" "$out/Tests.dll" -xml /tmp/stt-tests.xml -noshadow | tee /tmp/stt-tests.log
+run mono "$runner" "$out/Tests.dll" -xml /tmp/stt-tests.xml -noshadow -parallel none | tee /tmp/stt-tests.log
 rc=$?
 python3 - <<'PY'
 import xml.etree.ElementTree as E
