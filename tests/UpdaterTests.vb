@@ -15,7 +15,6 @@ Public Class UpdaterTests
     Public Sub PatchOfTheServerIsDownloadedToThePatchFolderAndNamedInRunInst()
         Dim folder = CStr(GetType(cUpdater).GetField("mIntallFolder", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
         If Directory.Exists(folder) Then Directory.Delete(folder, True)
-        SynchronizationContext.SetSynchronizationContext(Nothing)
 
         Dim server = StartVendorServer("")
         Dim checked = cUpdater.DownloadAvailablePatch("STT3-1", "3.0.0.0", "", Today, "", "")
@@ -27,7 +26,8 @@ Public Class UpdaterTests
         File.WriteAllText(patch, "patch")
         server = StartVendorServer(patch)
         CloseNextMessageBox()
-        checked = cUpdater.DownloadAvailablePatch("STT3-1", "3.0.0.0", "", Today, "", "")
+        ' Off the test's synchronization context, the download's end runs on a pool thread.
+        checked = Tasks.Task.Run(Function() cUpdater.DownloadAvailablePatch("STT3-1", "3.0.0.0", "", Today, "", "")).Result
         Dim deadline = Now.AddSeconds(10)
         Do Until File.Exists(folder & "\run.inst") OrElse Now > deadline
             Thread.Sleep(100)
