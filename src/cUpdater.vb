@@ -260,7 +260,7 @@ Public Class cUpdater
     ''' </summary>
     Public Shared Sub goToUrlHelp(ByVal serial As String)
 
-        System.Diagnostics.Process.Start("http://www.vendor-site.example/Help.aspx" & _
+        System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-site.example/Help.aspx" & _
                                          "?" & _
                                          "ver=" & My.Application.Info.Version.ToString & _
                                          "&" & _
@@ -287,7 +287,7 @@ Public Class cUpdater
 
         Try
 
-            System.Diagnostics.Process.Start(mUrlContactUs & params)
+            System.Diagnostics.Process.Start("xdg-open", mUrlContactUs & params)
 
         Catch ex As Exception
 
@@ -306,7 +306,7 @@ Public Class cUpdater
 
         Try
 
-            System.Diagnostics.Process.Start(mUrlBuy & "?" & params)
+            System.Diagnostics.Process.Start("xdg-open", mUrlBuy & "?" & params)
 
         Catch ex As Exception
 

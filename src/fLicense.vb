@@ -69,7 +69,7 @@ Public Class fLicense
     End Sub
 
     Private Sub ButtonViewLIc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonViewLIc.Click
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & "License_STT.rtf")
+        System.Diagnostics.Process.Start("xdg-open", IO.Path.Combine(My.Application.Info.DirectoryPath, "License_STT.rtf"))
     End Sub
 
 End Class

@@ -143,7 +143,7 @@ Module mGlobal
     Public Sub gRun(ByVal path As String)
         ' Failures to start the process are ignored without any message.
         Try
-            System.Diagnostics.Process.Start(path)
+            System.Diagnostics.Process.Start("xdg-open", path)
         Catch ex As Exception
 
         End Try
