@@ -1,7 +1,7 @@
 Imports System.Data.SQLite
 
 Public Class cTaskRunner
-    Private mTasks As New Generic.Dictionary(Of Long, cTask)  '' task id / Task
+    Private mTasks As New Dictionary(Of Long, cTask)  '' task id / Task
 
 #Disable Warning IDE0044 ' Add readonly modifier
     Private mCMDLoadTasks As SQLiteCommand   '' command to load all tasks
@@ -90,7 +90,7 @@ Public Class cTaskRunner
         Return False
 
     End Function
-    Public ReadOnly Property Tasks() As Generic.Dictionary(Of Long, cTask)
+    Public ReadOnly Property Tasks() As Dictionary(Of Long, cTask)
         Get
             Return mTasks
         End Get

@@ -573,6 +573,32 @@ Partial Public Class dsMain
         Return type
     End Function
     
+    Public Delegate Sub iconRowChangeEventHandler(ByVal sender As Object, ByVal e As iconRowChangeEvent)
+    
+    Public Delegate Sub customerRowChangeEventHandler(ByVal sender As Object, ByVal e As customerRowChangeEvent)
+    
+    Public Delegate Sub projectRowChangeEventHandler(ByVal sender As Object, ByVal e As projectRowChangeEvent)
+    
+    Public Delegate Sub rate_typeRowChangeEventHandler(ByVal sender As Object, ByVal e As rate_typeRowChangeEvent)
+    
+    Public Delegate Sub round_timeRowChangeEventHandler(ByVal sender As Object, ByVal e As round_timeRowChangeEvent)
+    
+    Public Delegate Sub project_statusRowChangeEventHandler(ByVal sender As Object, ByVal e As project_statusRowChangeEvent)
+    
+    Public Delegate Sub taskRowChangeEventHandler(ByVal sender As Object, ByVal e As taskRowChangeEvent)
+    
+    Public Delegate Sub project_activityRowChangeEventHandler(ByVal sender As Object, ByVal e As project_activityRowChangeEvent)
+    
+    Public Delegate Sub project_taskRowChangeEventHandler(ByVal sender As Object, ByVal e As project_taskRowChangeEvent)
+    
+    Public Delegate Sub task_progressRowChangeEventHandler(ByVal sender As Object, ByVal e As task_progressRowChangeEvent)
+    
+    Public Delegate Sub invoiceRowChangeEventHandler(ByVal sender As Object, ByVal e As invoiceRowChangeEvent)
+    
+    Public Delegate Sub invoice_detailRowChangeEventHandler(ByVal sender As Object, ByVal e As invoice_detailRowChangeEvent)
+    
+    Public Delegate Sub app_configRowChangeEventHandler(ByVal sender As Object, ByVal e As app_configRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

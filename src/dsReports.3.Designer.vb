@@ -631,6 +631,162 @@ Partial Public Class dsReports
         
         Public Event ProjectTaskRowChanged As ProjectTaskRowChangeEventHandler
         
+        Public Event ProjectTaskRowDeleting As ProjectTaskRowChangeEventHandler
+        
+        Public Event ProjectTaskRowDeleted As ProjectTaskRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddProjectTaskRow(ByVal row As ProjectTaskRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddProjectTaskRow(ByVal proj_name As String, ByVal proj_task_name As String, ByVal task_name As String, ByVal icon() As Byte, ByVal project_task_id As Long, ByVal project_id As Long, ByVal task_id As Long, ByVal progress As Long) As ProjectTaskRow
+            Dim rowProjectTaskRow As ProjectTaskRow = CType(Me.NewRow,ProjectTaskRow)
+            Dim columnValuesArray() As Object = New Object() {proj_name, proj_task_name, task_name, icon, project_task_id, project_id, task_id, progress}
+            rowProjectTaskRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowProjectTaskRow)
+            Return rowProjectTaskRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ProjectTaskDataTable = CType(MyBase.Clone,ProjectTaskDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ProjectTaskDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnproj_name = MyBase.Columns("proj_name")
+            Me.columnproj_task_name = MyBase.Columns("proj_task_name")
+            Me.columntask_name = MyBase.Columns("task_name")
+            Me.columnicon = MyBase.Columns("icon")
+            Me.columnproject_task_id = MyBase.Columns("project_task_id")
+            Me.columnproject_id = MyBase.Columns("project_id")
+            Me.columntask_id = MyBase.Columns("task_id")
+            Me.columnprogress = MyBase.Columns("progress")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnproj_name = New Global.System.Data.DataColumn("proj_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproj_name)
+            Me.columnproj_task_name = New Global.System.Data.DataColumn("proj_task_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproj_task_name)
+            Me.columntask_name = New Global.System.Data.DataColumn("task_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntask_name)
+            Me.columnicon = New Global.System.Data.DataColumn("icon", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnicon)
+            Me.columnproject_task_id = New Global.System.Data.DataColumn("project_task_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproject_task_id)
+            Me.columnproject_id = New Global.System.Data.DataColumn("project_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproject_id)
+            Me.columntask_id = New Global.System.Data.DataColumn("task_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntask_id)
+            Me.columnprogress = New Global.System.Data.DataColumn("progress", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprogress)
+            Me.columnproj_name.MaxLength = 2147483647
+            Me.columnproj_task_name.AllowDBNull = false
+            Me.columnproj_task_name.MaxLength = 2147483647
+            Me.columntask_name.AllowDBNull = false
+            Me.columntask_name.MaxLength = 2147483647
+            Me.columnproject_task_id.AllowDBNull = false
+            Me.columnproject_id.AllowDBNull = false
+            Me.columntask_id.AllowDBNull = false
+            Me.columnprogress.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewProjectTaskRow() As ProjectTaskRow
+            Return CType(Me.NewRow,ProjectTaskRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ProjectTaskRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ProjectTaskRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.ProjectTaskRowChangedEvent) Is Nothing) Then
+                RaiseEvent ProjectTaskRowChanged(Me, New ProjectTaskRowChangeEvent(CType(e.Row,ProjectTaskRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.ProjectTaskRowChangingEvent) Is Nothing) Then
+                RaiseEvent ProjectTaskRowChanging(Me, New ProjectTaskRowChangeEvent(CType(e.Row,ProjectTaskRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.ProjectTaskRowDeletedEvent) Is Nothing) Then
+                RaiseEvent ProjectTaskRowDeleted(Me, New ProjectTaskRowChangeEvent(CType(e.Row,ProjectTaskRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.ProjectTaskRowDeletingEvent) Is Nothing) Then
+                RaiseEvent ProjectTaskRowDeleting(Me, New ProjectTaskRowChangeEvent(CType(e.Row,ProjectTaskRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveProjectTaskRow(ByVal row As ProjectTaskRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsReports = New dsReports()
+            xs.Add(ds.GetSchemaSerializable)
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "ProjectTaskDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Return type
+        End Function
     End Class
     
 End Class

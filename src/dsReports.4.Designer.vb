@@ -1,9 +1,450 @@
 Partial Public Class dsReports
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class InvoiceDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnproject_task_id As Global.System.Data.DataColumn
+        
+        Private columnprojtask_name As Global.System.Data.DataColumn
+        
+        Private columnTimeSpanSeconds As Global.System.Data.DataColumn
+        
+        Private columncust_name As Global.System.Data.DataColumn
+        
+        Private columnproj_name As Global.System.Data.DataColumn
+        
+        Private columntask_id As Global.System.Data.DataColumn
+        
+        Private columntask_name As Global.System.Data.DataColumn
+        
+        Private columncust_id As Global.System.Data.DataColumn
+        
+        Private columnproject_id As Global.System.Data.DataColumn
+        
+        Private columnroundedSeconds As Global.System.Data.DataColumn
+        
+        Private columntaskAmt As Global.System.Data.DataColumn
+        
+        Private columnround_id As Global.System.Data.DataColumn
+        
+        Private columnrate_type_name As Global.System.Data.DataColumn
+        
+        Private columnrate As Global.System.Data.DataColumn
+        
+        Private columnrate_type_id As Global.System.Data.DataColumn
+        
+        Private columnaddress_line1 As Global.System.Data.DataColumn
+        
+        Private columnaddress_line2 As Global.System.Data.DataColumn
+        
+        Private columnaddress_city As Global.System.Data.DataColumn
+        
+        Private columnaddress_state_province As Global.System.Data.DataColumn
+        
+        Private columnaddress_zipcode As Global.System.Data.DataColumn
+        
+        Private columnaddress_country As Global.System.Data.DataColumn
+        
+        Private columnday As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Invoice"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property project_task_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnproject_task_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property projtask_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnprojtask_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TimeSpanSecondsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeSpanSeconds
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property cust_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncust_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property proj_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnproj_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property task_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntask_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property task_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntask_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property cust_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncust_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property project_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnproject_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property roundedSecondsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnroundedSeconds
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property taskAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntaskAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property round_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnround_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property rate_type_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrate_type_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property rateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property rate_type_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrate_type_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property address_line1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaddress_line1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property address_line2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaddress_line2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property address_cityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaddress_city
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property address_state_provinceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaddress_state_province
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property address_zipcodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaddress_zipcode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property address_countryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaddress_country
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property dayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnday
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As InvoiceRow
+            Get
+                Return CType(Me.Rows(index),InvoiceRow)
+            End Get
+        End Property
+        
+        Public Event InvoiceRowChanging As InvoiceRowChangeEventHandler
+        
+        Public Event InvoiceRowChanged As InvoiceRowChangeEventHandler
+        
+        Public Event InvoiceRowDeleting As InvoiceRowChangeEventHandler
+        
+        Public Event InvoiceRowDeleted As InvoiceRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddInvoiceRow(ByVal row As InvoiceRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddInvoiceRow(ByVal projtask_name As String, ByVal TimeSpanSeconds As Object, ByVal cust_name As String, ByVal proj_name As String, ByVal task_name As String, ByVal cust_id As Long, ByVal roundedSeconds As Object, ByVal taskAmt As Object, ByVal round_id As String, ByVal rate_type_name As String, ByVal rate As Single, ByVal rate_type_id As String, ByVal address_line1 As String, ByVal address_line2 As String, ByVal address_city As String, ByVal address_state_province As String, ByVal address_zipcode As String, ByVal address_country As String, ByVal day As Object) As InvoiceRow
+            Dim rowInvoiceRow As InvoiceRow = CType(Me.NewRow,InvoiceRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, projtask_name, TimeSpanSeconds, cust_name, proj_name, Nothing, task_name, cust_id, Nothing, roundedSeconds, taskAmt, round_id, rate_type_name, rate, rate_type_id, address_line1, address_line2, address_city, address_state_province, address_zipcode, address_country, day}
+            rowInvoiceRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowInvoiceRow)
+            Return rowInvoiceRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As InvoiceDataTable = CType(MyBase.Clone,InvoiceDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New InvoiceDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnproject_task_id = MyBase.Columns("project_task_id")
+            Me.columnprojtask_name = MyBase.Columns("projtask_name")
+            Me.columnTimeSpanSeconds = MyBase.Columns("TimeSpanSeconds")
+            Me.columncust_name = MyBase.Columns("cust_name")
+            Me.columnproj_name = MyBase.Columns("proj_name")
+            Me.columntask_id = MyBase.Columns("task_id")
+            Me.columntask_name = MyBase.Columns("task_name")
+            Me.columncust_id = MyBase.Columns("cust_id")
+            Me.columnproject_id = MyBase.Columns("project_id")
+            Me.columnroundedSeconds = MyBase.Columns("roundedSeconds")
+            Me.columntaskAmt = MyBase.Columns("taskAmt")
+            Me.columnround_id = MyBase.Columns("round_id")
+            Me.columnrate_type_name = MyBase.Columns("rate_type_name")
+            Me.columnrate = MyBase.Columns("rate")
+            Me.columnrate_type_id = MyBase.Columns("rate_type_id")
+            Me.columnaddress_line1 = MyBase.Columns("address_line1")
+            Me.columnaddress_line2 = MyBase.Columns("address_line2")
+            Me.columnaddress_city = MyBase.Columns("address_city")
+            Me.columnaddress_state_province = MyBase.Columns("address_state_province")
+            Me.columnaddress_zipcode = MyBase.Columns("address_zipcode")
+            Me.columnaddress_country = MyBase.Columns("address_country")
+            Me.columnday = MyBase.Columns("day")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnproject_task_id = New Global.System.Data.DataColumn("project_task_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproject_task_id)
+            Me.columnprojtask_name = New Global.System.Data.DataColumn("projtask_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprojtask_name)
+            Me.columnTimeSpanSeconds = New Global.System.Data.DataColumn("TimeSpanSeconds", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeSpanSeconds)
+            Me.columncust_name = New Global.System.Data.DataColumn("cust_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncust_name)
+            Me.columnproj_name = New Global.System.Data.DataColumn("proj_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproj_name)
+            Me.columntask_id = New Global.System.Data.DataColumn("task_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntask_id)
+            Me.columntask_name = New Global.System.Data.DataColumn("task_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntask_name)
+            Me.columncust_id = New Global.System.Data.DataColumn("cust_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncust_id)
+            Me.columnproject_id = New Global.System.Data.DataColumn("project_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproject_id)
+            Me.columnroundedSeconds = New Global.System.Data.DataColumn("roundedSeconds", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnroundedSeconds)
+            Me.columntaskAmt = New Global.System.Data.DataColumn("taskAmt", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntaskAmt)
+            Me.columnround_id = New Global.System.Data.DataColumn("round_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnround_id)
+            Me.columnrate_type_name = New Global.System.Data.DataColumn("rate_type_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrate_type_name)
+            Me.columnrate = New Global.System.Data.DataColumn("rate", GetType(Single), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrate)
+            Me.columnrate_type_id = New Global.System.Data.DataColumn("rate_type_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrate_type_id)
+            Me.columnaddress_line1 = New Global.System.Data.DataColumn("address_line1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaddress_line1)
+            Me.columnaddress_line2 = New Global.System.Data.DataColumn("address_line2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaddress_line2)
+            Me.columnaddress_city = New Global.System.Data.DataColumn("address_city", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaddress_city)
+            Me.columnaddress_state_province = New Global.System.Data.DataColumn("address_state_province", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaddress_state_province)
+            Me.columnaddress_zipcode = New Global.System.Data.DataColumn("address_zipcode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaddress_zipcode)
+            Me.columnaddress_country = New Global.System.Data.DataColumn("address_country", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaddress_country)
+            Me.columnday = New Global.System.Data.DataColumn("day", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnday)
+            Me.columnproject_task_id.AutoIncrement = true
+            Me.columnproject_task_id.AllowDBNull = false
+            Me.columnprojtask_name.AllowDBNull = false
+            Me.columnprojtask_name.MaxLength = 2147483647
+            Me.columncust_name.AllowDBNull = false
+            Me.columncust_name.MaxLength = 2147483647
+            Me.columnproj_name.MaxLength = 2147483647
+            Me.columntask_id.AutoIncrement = true
+            Me.columntask_id.AllowDBNull = false
+            Me.columntask_name.AllowDBNull = false
+            Me.columntask_name.MaxLength = 2147483647
+            Me.columncust_id.AllowDBNull = false
+            Me.columnproject_id.AutoIncrement = true
+            Me.columnproject_id.AllowDBNull = false
+            Me.columnround_id.AllowDBNull = false
+            Me.columnround_id.MaxLength = 5
+            Me.columnrate_type_name.MaxLength = 2147483647
+            Me.columnrate_type_id.AllowDBNull = false
+            Me.columnrate_type_id.MaxLength = 2
+            Me.columnaddress_line1.MaxLength = 2147483647
+            Me.columnaddress_line2.MaxLength = 2147483647
+            Me.columnaddress_city.MaxLength = 2147483647
+            Me.columnaddress_state_province.MaxLength = 2147483647
+            Me.columnaddress_zipcode.MaxLength = 2147483647
+            Me.columnaddress_country.MaxLength = 2147483647
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewInvoiceRow() As InvoiceRow
+            Return CType(Me.NewRow,InvoiceRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New InvoiceRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(InvoiceRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.InvoiceRowChangedEvent) Is Nothing) Then
+                RaiseEvent InvoiceRowChanged(Me, New InvoiceRowChangeEvent(CType(e.Row,InvoiceRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.InvoiceRowChangingEvent) Is Nothing) Then
+                RaiseEvent InvoiceRowChanging(Me, New InvoiceRowChangeEvent(CType(e.Row,InvoiceRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.InvoiceRowDeletedEvent) Is Nothing) Then
+                RaiseEvent InvoiceRowDeleted(Me, New InvoiceRowChangeEvent(CType(e.Row,InvoiceRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.InvoiceRowDeletingEvent) Is Nothing) Then
+                RaiseEvent InvoiceRowDeleting(Me, New InvoiceRowChangeEvent(CType(e.Row,InvoiceRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveInvoiceRow(ByVal row As InvoiceRow)
+            Me.Rows.Remove(row)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType

@@ -756,7 +756,7 @@ Namespace dsReportsTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function FillByCustAndStatus(ByVal dataTable As TimeSpentByCustAndStatusDataTable, ByVal custId As Long, ByVal statusId As Long) As Integer
+        Public Overloads Overridable Function FillByCustAndStatus(ByVal dataTable As dsReports.TimeSpentByCustAndStatusDataTable, ByVal custId As Long, ByVal statusId As Long) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(custId,Long)
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(statusId,Long)
