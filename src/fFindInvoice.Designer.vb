@@ -155,7 +155,6 @@ Partial Class fFindInvoice
         '
         Me.CustomerBindingSource.DataMember = "customer"
         Me.CustomerBindingSource.DataSource = Me.DsMain
-        Me.CustomerBindingSource.Sort = "name"
         '
         'DsMain
         '
@@ -421,6 +420,7 @@ Partial Class fFindInvoice
         CType(Me.InvoiceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        Me.CustomerBindingSource.Sort = "name"
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

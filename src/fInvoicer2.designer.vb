@@ -196,7 +196,6 @@ Partial Class fInvoicer2
         '
         Me.ProjectBindingSource.DataMember = "project"
         Me.ProjectBindingSource.DataSource = Me.DsMain
-        Me.ProjectBindingSource.Sort = "name"
         '
         'UcComboBoxDateRange1
         '
@@ -379,7 +378,6 @@ Partial Class fInvoicer2
         '
         Me.InvoicedetailBindingSource.DataMember = "invoice_detail"
         Me.InvoicedetailBindingSource.DataSource = Me.DsMain
-        Me.InvoicedetailBindingSource.Sort = "order_nr"
         '
         'TextBoxNotes
         '
@@ -1034,6 +1032,8 @@ Partial Class fInvoicer2
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
+        Me.ProjectBindingSource.Sort = "name"
+        Me.InvoicedetailBindingSource.Sort = "order_nr"
     End Sub
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents LabelCustomerInfo As System.Windows.Forms.Label

@@ -85,7 +85,6 @@ Partial Class fMain
         '
         Me.ProjectBindingSource.DataMember = "project"
         Me.ProjectBindingSource.DataSource = Me.DsMain
-        Me.ProjectBindingSource.Sort = "cust_id,created_dt"
         '
         'DsMain
         '
@@ -382,6 +381,7 @@ Partial Class fMain
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        Me.ProjectBindingSource.Sort = "cust_id,created_dt"
     End Sub
     Friend WithEvents ComboBoxProject As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

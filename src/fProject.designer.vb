@@ -608,7 +608,6 @@ Partial Class fProject
         '
         Me.RoundtimeBindingSource.DataMember = "round_time"
         Me.RoundtimeBindingSource.DataSource = Me.DsMain
-        Me.RoundtimeBindingSource.Sort = "minutes"
         '
         'RateDataGridViewTextBoxColumn
         '
@@ -1118,6 +1117,7 @@ Partial Class fProject
         Me.Panel1.PerformLayout()
         Me.ResumeLayout(False)
 
+        Me.RoundtimeBindingSource.Sort = "minutes"
     End Sub
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents ComboBoxCustomer As System.Windows.Forms.ComboBox

@@ -197,7 +197,6 @@ Partial Class fTask
         '
         Me.TaskBindingSource.DataMember = "task"
         Me.TaskBindingSource.DataSource = Me.DsMain
-        Me.TaskBindingSource.Sort = "order_nr"
         '
         'DsMain
         '
@@ -360,7 +359,6 @@ Partial Class fTask
         '
         Me.RoundtimeBindingSource.DataMember = "round_time"
         Me.RoundtimeBindingSource.DataSource = Me.DsMain
-        Me.RoundtimeBindingSource.Sort = "minutes"
         '
         'ComboDefaultBoxBillingMode
         '
@@ -493,6 +491,8 @@ Partial Class fTask
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        Me.TaskBindingSource.Sort = "order_nr"
+        Me.RoundtimeBindingSource.Sort = "minutes"
     End Sub
     Friend WithEvents DataGridViewTasks As System.Windows.Forms.DataGridView
     Friend WithEvents DsMain As stt.dsMain
