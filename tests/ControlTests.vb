@@ -10,8 +10,6 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class ControlTests
 
-    Private Shared ReadOnly mGlobalType As Type = GetType(cTask).Assembly.GetType("stt.mGlobal")
-
     <Fact>
     Public Sub DateRangeLastMonthSetsThePickersFromItsFirstDayToTheEndOfItsLastDay()
         Dim combo As New ucComboBoxDateRange
@@ -90,23 +88,6 @@ Public Class ControlTests
     ''' </summary>
     Private Shared Function Friendly(ByVal owner As Object, ByVal name As String) As Object
         Return owner.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
-    End Function
-
-    ''' <summary>
-    ''' Copies the stt.db built from stt.sql to a temp file, points gDBFile at it, drops the cached
-    ''' connection (gConnection is WithEvents, so it is a property) and returns a new one.
-    ''' </summary>
-    Private Shared Function UseFreshDatabase() As SQLiteConnection
-        Dim dbFile As String = Path.GetTempFileName()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "stt.db"), dbFile, True)
-
-        Dim connProp As PropertyInfo = mGlobalType.GetProperty("gConnection", BindingFlags.NonPublic Or BindingFlags.Static)
-        Dim oldConn As SQLiteConnection = CType(connProp.GetValue(Nothing), SQLiteConnection)
-        If oldConn IsNot Nothing Then oldConn.Close()
-        connProp.SetValue(Nothing, Nothing)
-
-        mGlobalType.GetField("gDBFile").SetValue(Nothing, dbFile)
-        Return CType(mGlobalType.GetMethod("gGetConn").Invoke(Nothing, Nothing), SQLiteConnection)
     End Function
 
 End Class

@@ -9,22 +9,14 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class IdleTests
 
-    Private Shared ReadOnly mGlobalType As Type = GetType(cTask).Assembly.GetType("stt.mGlobal")
-
     ' Job 5: a task of a type that stops after 1 idle minute pauses by itself and input resumes it.
     <Fact>
     Public Sub RunningTaskPausesAfterAnIdleMinuteAndInputResumesIt()
         Dim conn As SQLiteConnection = UseFreshDatabase()
         Dim check As New cSystemCheck()
-        mGlobalType.GetField("gLicense").SetValue(Nothing, New cLicense())
-        Dim cmd As New SQLiteCommand( _
-            "insert into project (project_id, status_id, cust_id, name, created_dt) values (@id, 1, 1, 'Site', @d1); " & _
-            "insert into task (task_id, icon_id, name, default_rate, default_rate_type_id, default_round_id, is_active, stop_if_idle_min, order_nr, auto_resume_from_idle) " & _
-            "  values (@id, 1, 'Design', 10, 'HR', 'N', 1, 1, 1, @resume); " & _
-            "insert into project_task (project_task_id, project_id, task_id, round_id, rate_type_id, rate, name, progress) " & _
-            "  values (@id, @id, @id, 'N', 'HR', 10, '', 0);", conn)
-        cmd.Parameters.Add(New SQLiteParameter("@id", 1))
-        cmd.Parameters.Add(New SQLiteParameter("@d1", Today))
+        gLicense = New cLicense()
+        AddProjectTask(conn)
+        Dim cmd As New SQLiteCommand("update task set stop_if_idle_min = 1, auto_resume_from_idle = @resume", conn)
         cmd.Parameters.Add(New SQLiteParameter("@resume", True))
         cmd.ExecuteNonQuery()
 
@@ -53,20 +45,5 @@ Public Class IdleTests
             Threading.Thread.Sleep(50)
         Loop
     End Sub
-
-    ''' <summary>
-    ''' Points the program at a copy of the stt.db the build makes from stt.sql (mGlobal is not
-    ''' visible here; gConnection is WithEvents, so a property).
-    ''' </summary>
-    Friend Shared Function UseFreshDatabase() As SQLiteConnection
-        Dim dbFile As String = Path.GetTempFileName()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "stt.db"), dbFile, True)
-        Dim connProp As PropertyInfo = mGlobalType.GetProperty("gConnection", BindingFlags.NonPublic Or BindingFlags.Static)
-        Dim oldConn As SQLiteConnection = CType(connProp.GetValue(Nothing), SQLiteConnection)
-        If oldConn IsNot Nothing Then oldConn.Close()
-        connProp.SetValue(Nothing, Nothing)
-        mGlobalType.GetField("gDBFile").SetValue(Nothing, dbFile)
-        Return CType(mGlobalType.GetMethod("gGetConn").Invoke(Nothing, Nothing), SQLiteConnection)
-    End Function
 
 End Class

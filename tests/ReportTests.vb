@@ -2,28 +2,11 @@ Imports System.Reflection
 
 Public Class ReportTests
 
-    ''' <summary>
-    ''' Points the program at a copy of the stt.db the build makes from stt.sql, upgraded by
-    ''' cSystemCheck as at a first start, and returns its connection (mGlobal is not visible to the
-    ''' tests, so through reflection; gConnection is WithEvents, so a property).
-    ''' </summary>
-    Private Shared Function UseFreshDb() As SQLite.SQLiteConnection
-        Dim g As Type = GetType(cLicense).Assembly.GetType("stt.mGlobal")
-        Dim dbFile As String = IO.Path.GetTempFileName()
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "stt.db"), dbFile, True)
-        Dim conn As PropertyInfo = g.GetProperty("gConnection", BindingFlags.NonPublic Or BindingFlags.Static)
-        If conn.GetValue(Nothing) IsNot Nothing Then CType(conn.GetValue(Nothing), SQLite.SQLiteConnection).Close()
-        conn.SetValue(Nothing, Nothing)
-        g.GetField("gDBFile").SetValue(Nothing, dbFile)
-        Dim db = CType(g.GetMethod("gGetConn").Invoke(Nothing, Nothing), SQLite.SQLiteConnection)
-        Dim check As New cSystemCheck()
-        Return db
-    End Function
-
     ' Job 16: the invoice print window loads a saved invoice and Save as PDF writes its lines.
     <Fact>
     Public Sub ExportReportAsPDF_WritesTheInvoiceLines()
-        Dim db = UseFreshDb()
+        Dim db = UseFreshDatabase()
+        Dim check As New cSystemCheck()
         Using cmd As New SQLite.SQLiteCommand("insert into invoice (cust_id, invoice_nr, invoice_dt, due_dt) values (@cust, @nr, @dt, @dt)", db)
             cmd.Parameters.AddWithValue("@cust", 1)
             cmd.Parameters.AddWithValue("@nr", 7)

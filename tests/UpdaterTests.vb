@@ -41,7 +41,7 @@ Public Class UpdaterTests
     ' Job 18: the server refuses the key with a <Message>; no licence file is written.
     <Fact>
     Public Sub RefusedKeyDownloadLeavesNoLicenceFile()
-        IdleTests.UseFreshDatabase()
+        UseFreshDatabase()
         Dim check As New cSystemCheck()
         Dim license As New cLicense()
         Dim server = StartVendorServer("")
