@@ -1,24 +1,4 @@
-Imports System.Reflection
-
 Public Class DatasetTests
-
-    ''' <summary>
-    ''' Points the program at a copy of the stt.db the build makes from stt.sql, upgraded by
-    ''' cSystemCheck as at a first start, and returns its connection (mGlobal is not visible to the
-    ''' tests, so through reflection; gConnection is WithEvents, so a property).
-    ''' </summary>
-    Private Shared Function UseFreshDb() As SQLite.SQLiteConnection
-        Dim g As Type = GetType(cLicense).Assembly.GetType("stt.mGlobal")
-        Dim dbFile As String = IO.Path.GetTempFileName()
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "stt.db"), dbFile, True)
-        Dim conn As PropertyInfo = g.GetProperty("gConnection", BindingFlags.NonPublic Or BindingFlags.Static)
-        If conn.GetValue(Nothing) IsNot Nothing Then CType(conn.GetValue(Nothing), SQLite.SQLiteConnection).Close()
-        conn.SetValue(Nothing, Nothing)
-        g.GetField("gDBFile").SetValue(Nothing, dbFile)
-        Dim db = CType(g.GetMethod("gGetConn").Invoke(Nothing, Nothing), SQLite.SQLiteConnection)
-        Dim check As New cSystemCheck()
-        Return db
-    End Function
 
     ''' <summary>Runs sql with the values as @p0, @p1, ...</summary>
     Private Shared Sub Exec(ByVal db As SQLite.SQLiteConnection, ByVal sql As String, ByVal ParamArray values() As Object)
@@ -30,11 +10,6 @@ Public Class DatasetTests
         End Using
     End Sub
 
-    ''' <summary>The forms set the adapters' Friend Connection to gGetConn; so does this.</summary>
-    Private Shared Sub SetConnection(ByVal adapter As Object, ByVal db As SQLite.SQLiteConnection)
-        adapter.GetType().GetProperty("Connection", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(adapter, db)
-    End Sub
-
     Private Shared Function Sum(ByVal table As DataTable, ByVal column As String) As Double
         Return table.Rows.Cast(Of DataRow)().Sum(Function(r) CDbl(r(column)))
     End Function
@@ -42,7 +17,8 @@ Public Class DatasetTests
     ' Jobs 11 and 12: the report tables sum the logged time per task, rounded per day, and price it.
     <Fact>
     Public Sub ReportAdapters_FillTheReportTablesWithTheSumsOfTheActivity()
-        Dim db = UseFreshDb()
+        Dim db = UseFreshDatabase()
+        Dim check As New cSystemCheck()
         Exec(db, "insert into customer (cust_id, name, is_active) values (1, 'Acme', 1)")
         Exec(db, "insert into project (project_id, status_id, cust_id, name, created_dt, desc2) values (1, 1, 1, 'Site', @p0, '')", New Date(2024, 1, 1))
         Exec(db, "insert into task (task_id, icon_id, name, default_rate, default_rate_type_id, default_round_id, is_active, stop_if_idle_min, order_nr) values (1, 1, 'Design', 0, 'HR', 'N', 1, 0, 1)")
@@ -58,16 +34,16 @@ Public Class DatasetTests
         Dim ds As New dsReports
 
         Dim byCust As New dsReportsTableAdapters.TimeSpentByCustAndStatusTableAdapter
-        SetConnection(byCust, db)
+        byCust.Connection = db
         byCust.FillByCustAndStatus(ds.TimeSpentByCustAndStatus, 1, -1)
         Dim byDates As New dsReportsTableAdapters.ProjectTasksTimeSumTableAdapter
-        SetConnection(byDates, db)
+        byDates.Connection = db
         byDates.FillFinishedTasks(ds.ProjectTasksTimeSum, "2024-01-01", "2024-01-31")
         Dim customers As New dsReportsTableAdapters.CustomerTableAdapter
-        SetConnection(customers, db)
+        customers.Connection = db
         customers.Fill(ds.Customer)
         Dim statuses As New dsReportsTableAdapters.ProjectStatusTableAdapter
-        SetConnection(statuses, db)
+        statuses.Connection = db
         statuses.FillByOpenCloseAll(ds.ProjectStatus)
 
         ' 1.5 rounded hours at 40 plus the fixed 100; unbilled, only 10 January's hour of task 1.
@@ -89,12 +65,13 @@ Public Class DatasetTests
     ' Jobs 8 and 9: the customer and project adapters write new and edited rows back.
     <Fact>
     Public Sub Update_WritesACustomerAndAProjectBack()
-        Dim db = UseFreshDb()
+        Dim db = UseFreshDatabase()
+        Dim check As New cSystemCheck()
         Dim ds As New dsMain
         Dim customers As New dsMainTableAdapters.customerTableAdapter
-        SetConnection(customers, db)
+        customers.Connection = db
         Dim projects As New dsMainTableAdapters.projectTableAdapter
-        SetConnection(projects, db)
+        projects.Connection = db
         customers.Fill(ds.customer)
 
         Dim cust = ds.customer.AddcustomerRow("Acme", "", Nothing, Nothing, "Rosario", Nothing, Nothing, Nothing, 1)
