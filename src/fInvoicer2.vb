@@ -234,6 +234,8 @@ Public Class fInvoicer2
 
         'create a item for the invoice details
         With CType(InvoicedetailBindingSource.AddNew, DataRowView)
+            ' Mono's AddNew leaves Position where it was; .NET moves it to the new row.
+            InvoicedetailBindingSource.Position = InvoicedetailBindingSource.Count - 1
             text = "(" & mSelectedTask.Task.ProjectName & ") " & mSelectedTask.Task.FullTaskName
             'Add the date range to the description
             If UcComboBoxDateRange1.IsAll = False Then
@@ -297,6 +299,7 @@ Public Class fInvoicer2
 
     Private Sub AddEmptyLine()
         With CType(InvoicedetailBindingSource.AddNew, DataRowView)
+            InvoicedetailBindingSource.Position = InvoicedetailBindingSource.Count - 1
             .Item("order_nr") = InvoicedetailBindingSource.Position
         End With
     End Sub
@@ -461,7 +464,7 @@ Public Class fInvoicer2
                 invoiceDetailId = CType(gIfDBNull(drv("invoice_detail_id"), -1), Long)
                 With mCMDCountLinkedActivity
                     .Parameters.Clear()
-                    .Parameters.Add(New SQLiteParameter("@invoiceDetailId", invoiceDetailId))
+                    .Parameters.Add(New SQLiteParameter("@invoiceDetailID", invoiceDetailId))
                     unlinkedActivity = CType(.ExecuteScalar(), Long)
                 End With
 
@@ -474,7 +477,7 @@ Public Class fInvoicer2
                     Then
                         With mCMDUnlinkActivity
                             .Parameters.Clear()
-                            .Parameters.Add(New SQLiteParameter("@invoiceDetailId", invoiceDetailId))
+                            .Parameters.Add(New SQLiteParameter("@invoiceDetailID", invoiceDetailId))
                             .ExecuteNonQuery()
                         End With
                         MsgBox("Item removed. All the activity linked to the removed item is now flagged as not invoiced", MsgBoxStyle.Information)
@@ -542,6 +545,8 @@ Public Class fInvoicer2
         End Select
         dueDate = invoiceDate.AddDays(netTerm)
 
+        ' Mono's EndEdit doesn't pull the bound controls' values as .NET's does; validating them does.
+        ValidateChildren()
         'set the selected customer
         With CType(InvoiceBindingSource.Current, DataRowView)
             ' The customer is taken from the combo at save time, so switching customers reassigns
@@ -716,14 +721,14 @@ Public Class fInvoicer2
                 invoiceDetailId = CType(gIfDBNull(drv("invoice_detail_id"), -1), Long)
                 With mCMDCountLinkedActivity
                     .Parameters.Clear()
-                    .Parameters.Add(New SQLiteParameter("@invoiceDetailId", invoiceDetailId))
+                    .Parameters.Add(New SQLiteParameter("@invoiceDetailID", invoiceDetailId))
                     taskPresent = CType(mCMDCountLinkedActivity.ExecuteScalar(), Int64)
                 End With
                 If taskPresent > 0 Then
                     'unlink all linked activity to the item
                     With mCMDUnlinkActivity
                         .Parameters.Clear()
-                        .Parameters.Add(New SQLiteParameter("@invoiceDetailId", invoiceDetailId))
+                        .Parameters.Add(New SQLiteParameter("@invoiceDetailID", invoiceDetailId))
                         .ExecuteNonQuery()
                     End With
                 End If

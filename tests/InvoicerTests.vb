@@ -1,0 +1,49 @@
+Imports System.Data.SQLite
+
+Public Class InvoicerTests
+
+    ' Job 14: an activity linked as a line and an empty line moved above it are saved; the activity
+    ' is marked with its line; removing the invoice frees it. Mono's AddNew left Position on the
+    ' first line, so both lines got order_nr 0 and moving one changed nothing; the removal's
+    ' parameter name differed in case from its SQL, which this SQLite refuses.
+    <Fact>
+    Public Sub SavedInvoiceKeepsTheLineOrderAndMarksTheLinkedActivityUntilRemoved()
+        Dim conn As SQLiteConnection = UseFreshDatabase()
+        Dim check As New cSystemCheck()
+        gLicense = New cLicense()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonShowActivity.PerformClick()
+        f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
+        f.ButtonAddActivty.PerformClick()
+        f.ButtonAddEmpty.PerformClick()
+        f.ButtonUp.PerformClick()
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+
+        Dim rd = New SQLiteCommand("select d.order_nr, d.qty, d.unit_price, a.invoice_detail_id = d.invoice_detail_id " & _
+            "from invoice_detail d left join project_activity a on a.project_task_id = d.ref_project_task_id order by d.order_nr", conn).ExecuteReader()
+        Assert.True(rd.Read())
+        Assert.Equal(0L, rd(0))
+        Assert.IsType(Of DBNull)(rd(1))
+        Assert.True(rd.Read())
+        Assert.Equal(1L, rd(0))
+        Assert.Equal(2.0, rd(1))
+        Assert.Equal(10.0, rd(2))
+        Assert.Equal(1L, rd(3))
+        Assert.False(rd.Read())
+        rd.Close()
+
+        ' Closing the confirmation returns Cancel, not No, so the removal goes ahead.
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonRemove.PerformClick()
+        f.Close()
+        Assert.Equal(0L, New SQLiteCommand("select count(*) from invoice", conn).ExecuteScalar())
+        Assert.Equal(0L, New SQLiteCommand("select count(*) from project_activity where invoice_detail_id is not null", conn).ExecuteScalar())
+    End Sub
+
+End Class
