@@ -61,6 +61,9 @@ Partial Class fMain
         Me.ButtonPlayStop = New System.Windows.Forms.Button()
         Me.LabelAmount = New System.Windows.Forms.Label()
         Me.NotifyIconMain = New System.Windows.Forms.NotifyIcon(Me.components)
+        ' Mono's NotifyIcon(IContainer) does not add itself, so without this it is never disposed
+        ' and its finalizer crashes or hangs the exit.
+        Me.components.Add(Me.NotifyIconMain)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         CType(Me.ProjectBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DsMain, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -381,7 +381,7 @@ Public Class fMain
         Me.NotifyIconMain.ContextMenuStrip = Me.CreateMenuCurentTasks
     End Sub
 
-    Private Sub NotifyIconMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIconMain.Click
+    Private Sub NotifyIconMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotifyIconMain.MouseClick
         ' Right clicks are ignored so the tray menu can open without toggling the window. This
         ' handler is also called from the "Show/Hide Window" menu item with plain EventArgs, hence
         ' the type check.

@@ -4,10 +4,10 @@ Public Class fSplash
 
     Private Sub fSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.LabelTask.ForeColor = Color.FromArgb(Convert.ToUInt32("E0692A", 16))
-        Me.LabelSimple.ForeColor = Color.FromArgb(Convert.ToUInt32("737373", 16))
-        Me.LabelTimer.ForeColor = Color.FromArgb(Convert.ToUInt32("737373", 16))
-        Me.LabelVersion.ForeColor = Color.FromArgb(Convert.ToUInt32("737373", 16))
+        Me.LabelTask.ForeColor = Color.FromArgb(Convert.ToInt32("FFE0692A", 16))
+        Me.LabelSimple.ForeColor = Color.FromArgb(Convert.ToInt32("FF737373", 16))
+        Me.LabelTimer.ForeColor = Color.FromArgb(Convert.ToInt32("FF737373", 16))
+        Me.LabelVersion.ForeColor = Color.FromArgb(Convert.ToInt32("FF737373", 16))
 
         Dim major As String = My.Application.Info.Version.Major.ToString
         Dim minor As String = My.Application.Info.Version.Minor.ToString

@@ -1,0 +1,35 @@
+Imports System.Data.SQLite
+Imports Xunit
+Imports stt
+
+Public Class TimerTests
+
+    ' Job 3: a run that started before midnight is split into one row per day when it pauses.
+    <Fact>
+    Public Sub RunPastMidnightIsSplitAtTheDayBoundary()
+        Dim conn As SQLiteConnection = UseFreshDatabase()
+        Dim check As New cSystemCheck()
+        gLicense = New cLicense()
+        AddProjectTask(conn)
+
+        Dim task As New cTask(1)
+        task.Start()
+        Dim yesterday As Date = Today.AddDays(-1)
+        Dim cmd As New SQLiteCommand("update project_activity set start_dt = @startDt", conn)
+        cmd.Parameters.Add(New SQLiteParameter("@startDt", yesterday.AddHours(23)))
+        cmd.ExecuteNonQuery()
+        task.Pause()
+
+        cmd = New SQLiteCommand("select start_dt, end_dt from project_activity order by start_dt", conn)
+        Dim dr As SQLiteDataReader = cmd.ExecuteReader()
+        Assert.True(dr.Read())
+        Assert.Equal(yesterday.AddHours(23), dr.GetDateTime(0))
+        Assert.Equal(yesterday.AddHours(23).AddMinutes(59).AddSeconds(59), dr.GetDateTime(1))
+        Assert.True(dr.Read())
+        Assert.Equal(Today, dr.GetDateTime(0))
+        Assert.Equal(task.EndPoint, dr.GetDateTime(1))
+        Assert.False(dr.Read())
+        dr.Close()
+    End Sub
+
+End Class
