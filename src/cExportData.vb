@@ -68,16 +68,16 @@ Public Class cExportData
                 ' The day column is text from strftime. It is converted to a date and written in
                 ' the current culture's short date pattern.
                 aLine = Format(CType(dr("day"), DateTime), "d") & ","
-                aLine &= CType(dr("customer.cust_id"), String) & ","
+                aLine &= CType(dr("cust_id"), String) & ","
                 aLine &= CType(dr("cust_name"), String) & ","
-                aLine &= CType(dr("project.project_id"), String) & ","
+                aLine &= CType(dr("project_id"), String) & ","
                 aLine &= CType(dr("project_name"), String) & ","
-                aLine &= CType(dr("project_task.project_task_id"), String) & ","
+                aLine &= CType(dr("project_task_id"), String) & ","
                 Dim ptName As String = CType(dr("project_task_name"), String)
                 ' The project task name is added after ": " only when it is not blank, e.g.
                 ' "Design: Header".
                 aLine &= CType(dr("task_name"), String) & CType(IIf(ptName.Trim.Length > 0, ": " & ptName, ""), String) & ","
-                aLine &= FormatCurrency(CType(dr("project_task.rate"), Double), -1, _
+                aLine &= FormatCurrency(CType(dr("rate"), Double), -1, _
                     TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) & ","
 
                 aLine &= CType(dr("rate_type_name"), String) & ","

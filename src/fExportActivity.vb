@@ -10,6 +10,8 @@ Public Class fExportActivity
         drv.Item("name") = " (All) "
         drv.Item("is_active") = 1
         Me.CustomerBindingSource.Sort = "name"
+        ' Mono's AddNew leaves the position (and the combo) off the new row; .NET moves it there.
+        Me.CustomerBindingSource.Position = Me.CustomerBindingSource.IndexOf(drv)
         Me.ComboBoxDateRange.SetDateTimePickers(Me.DateTimePickerFrom, Me.DateTimePickerTo)
     End Sub
 

@@ -401,6 +401,7 @@ Partial Class fFindInvoice
         '
         'OpenFileDialog1
         '
+        Me.OpenFileDialog1.CheckFileExists = False
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
         'fFindInvoice

@@ -441,7 +441,6 @@ Partial Class fInvoicer2
         '
         Me.DateTimePickerInvoiceDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DateTimePickerInvoiceDate.CustomFormat = ""
-        Me.DateTimePickerInvoiceDate.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "invoice_dt", True))
         Me.DateTimePickerInvoiceDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InvoiceBindingSource, "invoice_dt", True))
         Me.DateTimePickerInvoiceDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateTimePickerInvoiceDate.Location = New System.Drawing.Point(453, 59)

@@ -96,7 +96,7 @@ Partial Class fReportTasksBetweenDates
         'DateTimePickerTo
         '
         Me.DateTimePickerTo.CustomFormat = ""
-        Me.DateTimePickerTo.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DateTimePickerTo.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateTimePickerTo.Location = New System.Drawing.Point(255, 40)
         Me.DateTimePickerTo.Name = "DateTimePickerTo"
         Me.DateTimePickerTo.Size = New System.Drawing.Size(83, 20)
@@ -105,7 +105,7 @@ Partial Class fReportTasksBetweenDates
         'DateTimePickerFrom
         '
         Me.DateTimePickerFrom.CustomFormat = ""
-        Me.DateTimePickerFrom.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DateTimePickerFrom.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateTimePickerFrom.Location = New System.Drawing.Point(166, 40)
         Me.DateTimePickerFrom.Name = "DateTimePickerFrom"
         Me.DateTimePickerFrom.Size = New System.Drawing.Size(83, 20)
