@@ -75,7 +75,7 @@ Public Class UpdaterTests
         Return server
     End Function
 
-    Private Shared Sub CloseNextMessageBox()
+    Friend Shared Sub CloseNextMessageBox()
         Dim closer As New Thread(Sub()
                                      For i = 1 To 200
                                          Thread.Sleep(100)
