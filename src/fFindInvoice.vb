@@ -63,17 +63,19 @@ Public Class fFindInvoice
         End If
 
         Dim invId As Long
-        ' The id is read before Dispose, while the binding source still exists.
+        ' The id is read before the invoicer opens and this window closes.
         invId = CType(InvoiceBindingSource.Current, DataRowView).Item("invoice_id")
 
         If fInvoicer2.Visible Then
             fInvoicer2.Dispose()
         End If
-        Dispose()
 
         fInvoicer2.Visible = False
         fInvoicer2.SelectedInvoiceId = invId
         fInvoicer2.ShowDialog()
+        ' Closed once the grid's double-click has returned: Mono's grid still uses itself after
+        ' this handler, and a window disposed inside it leaves the main window disabled.
+        BeginInvoke(New MethodInvoker(AddressOf Close))
     End Sub
 
     Private Sub Export()
