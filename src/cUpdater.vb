@@ -141,7 +141,7 @@ Public Class cUpdater
             If IO.File.Exists(mInstallExeFile) Then
                 Dim p As Process
                 p = Process.Start(mInstallExeFile, curVer)
-                My.Application.ApplicationContext.ExitThread()
+                End
             End If
 
         Catch ex As Exception
