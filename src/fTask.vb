@@ -78,7 +78,10 @@ Public Class fTask
         Me.IconPictureBox.Image = cImageManger.ByteToImage(rowTemplateTask.Item("icon"))
 
         ' Committing the new row makes GetChanges report it and places it in the sorted view.
+        ' Mono's AddNew leaves Position on the old row, and EndEdit ends only the current row.
+        Me.TaskBindingSource.Position = Me.TaskBindingSource.Count - 1
         Me.TaskBindingSource.EndEdit()
+        Me.TaskBindingSource.ResetBindings(False)
 
     End Sub
     Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemove.Click
