@@ -45,6 +45,10 @@ Public Class fCustomers
             xrow("desc") = ""
             xrow("is_active") = 1
             xrow("name") = "New Customer"
+            ' Mono's AddNew leaves Position on the old row, and its grid doubles the committed row.
+            Me.CustomerBindingSource.Position = Me.CustomerBindingSource.Count - 1
+            Me.CustomerBindingSource.EndEdit()
+            Me.CustomerBindingSource.ResetBindings(False)
 
         Catch ex As Exception
             'Nothing
@@ -118,9 +122,10 @@ Public Class fCustomers
 
             cmd = New System.Data.SQLite.SQLiteCommand(sql1, gGetConn)
 
-            ' Every inactive row is checked, not only edited ones. The first one with counted
+            ' Every inactive row is checked, not only edited ones (Select leaves out deleted rows,
+            ' whose values cannot be read). The first one with counted
             ' projects ends the save before Update, so no row is written.
-            For Each myRow In Me.DsMain.customer.Rows
+            For Each myRow In Me.DsMain.customer.Select()
                 If myRow.is_active = 0 Then
                     cmd.Parameters.Clear()
                     cmd.Parameters.Add(New SQLite.SQLiteParameter("@custId", myRow.cust_id))
