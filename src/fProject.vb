@@ -769,6 +769,15 @@ Public Class fProject
 
     End Sub
 
+    Private Sub ProjectDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles ProjectDataGridView.CellFormatting
+        ' A new project has no status icon until it is saved. Mono's image cell cannot format the
+        ' null and stops painting the grid, so no image is shown instead.
+        If IsDBNull(e.Value) Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
+
     Private Sub PopulateDuration()
         For Each rowProjectActivity As DataRow In DsMain.project_activity
             Dim duration As TimeSpan = CType(rowProjectActivity.Item("end_dt"), Date) - CType(rowProjectActivity.Item("start_dt"), Date)
