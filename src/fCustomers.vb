@@ -19,6 +19,7 @@ Public Class fCustomers
         ' Commits the cell being edited first, so GetChanges also sees an unfinished edit.
         Me.DataGridViewCustomers.EndEdit()
         Me.CustomerBindingSource.EndEdit()
+        gAcceptUnchangedRows(Me.DsMain.customer)
         Dim myChanges As DataTable = Me.DsMain.customer.GetChanges
         ' GetChanges returns Nothing when no row changed, so the form closes without a prompt.
         If myChanges Is Nothing Then Exit Sub

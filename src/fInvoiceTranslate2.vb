@@ -18,6 +18,7 @@ Public Class fInvoiceTranslate2
         ' Commits the pending edit of the bound row first; without it, text typed in the focused
         ' box is not yet in the table and GetChanges reports nothing to save.
         App_configBindingSource.EndEdit()
+        gAcceptUnchangedRows(DsMain.app_config)
 
         '--- Consulto si hay cambios ---
         If DsMain.app_config.GetChanges Is Nothing Then : Exit Sub : End If '--- Hay cambios ---

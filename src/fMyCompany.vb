@@ -23,6 +23,7 @@ Public Class fMyCompany
         ' Commit the pending edit first, or text typed in the current field would not show up in
         ' GetChanges.
         Me.App_configBindingSource.EndEdit()
+        gAcceptUnchangedRows(Me.DsReports.app_config)
 
         Dim dt = Me.DsReports.app_config.GetChanges
 

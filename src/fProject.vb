@@ -271,7 +271,8 @@ Public Class fProject
             If Not mFlagAddingProject Then
                 CheckPendingChanges()
             End If
-            Dim dvProject As DataRowView = ProjectBindingSource.Current
+            ' Mono raises this at position -1 while the list resets, where Current throws.
+            Dim dvProject As DataRowView = If(ProjectBindingSource.Position < 0, Nothing, ProjectBindingSource.Current)
             If dvProject IsNot Nothing Then
                 SetProject(CLng(dvProject.Item("project_id")), CStr(dvProject.Item("name")))
             End If
@@ -284,6 +285,9 @@ Public Class fProject
         ' Activity must be filled and given durations before the tasks are filled. Filling tasks
         ' moves the current task, and RefreshTaskActivityListView reads that activity.
         PopulateDuration()
+        ' Mono's grid keeps editing (EditOnEnter) a task row that the refill removes; committing
+        ' it later throws, so the edit ends first.
+        DataGridViewTasks.EndEdit()
         Project_taskTableAdapter.FillByProject(DsMain.project_task, prId)
 
         Dim projectTotalAmt As Double = 0
@@ -334,6 +338,9 @@ Public Class fProject
         ProjectBindingSource.EndEdit()
         ProjecttaskBindingSource.EndEdit()
         ProjectActivityBindingSource.EndEdit()
+        gAcceptUnchangedRows(DsMain.project)
+        gAcceptUnchangedRows(DsMain.project_activity)
+        gAcceptUnchangedRows(DsMain.project_task)
 
         If DsMain.project.GetChanges IsNot Nothing Or DsMain.project_activity.GetChanges IsNot Nothing Or DsMain.project_task.GetChanges IsNot Nothing Then
             Return True
@@ -769,10 +776,11 @@ Public Class fProject
 
     End Sub
 
-    Private Sub ProjectDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles ProjectDataGridView.CellFormatting
-        ' A new project has no status icon until it is saved. Mono's image cell cannot format the
-        ' null and stops painting the grid, so no image is shown instead.
-        If IsDBNull(e.Value) Then
+    Private Sub ProjectDataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles ProjectDataGridView.CellFormatting, DataGridViewTasks.CellFormatting
+        ' A new project has no status icon until it is saved, and Mono's task grid keeps a row
+        ' without values while the tasks are refilled. Mono's image cell cannot format the null
+        ' and stops painting the grid, so no image is shown instead.
+        If e.Value Is Nothing OrElse IsDBNull(e.Value) Then
             e.Value = Nothing
             e.FormattingApplied = True
         End If

@@ -110,6 +110,7 @@ Public Class fTask
     End Sub
     Private Function CheckPendingChanges() As Boolean
         TaskBindingSource.EndEdit()
+        gAcceptUnchangedRows(DsMain.task)
         Dim userCancel As Boolean = False
         ' With no added, modified or deleted rows, the form closes without asking.
         If DsMain.task.GetChanges Is Nothing Then

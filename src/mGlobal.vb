@@ -140,6 +140,20 @@ Module mGlobal
         Return Math.Truncate(t.TotalHours).ToString("00") & ":" & t.Minutes.ToString("00") & ":" & t.Seconds.ToString("00")
     End Function
 
+    ''' <summary>
+    ''' Mono's DataRowView starts a row edit at once where .NET waits for a value to change, so
+    ''' EndEdit leaves rows Modified with their values unchanged. Such rows are accepted again here,
+    ''' before GetChanges decides whether to ask to save.
+    ''' </summary>
+    Public Sub gAcceptUnchangedRows(ByVal table As DataTable)
+        For Each r As DataRow In table.Rows
+            If r.RowState = DataRowState.Modified AndAlso _
+                    r.ItemArray.SequenceEqual(table.Columns.Cast(Of DataColumn).Select(Function(c) r(c, DataRowVersion.Original))) Then
+                r.AcceptChanges()
+            End If
+        Next
+    End Sub
+
     Public Sub gRun(ByVal path As String)
         ' Failures to start the process are ignored without any message.
         Try

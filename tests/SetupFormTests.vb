@@ -39,7 +39,7 @@ Public Class SetupFormTests
         f.CustomerBindingSource.Position = 0
         f.ButtonRemove.PerformClick()
         f.ButtonAdd.PerformClick()
-        CloseNextMessageBox()
+        UpdaterTests.CloseNextMessageBox()
         f.ButtonSave.PerformClick()
         f.Dispose()
 
@@ -55,7 +55,7 @@ Public Class SetupFormTests
         gLicense = New cLicense()
         AddProjectTask(conn)
         Dim f As New fProject
-        CloseNextMessageBox()
+        UpdaterTests.CloseNextMessageBox()
         f.Show()
 
         f.ButtonAddProject.PerformClick()
@@ -66,23 +66,25 @@ Public Class SetupFormTests
         Assert.Null(shown)
     End Sub
 
-    Private Shared Sub CloseNextMessageBox()
-        Dim closer As New Thread(Sub()
-                                     For i = 1 To 50
-                                         Thread.Sleep(100)
-                                         Try
-                                             For Each f As Form In Application.OpenForms
-                                                 If f.GetType().Name = "MessageBoxForm" Then
-                                                     f.Invoke(New MethodInvoker(AddressOf f.Close))
-                                                     Return
-                                                 End If
-                                             Next
-                                         Catch ex As InvalidOperationException
-                                         End Try
-                                     Next
-                                 End Sub)
-        closer.IsBackground = True
-        closer.Start()
+    ' Job 9. Under Mono the saved projects were not listed (PositionChanged read Current at
+    ' position -1 and the exception cut the list's reset short), and opening asked to save task
+    ' rows that Mono's EndEdit had marked Modified with no value changed.
+    <Fact>
+    Public Sub SavedProjectIsListedAndOpeningLeavesNothingToSave()
+        Dim conn As SQLiteConnection = UseFreshDatabase()
+        Dim check As New cSystemCheck()
+        gLicense = New cLicense()
+        AddProjectTask(conn)
+        Dim f As New fProject
+        UpdaterTests.CloseNextMessageBox()
+        f.Show()
+
+        Dim listed As Integer = f.ProjectDataGridView.Rows.Count
+        Dim changes As DataTable = f.DsMain.project_task.GetChanges()
+        f.Dispose()
+
+        Assert.Equal(1, listed)
+        Assert.Null(changes)
     End Sub
 
 End Class
