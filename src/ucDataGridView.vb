@@ -13,4 +13,33 @@ Public Class ucDataGridView
         End If
     End Sub
 
+    Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
+        MyBase.OnColumnAdded(e)
+        If TypeOf e.Column Is DataGridViewComboBoxColumn Then e.Column.CellTemplate = New ValueComboBoxCell
+    End Sub
+
+    ''' <summary>
+    ''' Mono's combo box cell shows and stores the text of the picked item. This one maps between
+    ''' the ValueMember and the DisplayMember of its list, as .NET's does.
+    ''' </summary>
+    Private Class ValueComboBoxCell
+        Inherits DataGridViewComboBoxCell
+
+        Private Function Lookup(ByVal key As Object, ByVal fromMember As String, ByVal toMember As String) As Object
+            For Each item As Object In CType(DataSource, IEnumerable)
+                Dim props As ComponentModel.PropertyDescriptorCollection = ComponentModel.TypeDescriptor.GetProperties(item)
+                If Object.Equals(props(fromMember).GetValue(item), key) Then Return props(toMember).GetValue(item)
+            Next
+            Return key
+        End Function
+
+        Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As ComponentModel.TypeConverter, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+            Return MyBase.GetFormattedValue(Lookup(value, ValueMember, DisplayMember), rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+        End Function
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
+            Return Lookup(formattedValue, DisplayMember, ValueMember)
+        End Function
+    End Class
+
 End Class

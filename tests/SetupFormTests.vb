@@ -87,4 +87,29 @@ Public Class SetupFormTests
         Assert.Null(changes)
     End Sub
 
+    ' Job 9. Mono's combo box cell showed the stored id and stored the picked item's name, which
+    ' the rounding column refused; ucDataGridView maps between them as .NET does.
+    <Fact>
+    Public Sub TaskGridShowsTheRoundingByNameAndStoresThePickedId()
+        Dim conn As SQLiteConnection = UseFreshDatabase()
+        Dim check As New cSystemCheck()
+        gLicense = New cLicense()
+        AddProjectTask(conn)
+        Dim f As New fProject
+        UpdaterTests.CloseNextMessageBox()
+        f.Show()
+        Dim cell As DataGridViewCell = f.DataGridViewTasks.Rows(0).Cells("RoundidDataGridViewTextBoxColumn")
+        Dim shown As Object = cell.FormattedValue
+
+        f.DataGridViewTasks.CurrentCell = cell
+        f.DataGridViewTasks.BeginEdit(False)
+        CType(f.DataGridViewTasks.EditingControl, ComboBox).Text = "Nearest 30 min"
+        f.DataGridViewTasks.EndEdit()
+        Dim stored As String = f.DsMain.project_task(0).round_id
+        f.Dispose()
+
+        Assert.Equal("No rounding", shown)
+        Assert.Equal("N30", stored)
+    End Sub
+
 End Class
