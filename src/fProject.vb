@@ -862,6 +862,8 @@ Public Class fProject
 
         If row Is Nothing Then
             row = ProjectActivityBindingSource.AddNew
+            ' Mono's AddNew leaves the position on the old row, so EndEdit would not commit this one.
+            ProjectActivityBindingSource.Position = ProjectActivityBindingSource.IndexOf(row)
             mNextActivityId += 1
             row.Item("activity_id") = mNextActivityId
         End If

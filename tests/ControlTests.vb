@@ -71,16 +71,26 @@ Public Class ControlTests
                                         Friendly(dialog, "ButtonOk").PerformClick()
                                     End Sub
         AddHandler dialog.Shown, enter
+        ' Half an hour already logged that day. Under Mono, AddNew beside an existing row left that
+        ' row current, so the new one was never committed.
+        Dim existing As DataRow = ds.project_activity.NewRow()
+        existing("activity_id") = 100
+        existing("project_task_id") = 7
+        existing("start_dt") = Today.AddHours(8)
+        existing("end_dt") = Today.AddHours(8).AddMinutes(30)
+        existing("duration") = TimeSpan.FromMinutes(30)
+        ds.project_activity.Rows.Add(existing)
         ' Add activity: fProject fills the dialog, shows it and keeps what it returns.
         GetType(fProject).GetMethod("UpdateActivity", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing})
         RemoveHandler dialog.Shown, enter
 
-        Dim row As DataRow = ds.project_activity.Rows(0)
+        Assert.Equal(2, ds.project_activity.Rows.Count)
+        Dim row As DataRow = ds.project_activity.Rows(1)
         Assert.Equal(7L, row("project_task_id"))
         Assert.Equal(Today.AddHours(9).AddMinutes(15), row("start_dt"))
         Assert.Equal(Today.AddHours(10).AddMinutes(45), row("end_dt"))
         Dim days As ListView = Friendly(f, "ListViewActivityDaySum")
-        Assert.Equal("01:30:00", days.Items(0).SubItems(1).Text)
+        Assert.Equal("02:00:00", days.Items(0).SubItems(1).Text)
     End Sub
 
     ''' <summary>
