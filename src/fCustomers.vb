@@ -42,12 +42,11 @@ Public Class fCustomers
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
         Dim xrow As System.Data.DataRowView
         Try
-            xrow = Me.CustomerBindingSource.AddNew()
+            xrow = gAddNew(Me.CustomerBindingSource)
             xrow("desc") = ""
             xrow("is_active") = 1
             xrow("name") = "New Customer"
-            ' Mono's AddNew leaves Position on the old row, and its grid doubles the committed row.
-            Me.CustomerBindingSource.Position = Me.CustomerBindingSource.Count - 1
+            ' Committed here; Mono's grid doubles the committed row until the bindings are reset.
             Me.CustomerBindingSource.EndEdit()
             Me.CustomerBindingSource.ResetBindings(False)
 

@@ -233,9 +233,7 @@ Public Class fInvoicer2
         End If
 
         'create a item for the invoice details
-        With CType(InvoicedetailBindingSource.AddNew, DataRowView)
-            ' Mono's AddNew leaves Position where it was; .NET moves it to the new row.
-            InvoicedetailBindingSource.Position = InvoicedetailBindingSource.Count - 1
+        With gAddNew(InvoicedetailBindingSource)
             text = "(" & mSelectedTask.Task.ProjectName & ") " & mSelectedTask.Task.FullTaskName
             'Add the date range to the description
             If UcComboBoxDateRange1.IsAll = False Then
@@ -298,8 +296,7 @@ Public Class fInvoicer2
     End Sub
 
     Private Sub AddEmptyLine()
-        With CType(InvoicedetailBindingSource.AddNew, DataRowView)
-            InvoicedetailBindingSource.Position = InvoicedetailBindingSource.Count - 1
+        With gAddNew(InvoicedetailBindingSource)
             .Item("order_nr") = InvoicedetailBindingSource.Position
         End With
     End Sub

@@ -861,9 +861,7 @@ Public Class fProject
         End If
 
         If row Is Nothing Then
-            row = ProjectActivityBindingSource.AddNew
-            ' Mono's AddNew leaves the position on the old row, so EndEdit would not commit this one.
-            ProjectActivityBindingSource.Position = ProjectActivityBindingSource.IndexOf(row)
+            row = gAddNew(ProjectActivityBindingSource)
             mNextActivityId += 1
             row.Item("activity_id") = mNextActivityId
         End If

@@ -79,6 +79,8 @@ Public Class fTask
 
         ' Committing the new row makes GetChanges report it and places it in the sorted view.
         ' Mono's AddNew leaves Position on the old row, and EndEdit ends only the current row.
+        ' The row is made current only now (not through gAddNew): its bound controls then read
+        ' the values set above rather than nulls.
         Me.TaskBindingSource.Position = Me.TaskBindingSource.Count - 1
         Me.TaskBindingSource.EndEdit()
         Me.TaskBindingSource.ResetBindings(False)

@@ -154,6 +154,16 @@ Module mGlobal
         Next
     End Sub
 
+    ''' <summary>
+    ''' AddNew that makes the new row current. .NET's BindingSource moves to the new row; Mono's
+    ''' leaves Position on the old one, so EndEdit would commit the old row instead.
+    ''' </summary>
+    Public Function gAddNew(ByVal bs As BindingSource) As DataRowView
+        Dim row As DataRowView = CType(bs.AddNew(), DataRowView)
+        bs.Position = bs.IndexOf(row)
+        Return row
+    End Function
+
     Public Sub gRun(ByVal path As String)
         ' Failures to start the process are ignored without any message.
         Try
