@@ -12,7 +12,6 @@ Module ActivitySeed
     ''' 11 January. Invoices 1001 (Acme, 20 January, 1.5 at 40, tax 10%) and 1002 (Globex, paid).
     ''' </summary>
     Function AddActivity(ByVal db As SQLiteConnection) As SQLiteConnection
-        Dim check As New cSystemCheck()
         Dim cmd As New SQLiteCommand( _
             "insert into customer (cust_id, name, is_active) values (1, 'Acme', 1), (2, 'Globex', 1); " & _
             "insert into project (project_id, status_id, cust_id, name, created_dt) values (1, 1, 1, 'Site', @jan), (2, 5, 2, 'App', @jan); " & _

@@ -8,8 +8,7 @@ Public Class BackupTests
     ' date, so the 30-day reminder stays quiet.
     <Fact>
     Public Sub BackupCopiesTheDatabaseAndStopsTheReminder()
-        UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        StartProgram()
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
 

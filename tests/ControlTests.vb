@@ -27,8 +27,7 @@ Public Class ControlTests
 
     <Fact>
     Public Sub TaskPanelWithDatesCountsOnlyUnbilledActivityOfTheRange()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        Dim conn As SQLiteConnection = StartProgram()
         Dim cmd As New SQLiteCommand( _
             "insert into project (project_id, status_id, cust_id, name, created_dt) values (@id, 1, 1, 'Site', @d1); " & _
             "insert into task (task_id, icon_id, name, default_rate, default_rate_type_id, default_round_id, is_active, stop_if_idle_min, order_nr) " & _

@@ -26,9 +26,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub TimedTaskLeavesItsActivityRow()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
 
         AddProjectTask(conn)
 

@@ -17,8 +17,7 @@ Public Class DatasetTests
     ' Jobs 11 and 12: the report tables sum the logged time per task, rounded per day, and price it.
     <Fact>
     Public Sub ReportAdapters_FillTheReportTablesWithTheSumsOfTheActivity()
-        Dim db = UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        Dim db = StartProgram()
         Exec(db, "insert into customer (cust_id, name, is_active) values (1, 'Acme', 1)")
         Exec(db, "insert into project (project_id, status_id, cust_id, name, created_dt, desc2) values (1, 1, 1, 'Site', @p0, '')", New Date(2024, 1, 1))
         Exec(db, "insert into task (task_id, icon_id, name, default_rate, default_rate_type_id, default_round_id, is_active, stop_if_idle_min, order_nr) values (1, 1, 'Design', 0, 'HR', 'N', 1, 0, 1)")
@@ -65,8 +64,7 @@ Public Class DatasetTests
     ' Jobs 8 and 9: the customer and project adapters write new and edited rows back.
     <Fact>
     Public Sub Update_WritesACustomerAndAProjectBack()
-        Dim db = UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        Dim db = StartProgram()
         Dim ds As New dsMain
         Dim customers As New dsMainTableAdapters.customerTableAdapter
         customers.Connection = db

@@ -5,8 +5,7 @@ Public Class ExportTests
     ' Job 13: the export window starts on "(All)" customers; the CSV has a line per day and task.
     <Fact>
     Public Sub ExportActivity_WritesALinePerDayAndTask()
-        AddActivity(UseFreshDatabase())
-        gLicense = New cLicense()
+        AddActivity(StartProgram())
         Dim form As New fExportActivity
         form.Show()
         Dim custId As Long = CLng(form.ComboBoxCustomer.SelectedValue)
@@ -28,8 +27,7 @@ Public Class ExportTests
     ' Job 15: find by customer and dates, export the list, and open the found invoice in the invoicer.
     <Fact>
     Public Sub FindInvoice_ExportsTheFoundInvoiceAndTheInvoicerShowsIt()
-        Dim db = AddActivity(UseFreshDatabase())
-        gLicense = New cLicense()
+        Dim db = AddActivity(StartProgram())
         Global.stt.My.MySettings.Default.fDontShowMsg2 = True
         Dim find As New fFindInvoice
         find.Show()

@@ -7,9 +7,7 @@ Public Class HelpMenuTests
     ' xdg-open and the browser stand-in (stubs/browser), which lists what it is given.
     <Fact>
     Public Sub HelpAndContactUsOpenTheVendorsPagesWithTheSerial()
-        UseFreshDatabase()
-        gSystemCheck = New cSystemCheck()
-        gLicense = New cLicense()
+        StartProgram()
         gTaskRunner = New cTaskRunner()
         Dim log As String = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("BROWSER", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser")))

@@ -12,9 +12,7 @@ Public Class IdleTests
     ' Job 5: a task of a type that stops after 1 idle minute pauses by itself and input resumes it.
     <Fact>
     Public Sub RunningTaskPausesAfterAnIdleMinuteAndInputResumesIt()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Dim cmd As New SQLiteCommand("update task set stop_if_idle_min = 1, auto_resume_from_idle = @resume", conn)
         cmd.Parameters.Add(New SQLiteParameter("@resume", True))

@@ -8,9 +8,7 @@ Public Class InvoicerTests
     ' parameter name differed in case from its SQL, which this SQLite refuses.
     <Fact>
     Public Sub SavedInvoiceKeepsTheLineOrderAndMarksTheLinkedActivityUntilRemoved()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
         Global.stt.My.MySettings.Default.fDontShowMsg2 = True

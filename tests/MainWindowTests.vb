@@ -10,9 +10,7 @@ Public Class MainWindowTests
     ' disposes the tray icon (Mono's NotifyIcon does not join the form's container by itself).
     <Fact>
     Public Sub ProjectTaskShowsInThePanelAndTheTrayAndTheTrayIconGoesWithTheWindow()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        gSystemCheck = New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Global.stt.My.MySettings.Default.InitialProject = 1
         gTaskRunner = New cTaskRunner()

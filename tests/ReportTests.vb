@@ -5,8 +5,7 @@ Public Class ReportTests
     ' Job 16: the invoice print window loads a saved invoice and Save as PDF writes its lines.
     <Fact>
     Public Sub ExportReportAsPDF_WritesTheInvoiceLines()
-        Dim db = UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        Dim db = StartProgram()
         Using cmd As New SQLite.SQLiteCommand("insert into invoice (cust_id, invoice_nr, invoice_dt, due_dt) values (@cust, @nr, @dt, @dt)", db)
             cmd.Parameters.AddWithValue("@cust", 1)
             cmd.Parameters.AddWithValue("@nr", 7)

@@ -7,7 +7,7 @@ Public Class ReportWindowTests
     ' Job 11: Go shows the chosen customer's tasks with their amounts, and the filter as text.
     <Fact>
     Public Sub TimeSpentReport_ShowsTheChosenCustomersTasks()
-        AddActivity(UseFreshDatabase())
+        AddActivity(StartProgram())
         Dim form As New fReportTimeSpentByCustAndStatus
         form.Show()
         form.ComboBoxCustomer.SelectedValue = 1L
@@ -26,7 +26,7 @@ Public Class ReportWindowTests
     ' Job 12: a custom range reaches the query and the report's parameter; February is left out.
     <Fact>
     Public Sub TasksBetweenDatesReport_SumsTheChosenRange()
-        AddActivity(UseFreshDatabase())
+        AddActivity(StartProgram())
         Dim form As New fReportTasksBetweenDates
         form.Show()
         form.UcComboBoxDateRange1.SelectedIndex = 8

@@ -12,8 +12,7 @@ Public Class SetupFormTests
     ' shown and Save did not write it.
     <Fact>
     Public Sub NewTaskTypeBecomesTheCurrentRowAndIsSaved()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Dim f As New fTask
         f.Show()
@@ -30,8 +29,7 @@ Public Class SetupFormTests
     ' ever saved.
     <Fact>
     Public Sub RemovedAndAddedCustomersAreSaved()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        Dim conn As SQLiteConnection = StartProgram()
         Call New SQLiteCommand("insert into customer (cust_id, name, is_active) values (2, 'Gone', 1)", conn).ExecuteNonQuery()
         Dim f As New fCustomers
         f.Show()
@@ -50,9 +48,7 @@ Public Class SetupFormTests
     ' project list stopped painting.
     <Fact>
     Public Sub NewProjectIsListedWithoutAnIcon()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Dim f As New fProject
         UpdaterTests.CloseNextMessageBox()
@@ -71,9 +67,7 @@ Public Class SetupFormTests
     ' rows that Mono's EndEdit had marked Modified with no value changed.
     <Fact>
     Public Sub SavedProjectIsListedAndOpeningLeavesNothingToSave()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Dim f As New fProject
         UpdaterTests.CloseNextMessageBox()
@@ -91,9 +85,7 @@ Public Class SetupFormTests
     ' the rounding column refused; ucDataGridView maps between them as .NET does.
     <Fact>
     Public Sub TaskGridShowsTheRoundingByNameAndStoresThePickedId()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Dim f As New fProject
         UpdaterTests.CloseNextMessageBox()

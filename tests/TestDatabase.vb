@@ -21,6 +21,17 @@ Module TestDatabase
     End Function
 
     ''' <summary>
+    ''' A fresh database with the globals made as the program's start-up makes them: the schema
+    ''' upgrade and first run, then the licence.
+    ''' </summary>
+    Function StartProgram() As SQLiteConnection
+        Dim conn As SQLiteConnection = UseFreshDatabase()
+        gSystemCheck = New cSystemCheck()
+        gLicense = New cLicense()
+        Return conn
+    End Function
+
+    ''' <summary>
     ''' Adds customer, project, task type and project task 1: "Test", 10 an hour, no rounding.
     ''' </summary>
     Sub AddProjectTask(ByVal conn As SQLiteConnection)

@@ -7,9 +7,7 @@ Public Class TimerTests
     ' Job 3: a run that started before midnight is split into one row per day when it pauses.
     <Fact>
     Public Sub RunPastMidnightIsSplitAtTheDayBoundary()
-        Dim conn As SQLiteConnection = UseFreshDatabase()
-        Dim check As New cSystemCheck()
-        gLicense = New cLicense()
+        Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
 
         Dim task As New cTask(1)

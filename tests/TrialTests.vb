@@ -7,7 +7,7 @@ Public Class TrialTests
     ' times.
     <Fact>
     Public Sub ExportAfterTheTrialHidesTheTimes()
-        Dim db = AddActivity(UseFreshDatabase())
+        Dim db = AddActivity(StartProgram())
         Dim cmd As New SQLiteCommand("update app_config set installation_dt = @dt", db)
         cmd.Parameters.Add(New SQLiteParameter("@dt", Today.AddDays(-31)))
         cmd.ExecuteNonQuery()

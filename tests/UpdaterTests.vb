@@ -41,8 +41,7 @@ Public Class UpdaterTests
     ' Job 18: the server refuses the key with a <Message>; no licence file is written.
     <Fact>
     Public Sub RefusedKeyDownloadLeavesNoLicenceFile()
-        UseFreshDatabase()
-        Dim check As New cSystemCheck()
+        StartProgram()
         Dim license As New cLicense()
         Dim server = StartVendorServer("")
 
