@@ -20,7 +20,7 @@ Partial Class fCustomers
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.DataGridViewCustomers = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewCustomers = New stt.ucDataGridView()
         Me.NameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.address_line1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.address_line2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -193,7 +193,7 @@ Partial Class fCustomers
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DataGridViewCustomers As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewCustomers As stt.ucDataGridView
     Friend WithEvents DsMain As stt.dsMain
     Friend WithEvents CustomerBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents CustomerTableAdapter As stt.dsMainTableAdapters.customerTableAdapter

@@ -38,7 +38,7 @@ Partial Class fFindInvoice
         Me.DateTimePickerFrom = New System.Windows.Forms.DateTimePicker
         Me.CheckBoxDateRange = New System.Windows.Forms.CheckBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.DataGridViewInvoices = New System.Windows.Forms.DataGridView
+        Me.DataGridViewInvoices = New stt.ucDataGridView
         Me.InvoiceidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.CustidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn
         Me.InvoicenrDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -431,7 +431,7 @@ Partial Class fFindInvoice
     Friend WithEvents DateTimePickerTo As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateTimePickerFrom As System.Windows.Forms.DateTimePicker
     Friend WithEvents CheckBoxDateRange As System.Windows.Forms.CheckBox
-    Friend WithEvents DataGridViewInvoices As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewInvoices As stt.ucDataGridView
     Friend WithEvents MaskedTextBoxInvoiceNr As System.Windows.Forms.MaskedTextBox
     Friend WithEvents DsMain As stt.dsMain
     Friend WithEvents CustomerBindingSource As System.Windows.Forms.BindingSource

@@ -18,7 +18,7 @@ Partial Class fInvoicer2
     Friend WithEvents DateTimePickerFrom As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateTimePickerTo As System.Windows.Forms.DateTimePicker
     Friend WithEvents ButtonShowActivity As System.Windows.Forms.Button
-    Friend WithEvents DataGridViewInvoiceDetails As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewInvoiceDetails As stt.ucDataGridView
     Friend WithEvents TextBoxNotes As System.Windows.Forms.TextBox
     Friend WithEvents FlowLayoutPanelTasks As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents ButtonAddActivty As System.Windows.Forms.Button
@@ -49,7 +49,7 @@ Partial Class fInvoicer2
         Me.DateTimePickerFrom = New System.Windows.Forms.DateTimePicker
         Me.DateTimePickerTo = New System.Windows.Forms.DateTimePicker
         Me.ButtonShowActivity = New System.Windows.Forms.Button
-        Me.DataGridViewInvoiceDetails = New System.Windows.Forms.DataGridView
+        Me.DataGridViewInvoiceDetails = New stt.ucDataGridView
         Me.InvoicedetailidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.from_dt = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.to_dt = New System.Windows.Forms.DataGridViewTextBoxColumn
