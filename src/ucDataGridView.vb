@@ -16,6 +16,7 @@ Public Class ucDataGridView
     Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
         MyBase.OnColumnAdded(e)
         If TypeOf e.Column Is DataGridViewComboBoxColumn Then e.Column.CellTemplate = New ValueComboBoxCell
+        If TypeOf e.Column Is DataGridViewCheckBoxColumn Then e.Column.CellTemplate = New ValueCheckBoxCell
     End Sub
 
     ''' <summary>
@@ -39,6 +40,27 @@ Public Class ucDataGridView
 
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
             Return Lookup(formattedValue, DisplayMember, ValueMember)
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' Mono's check box cell shows and toggles only Boolean values. This one shows a number column
+    ''' as ticked where it matches TrueValue (or, with no TrueValue, where it is not zero) and stores
+    ''' TrueValue or FalseValue, as .NET's does.
+    ''' </summary>
+    Private Class ValueCheckBoxCell
+        Inherits DataGridViewCheckBoxCell
+
+        Protected Overrides Function GetValue(ByVal rowIndex As Integer) As Object
+            Dim value As Object = MyBase.GetValue(rowIndex)
+            If value Is Nothing OrElse IsDBNull(value) OrElse TypeOf value Is Boolean Then Return value
+            If TrueValue Is Nothing Then Return CBool(value)
+            Return value.ToString() = TrueValue.ToString()
+        End Function
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
+            If TrueValue Is Nothing Then Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+            Return If(CBool(formattedValue), TrueValue, FalseValue)
         End Function
     End Class
 

@@ -95,6 +95,37 @@ Public Class ControlTests
     ''' <summary>
     ''' A designer control or component, which the designer declares Friend.
     ''' </summary>
+    ' Jobs 8, 9, 14. Mono's check box cell matched only Boolean values: the projects' Done (100 over
+    ' progress) showed unticked and stored 1, the customers' Active ("1") and the invoice's Linked
+    ' Item (a task id) never showed ticked. ucDataGridView's cell maps them as .NET's does.
+    <Fact>
+    Public Sub CheckBoxColumnsShowAndStoreTheirNumberValues()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim customers As New fCustomers
+        customers.Show()
+        Dim active As Object = customers.DataGridViewCustomers.Rows(0).Cells("IsactiveDataGridViewTextBoxColumn").FormattedValue
+        customers.Dispose()
+        Dim f As New fProject
+        UpdaterTests.CloseNextMessageBox()
+        f.Show()
+        Dim done As DataGridViewCheckBoxCell = f.DataGridViewTasks.Rows(0).Cells("DataGridViewButtonColumn1")
+        Dim before As Object = done.FormattedValue
+
+        f.DataGridViewTasks.CurrentCell = done
+        f.DataGridViewTasks.BeginEdit(False)
+        done.EditingCellFormattedValue = True
+        f.DataGridViewTasks.EndEdit()
+        Dim stored As Long = f.DsMain.project_task(0).progress
+        Dim after As Object = done.FormattedValue
+        f.Dispose()
+
+        Assert.Equal(True, active)
+        Assert.Equal(False, before)
+        Assert.Equal(100L, stored)
+        Assert.Equal(True, after)
+    End Sub
+
     Private Shared Function Friendly(ByVal owner As Object, ByVal name As String) As Object
         Return owner.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function
