@@ -25,6 +25,7 @@ Public Class ExportTests
     End Sub
 
     ' Job 15: find by customer and dates, export the list, and open the found invoice in the invoicer.
+    ' The list names the customer (Mono's plain combo box cell showed its id).
     <Fact>
     Public Sub FindInvoice_ExportsTheFoundInvoiceAndTheInvoicerShowsIt()
         Dim db = AddActivity(StartProgram())
@@ -41,6 +42,7 @@ Public Class ExportTests
         File.Delete(csv)
         Assert.True(New cExportData().ExportInvoiceDataTable(find.DsMain.invoice, csv))
         Dim invoiceId As Long = find.DsMain.invoice(0).invoice_id
+        Dim customer As Object = find.DataGridViewInvoices.Rows(0).Cells("CustidDataGridViewTextBoxColumn").FormattedValue
         find.Close()
         ' As the double click does.
         Dim invoicer As New fInvoicer2
@@ -56,6 +58,7 @@ Public Class ExportTests
         Assert.StartsWith("1001", shown)
         Assert.Contains("PO-7", shown)
         Assert.Contains("66.00", shown)
+        Assert.Equal("Acme", customer)
     End Sub
 
 End Class
