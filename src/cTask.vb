@@ -484,6 +484,7 @@ Public Class cTask
                 mCMDAddProjectActivity.Parameters.Add(New SQLiteParameter("@projectTaskId", dr("project_task_id")))
                 mCMDAddProjectActivity.Parameters.Add(New SQLiteParameter("@startDt", startDtNextDay))
                 activityId = CInt(mCMDAddProjectActivity.ExecuteScalar())
+                StartPoint = startDtNextDay
 
                 'update Next
                 mCMDUpdateProjectActivity.Parameters.Clear()

@@ -4,7 +4,8 @@ Imports stt
 
 Public Class TimerTests
 
-    ' Job 3: a run that started before midnight is split into one row per day when it pauses.
+    ' Job 3: a run that started before midnight is split into one row per day when it pauses, and
+    ' the part before midnight is counted once.
     <Fact>
     Public Sub RunPastMidnightIsSplitAtTheDayBoundary()
         Dim conn As SQLiteConnection = StartProgram()
@@ -16,7 +17,9 @@ Public Class TimerTests
         Dim cmd As New SQLiteCommand("update project_activity set start_dt = @startDt", conn)
         cmd.Parameters.Add(New SQLiteParameter("@startDt", yesterday.AddHours(23)))
         cmd.ExecuteNonQuery()
+        task.StartPoint = yesterday.AddHours(23)
         task.Pause()
+        Assert.Equal(task.EndPoint - yesterday.AddHours(23) - TimeSpan.FromSeconds(1), task.GetActualElapsedTime())
 
         cmd = New SQLiteCommand("select start_dt, end_dt from project_activity order by start_dt", conn)
         Dim dr As SQLiteDataReader = cmd.ExecuteReader()
