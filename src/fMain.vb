@@ -26,6 +26,8 @@ Public Class fMain
         mToolStripComboBoxProject.AutoSize = False
         mToolStripComboBoxProject.IntegralHeight = True
         mToolStripComboBoxProject.DropDownWidth = 250
+        ' Disposed with the form: Mono's finalizer of the tray combo disposes its ComboBox and throws.
+        Me.components.Add(mToolStripComboBoxProject)
 
         ' A one-second tick drives RefreshCounters(False), so running totals update every second.
         mTimer.Interval = 1000

@@ -7,7 +7,8 @@ Public Class MainWindowTests
 
     ' Jobs 2, 4, 23, 24: the last project's unfinished task gets a panel and a tray item that starts
     ' it and fills the tooltip; the start-up menu item writes the registry; closing the window
-    ' disposes the tray icon (Mono's NotifyIcon does not join the form's container by itself).
+    ' disposes the tray icon (Mono's NotifyIcon does not join the form's container by itself) and
+    ' the tray menu's project combo.
     <Fact>
     Public Sub ProjectTaskShowsInThePanelAndTheTrayAndTheTrayIconGoesWithTheWindow()
         Dim conn As SQLiteConnection = StartProgram()
@@ -31,8 +32,10 @@ Public Class MainWindowTests
         f.RunWhenWindowsStartsUpToolStripMenuItem.PerformClick()
         Assert.True(gSystemCheck.RunWhenWindowsStartsUp)
 
+        Dim combo As ToolStripItem = menu.Items.OfType(Of ToolStripComboBox)().Single()
         f.Dispose()
         Assert.Null(f.NotifyIconMain.Icon)
+        Assert.True(combo.IsDisposed)
     End Sub
 
 End Class
