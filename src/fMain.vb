@@ -391,7 +391,11 @@ Public Class fMain
             Exit Sub
         End If
         If Me.WindowState = FormWindowState.Minimized Then
+            ' Mono re-minimizes the form as it shows it; the Resize handler would then hide it again and
+            ' the restore below would leave it on screen with Visible False, its menu bar blank and dead.
+            RemoveHandler Me.Resize, AddressOf fMain_Resize
             Me.Visible = True
+            AddHandler Me.Resize, AddressOf fMain_Resize
             Me.WindowState = FormWindowState.Normal
         Else
             Me.WindowState = FormWindowState.Minimized
