@@ -428,7 +428,7 @@ Partial Class fTask
         Me.ButtonDown.Size = New System.Drawing.Size(30, 30)
         Me.ButtonDown.TabIndex = 27
         Me.ButtonDown.UseVisualStyleBackColor = True
-        Me.ButtonDown.Visible = True
+        Me.ButtonDown.Visible = False
         '
         'ButtonUp
         '
@@ -439,7 +439,7 @@ Partial Class fTask
         Me.ButtonUp.Size = New System.Drawing.Size(30, 30)
         Me.ButtonUp.TabIndex = 55
         Me.ButtonUp.UseVisualStyleBackColor = True
-        Me.ButtonUp.Visible = True
+        Me.ButtonUp.Visible = False
         '
         'CheckBoxAutoResume
         '
