@@ -10,6 +10,9 @@ Public Class fImagePicker
     Const GroupSystem As String = "GroupSystem"
 
     Private Sub fImagePicker_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The form is reused and loads again; Mono's ListView divides by zero when groups are
+        ' added while the last opening's items are still listed.
+        Me.ListViewIcons.Items.Clear()
         Me.ListViewIcons.Groups.Clear()
         Me.ListViewIcons.Groups.Add(New ListViewGroup(GroupSystem, "System Images"))
         Me.ListViewIcons.Groups.Add(New ListViewGroup(GroupUser, "User Images"))
