@@ -97,7 +97,7 @@ Partial Class fImagePicker
         '
         'OpenFileDialogGetNewImage
         '
-        Me.OpenFileDialogGetNewImage.Filter = "Image Files(*.BMP;*.JPG;*.PNG;*GIF)|*.BMP;*.JPG;*.PNG;*GIF"
+        Me.OpenFileDialogGetNewImage.Filter = "Image Files(*.BMP;*.JPG;*.PNG;*GIF)|*.BMP;*.JPG;*.PNG;*GIF;*.bmp;*.jpg;*.png;*gif"
         Me.OpenFileDialogGetNewImage.Title = "Select one image file"
         '
         'fImagePicker

@@ -194,7 +194,7 @@ Partial Class fMyCompany
         '
         'OpenFileDialogGetNewImage
         '
-        Me.OpenFileDialogGetNewImage.Filter = "Image Files(*.BMP;*.JPG;*.PNG;*GIF)|*.BMP;*.JPG;*.PNG;*GIF"
+        Me.OpenFileDialogGetNewImage.Filter = "Image Files(*.BMP;*.JPG;*.PNG;*GIF)|*.BMP;*.JPG;*.PNG;*GIF;*.bmp;*.jpg;*.png;*gif"
         '
         'TextBox1
         '
