@@ -18,7 +18,14 @@ Public Class fCustomers
     Private Sub fCustomers_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Commits the cell being edited first, so GetChanges also sees an unfinished edit.
         Me.DataGridViewCustomers.EndEdit()
-        Me.CustomerBindingSource.EndEdit()
+        Try
+            Me.CustomerBindingSource.EndEdit()
+        Catch ex As System.Data.NoNullAllowedException
+            ' A blank name is refused as Save refuses it; uncaught here, Mono lost every window.
+            MsgBox("Please, enter a valid name for the customer", MsgBoxStyle.Critical)
+            e.Cancel = True
+            Exit Sub
+        End Try
         gAcceptUnchangedRows(Me.DsMain.customer)
         Dim myChanges As DataTable = Me.DsMain.customer.GetChanges
         ' GetChanges returns Nothing when no row changed, so the form closes without a prompt.
@@ -58,8 +65,12 @@ Public Class fCustomers
     End Sub
 
 
-    Private Sub DataGridViewCustomers_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewCustomers.CellValidated
+    Private Sub DataGridViewCustomers_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewCustomers.CellValidated, DataGridViewCustomers.CellValueChanged
         If e.ColumnIndex = 0 Then 'column name
+            ' Mono's grid raises CellValidated before it stores the cell, and stores each value at
+            ' once. The row is kept in edit, as .NET's grid keeps it, so the null set on
+            ' CellValueChanged waits for EndEdit; a refused EndEdit there restores the old name.
+            CType(Me.CustomerBindingSource.Current, DataRowView).BeginEdit()
 
             Dim cellValue As Object = Me.DataGridViewCustomers.Rows(e.RowIndex).Cells(0).Value
             If IsDBNull(cellValue) Then Exit Sub
