@@ -9,12 +9,17 @@ Public Class fMyCompany
 
         showImage()
         ToolTip1.SetToolTip(ButtonSave, "Save changes")
+        ' Mono's binding handles Validating too and clears e.Cancel, so the e-mail check is moved
+        ' after it (Load runs again at each opening of this reused form).
+        RemoveHandler TextBoxEmail.Validating, AddressOf TextBoxEmail_Validating
+        AddHandler TextBoxEmail.Validating, AddressOf TextBoxEmail_Validating
 
 
     End Sub
 
     Private Sub save()
-        Me.Validate()
+        ' Mono's Validate is not implemented; ValidateChildren tells whether the e-mail was refused.
+        If Not Me.ValidateChildren() Then Exit Sub
         Me.App_configBindingSource.EndEdit()
         Me.App_configTableAdapter.Update(Me.DsReports.app_config)
     End Sub
