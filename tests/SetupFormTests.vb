@@ -8,6 +8,57 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class SetupFormTests
 
+    ' Job 6. Reordering is not offered; shown, Up and Down left the fields on the old row.
+    <Fact>
+    Public Sub TaskTypesShowNoUpAndDownButtons()
+        StartProgram()
+        Dim f As New fTask
+        f.Show()
+        Dim shown As Boolean = f.ButtonUp.Visible OrElse f.ButtonDown.Visible
+        f.Dispose()
+
+        Assert.False(shown)
+    End Sub
+
+    ' Job 8. Under Mono the grid stored a cleared name as '' after CellValidated had run, so Save
+    ' wrote it without the name prompt.
+    <Fact>
+    Public Sub BlankCustomerNameIsNotSaved()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fCustomers
+        f.Show()
+
+        f.DataGridViewCustomers.CurrentCell = f.DataGridViewCustomers.Rows(0).Cells(0)
+        f.DataGridViewCustomers.BeginEdit(True)
+        f.DataGridViewCustomers.EditingControl.Text = ""
+        f.DataGridViewCustomers.EndEdit()
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.Dispose()
+
+        Assert.Equal("Test", New SQLiteCommand("select name from customer", conn).ExecuteScalar())
+    End Sub
+
+    ' Job 10. Under Mono, Validate is not implemented and the binding cleared the e-mail
+    ' check's e.Cancel, so Save stored an address the check refused.
+    <Fact>
+    Public Sub InvalidCompanyEmailIsNotSaved()
+        Dim conn As SQLiteConnection = StartProgram()
+        Dim f As New fMyCompany
+        f.Show()
+
+        f.TextBoxEmail.Select()
+        f.TextBoxEmail.Text = "info@pixel"
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.Select()
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.Dispose()
+
+        Assert.IsType(Of DBNull)(New SQLiteCommand("select user_email from app_config", conn).ExecuteScalar())
+    End Sub
+
     ' Job 6. Under Mono, AddNew left the old row current, so the new task type was not the one
     ' shown and Save did not write it.
     <Fact>
