@@ -5,12 +5,15 @@ Public Class fExportActivity
         Me.CustomerTableAdapter.Fill(Me.DsMain.customer)
         ' Placeholder row with cust_id -1 lets the user choose all customers; that id reaches
         ' ExportActivity through SelectedValue.
-        Dim drv As DataRowView = CType(Me.CustomerBindingSource.AddNew, DataRowView)
+        Dim drv As DataRowView = gAddNew(Me.CustomerBindingSource)
         drv.Item("cust_id") = -1
         drv.Item("name") = " (All) "
         drv.Item("is_active") = 1
+        ' Committed so that the sort places it now; left pending, the user's first choice committed it
+        ' and the sort moved it above the chosen row.
+        drv.EndEdit()
         Me.CustomerBindingSource.Sort = "name"
-        ' Mono's AddNew leaves the position (and the combo) off the new row; .NET moves it there.
+        ' The sort moved the row to the top: the position (and the combo) follow it there.
         Me.CustomerBindingSource.Position = Me.CustomerBindingSource.IndexOf(drv)
         Me.ComboBoxDateRange.SetDateTimePickers(Me.DateTimePickerFrom, Me.DateTimePickerTo)
     End Sub

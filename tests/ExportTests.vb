@@ -58,4 +58,17 @@ Public Class ExportTests
         Assert.Contains("66.00", shown)
     End Sub
 
+    ' Job 13: the first customer picked is the one exported. The "(All)" row was left uncommitted,
+    ' so the first pick committed it and the sort moved it above the pick.
+    <Fact>
+    Public Sub ExportActivity_FirstCustomerPickedIsExported()
+        AddActivity(StartProgram())
+        Dim form As New fExportActivity
+        form.Show()
+        form.ComboBoxCustomer.SelectedIndex = form.ComboBoxCustomer.FindStringExact("Globex")
+        Dim custId As Long = CLng(form.ComboBoxCustomer.SelectedValue)
+        form.Close()
+        Assert.Equal(2L, custId)
+    End Sub
+
 End Class
