@@ -287,6 +287,9 @@ Public Class fInvoicer2
 
         End With
         InvoicedetailBindingSource.EndEdit()
+        ' Mono's DataView tells of the committed row as added a second time, and the grid adds an
+        ' empty row with nothing behind it; a reset redraws the grid from the list.
+        InvoicedetailBindingSource.ResetBindings(False)
 
         'the element linked to the invoice cannot be used by other invoice unless it gets unlinked
         FlowLayoutPanelTasks.Controls.Remove(mSelectedTask)
@@ -299,6 +302,10 @@ Public Class fInvoicer2
         With gAddNew(InvoicedetailBindingSource)
             .Item("order_nr") = InvoicedetailBindingSource.Position
         End With
+        ' Committed and redrawn at once as in Linktivity; left pending, its later commit gave the
+        ' grid one more empty row.
+        InvoicedetailBindingSource.EndEdit()
+        InvoicedetailBindingSource.ResetBindings(False)
     End Sub
 
     Private Sub ButtonUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUp.Click
@@ -490,6 +497,9 @@ Public Class fInvoicer2
             LoadTasks()
         End If
 
+        ' The grid leaves its cell first: under Mono it kept editing it and wrote the removed line's
+        ' text into the line that took its place, or into the removed line, failing each time.
+        DataGridViewInvoiceDetails.CurrentCell = Nothing
         ' Removes the row from the dataset; the delete reaches the database on the next Save
         ' through the table adapter.
         InvoicedetailBindingSource.RemoveCurrent()

@@ -44,4 +44,32 @@ Public Class InvoicerTests
         Assert.Equal(0L, New SQLiteCommand("select count(*) from project_activity where invoice_detail_id is not null", conn).ExecuteScalar())
     End Sub
 
+    ' Job 14: an empty line, a linked line and an empty line give three grid rows; removing the
+    ' first while its Description is edited keeps the linked line's description. Mono's DataView
+    ' told of each committed line as added again, so the grid added an empty row with nothing behind
+    ' it, and the grid's editor wrote the removed line's text into the line that took its place.
+    <Fact>
+    Public Sub EachAddedLineAddsOneGridRow()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonShowActivity.PerformClick()
+        f.ButtonAddEmpty.PerformClick()
+        f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
+        f.ButtonAddActivty.PerformClick()
+        f.ButtonAddEmpty.PerformClick()
+        Dim rows As Integer = f.DataGridViewInvoiceDetails.Rows.Count
+        f.DataGridViewInvoiceDetails.CurrentCell = f.DataGridViewInvoiceDetails.Rows(0).Cells(f.ItemdescDataGridViewTextBoxColumn.Index)
+        f.ButtonRemoveItem.PerformClick()
+        f.DataGridViewInvoiceDetails.EndEdit()
+        Dim descs As String = String.Join("|", f.InvoicedetailBindingSource.List.Cast(Of DataRowView)().Select(Function(r) r("item_desc").ToString()))
+        f.Close()
+        Assert.Equal(3, rows)
+        Assert.Equal("(Test) Test: Test|", descs)
+    End Sub
+
 End Class
