@@ -234,6 +234,9 @@ Public Class fInvoicer2
 
         'create a item for the invoice details
         With gAddNew(InvoicedetailBindingSource)
+            ' The grid, moved onto the new line, may be editing its Description cell with the
+            ' empty text; ended now, or it writes that text over the description set below.
+            DataGridViewInvoiceDetails.EndEdit()
             text = "(" & mSelectedTask.Task.ProjectName & ") " & mSelectedTask.Task.FullTaskName
             'Add the date range to the description
             If UcComboBoxDateRange1.IsAll = False Then

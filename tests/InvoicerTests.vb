@@ -72,4 +72,26 @@ Public Class InvoicerTests
         Assert.Equal("(Test) Test: Test|", descs)
     End Sub
 
+    ' Job 14: a line linked while the grid edits a Description cell keeps the description that the
+    ' code sets; the grid's editor, moved onto the new line, wrote its empty text over it.
+    <Fact>
+    Public Sub LineLinkedWhileEditingDescriptionKeepsItsDescription()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonShowActivity.PerformClick()
+        f.ButtonAddEmpty.PerformClick()
+        f.DataGridViewInvoiceDetails.CurrentCell = f.DataGridViewInvoiceDetails.Rows(0).Cells(f.ItemdescDataGridViewTextBoxColumn.Index)
+        f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
+        f.ButtonAddActivty.PerformClick()
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.Close()
+        Assert.Equal("(Test) Test: Test", New SQLiteCommand("select item_desc from invoice_detail where ref_project_task_id = 1", conn).ExecuteScalar())
+    End Sub
+
 End Class
