@@ -138,6 +138,11 @@ Public Class fInvoicer2
         MaskedTextBoxInvoiceNr.Text = CStr(mCMDGetNextInvoiceNr.ExecuteScalar())
         isNewInvoice = True
         SelectedInvoiceId = -1
+        ' Mono refreshes no bound control from the new row (nor can it push the row's nulls into
+        ' them), so the last invoice's values are cleared here.
+        TextBoxPO.Text = ""
+        DateTimePickerInvoiceDate.Value = gGetNow()
+        CheckBoxPaid.Checked = False
         'set default invoice data from the settings
         CheckBoxTax1.Checked = My.MySettings.Default.fInvoicerShowTax1
         CheckBoxTax2.Checked = My.MySettings.Default.fInvoicerShowTax2
@@ -146,6 +151,7 @@ Public Class fInvoicer2
         NumericUpDownTax1.Value = My.MySettings.Default.fInvoicerTaxPercent1
         NumericUpDownTax2.Value = My.MySettings.Default.fInvoicerTaxPercent2
         TextBoxNotes.Text = My.MySettings.Default.fInvoicerNotes
+        CalcTotals()
 
     End Sub
 

@@ -94,4 +94,36 @@ Public Class InvoicerTests
         Assert.Equal("(Test) Test: Test", New SQLiteCommand("select item_desc from invoice_detail where ref_project_task_id = 1", conn).ExecuteScalar())
     End Sub
 
+    ' Job 14: New after a save starts a blank invoice: no purchase order, today's date, not paid,
+    ' no totals. Mono refreshed no bound control from the new invoice row.
+    <Fact>
+    Public Sub NewInvoiceAfterASaveKeepsNoneOfItsValues()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonAddEmpty.PerformClick()
+        f.TextBoxPO.Text = "PO-1"
+        f.DateTimePickerInvoiceDate.Value = New Date(2026, 1, 10)
+        f.CheckBoxPaid.Checked = True
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.ButtonAdd.PerformClick()
+        Dim total As String = f.LabelTotal.Text
+        f.ButtonAddEmpty.PerformClick()
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.Close()
+
+        Assert.Equal(FormatCurrency(0), total)
+        Dim rd = New SQLiteCommand("select purchase_order, invoice_dt, is_paid from invoice where invoice_id = 2", conn).ExecuteReader()
+        Assert.True(rd.Read())
+        Assert.Equal("", rd(0))
+        Assert.Equal(Today, CDate(rd(1)).Date)
+        Assert.Equal(False, rd(2))
+        rd.Close()
+    End Sub
+
 End Class
