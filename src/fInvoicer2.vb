@@ -138,6 +138,11 @@ Public Class fInvoicer2
         MaskedTextBoxInvoiceNr.Text = CStr(mCMDGetNextInvoiceNr.ExecuteScalar())
         isNewInvoice = True
         SelectedInvoiceId = -1
+        ' Mono refreshes no bound control from the new row (nor can it push the row's nulls into
+        ' them), so the last invoice's values are cleared here.
+        TextBoxPO.Text = ""
+        DateTimePickerInvoiceDate.Value = gGetNow()
+        CheckBoxPaid.Checked = False
         'set default invoice data from the settings
         CheckBoxTax1.Checked = My.MySettings.Default.fInvoicerShowTax1
         CheckBoxTax2.Checked = My.MySettings.Default.fInvoicerShowTax2
@@ -146,6 +151,7 @@ Public Class fInvoicer2
         NumericUpDownTax1.Value = My.MySettings.Default.fInvoicerTaxPercent1
         NumericUpDownTax2.Value = My.MySettings.Default.fInvoicerTaxPercent2
         TextBoxNotes.Text = My.MySettings.Default.fInvoicerNotes
+        CalcTotals()
 
     End Sub
 
@@ -234,6 +240,9 @@ Public Class fInvoicer2
 
         'create a item for the invoice details
         With gAddNew(InvoicedetailBindingSource)
+            ' The grid, moved onto the new line, may be editing its Description cell with the
+            ' empty text; ended now, or it writes that text over the description set below.
+            DataGridViewInvoiceDetails.EndEdit()
             text = "(" & mSelectedTask.Task.ProjectName & ") " & mSelectedTask.Task.FullTaskName
             'Add the date range to the description
             If UcComboBoxDateRange1.IsAll = False Then
@@ -287,6 +296,9 @@ Public Class fInvoicer2
 
         End With
         InvoicedetailBindingSource.EndEdit()
+        ' Mono's DataView tells of the committed row as added a second time, and the grid adds an
+        ' empty row with nothing behind it; a reset redraws the grid from the list.
+        InvoicedetailBindingSource.ResetBindings(False)
 
         'the element linked to the invoice cannot be used by other invoice unless it gets unlinked
         FlowLayoutPanelTasks.Controls.Remove(mSelectedTask)
@@ -299,6 +311,10 @@ Public Class fInvoicer2
         With gAddNew(InvoicedetailBindingSource)
             .Item("order_nr") = InvoicedetailBindingSource.Position
         End With
+        ' Committed and redrawn at once as in Linktivity; left pending, its later commit gave the
+        ' grid one more empty row.
+        InvoicedetailBindingSource.EndEdit()
+        InvoicedetailBindingSource.ResetBindings(False)
     End Sub
 
     Private Sub ButtonUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUp.Click
@@ -490,6 +506,9 @@ Public Class fInvoicer2
             LoadTasks()
         End If
 
+        ' The grid leaves its cell first: under Mono it kept editing it and wrote the removed line's
+        ' text into the line that took its place, or into the removed line, failing each time.
+        DataGridViewInvoiceDetails.CurrentCell = Nothing
         ' Removes the row from the dataset; the delete reaches the database on the next Save
         ' through the table adapter.
         InvoicedetailBindingSource.RemoveCurrent()

@@ -44,4 +44,86 @@ Public Class InvoicerTests
         Assert.Equal(0L, New SQLiteCommand("select count(*) from project_activity where invoice_detail_id is not null", conn).ExecuteScalar())
     End Sub
 
+    ' Job 14: an empty line, a linked line and an empty line give three grid rows; removing the
+    ' first while its Description is edited keeps the linked line's description. Mono's DataView
+    ' told of each committed line as added again, so the grid added an empty row with nothing behind
+    ' it, and the grid's editor wrote the removed line's text into the line that took its place.
+    <Fact>
+    Public Sub EachAddedLineAddsOneGridRow()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonShowActivity.PerformClick()
+        f.ButtonAddEmpty.PerformClick()
+        f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
+        f.ButtonAddActivty.PerformClick()
+        f.ButtonAddEmpty.PerformClick()
+        Dim rows As Integer = f.DataGridViewInvoiceDetails.Rows.Count
+        f.DataGridViewInvoiceDetails.CurrentCell = f.DataGridViewInvoiceDetails.Rows(0).Cells(f.ItemdescDataGridViewTextBoxColumn.Index)
+        f.ButtonRemoveItem.PerformClick()
+        f.DataGridViewInvoiceDetails.EndEdit()
+        Dim descs As String = String.Join("|", f.InvoicedetailBindingSource.List.Cast(Of DataRowView)().Select(Function(r) r("item_desc").ToString()))
+        f.Close()
+        Assert.Equal(3, rows)
+        Assert.Equal("(Test) Test: Test|", descs)
+    End Sub
+
+    ' Job 14: a line linked while the grid edits a Description cell keeps the description that the
+    ' code sets; the grid's editor, moved onto the new line, wrote its empty text over it.
+    <Fact>
+    Public Sub LineLinkedWhileEditingDescriptionKeepsItsDescription()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonShowActivity.PerformClick()
+        f.ButtonAddEmpty.PerformClick()
+        f.DataGridViewInvoiceDetails.CurrentCell = f.DataGridViewInvoiceDetails.Rows(0).Cells(f.ItemdescDataGridViewTextBoxColumn.Index)
+        f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
+        f.ButtonAddActivty.PerformClick()
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.Close()
+        Assert.Equal("(Test) Test: Test", New SQLiteCommand("select item_desc from invoice_detail where ref_project_task_id = 1", conn).ExecuteScalar())
+    End Sub
+
+    ' Job 14: New after a save starts a blank invoice: no purchase order, today's date, not paid,
+    ' no totals. Mono refreshed no bound control from the new invoice row.
+    <Fact>
+    Public Sub NewInvoiceAfterASaveKeepsNoneOfItsValues()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonAddEmpty.PerformClick()
+        f.TextBoxPO.Text = "PO-1"
+        f.DateTimePickerInvoiceDate.Value = New Date(2026, 1, 10)
+        f.CheckBoxPaid.Checked = True
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.ButtonAdd.PerformClick()
+        Dim total As String = f.LabelTotal.Text
+        f.ButtonAddEmpty.PerformClick()
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.Close()
+
+        Assert.Equal(FormatCurrency(0), total)
+        Dim rd = New SQLiteCommand("select purchase_order, invoice_dt, is_paid from invoice where invoice_id = 2", conn).ExecuteReader()
+        Assert.True(rd.Read())
+        Assert.Equal("", rd(0))
+        Assert.Equal(Today, CDate(rd(1)).Date)
+        Assert.Equal(False, rd(2))
+        rd.Close()
+    End Sub
+
 End Class
