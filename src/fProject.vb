@@ -249,6 +249,8 @@ Public Class fProject
             End If
             If MsgBox("Are you sure you want to delete the project " & Chr(34) & dvProject.Item("name") & Chr(34) & gNL & "This operation cannot be undone", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
+                ' Mono's grid keeps editing a removed row (see SetProject), so the edit ends first.
+                DataGridViewTasks.EndEdit()
                 ' Rows are removed from the end so the remaining indices stay valid.
                 While ProjecttaskBindingSource.Count > 0
                     ProjecttaskBindingSource.RemoveAt(ProjecttaskBindingSource.Count - 1)
@@ -262,6 +264,9 @@ Public Class fProject
                 mFlagRemovingProject = False
 
                 ProjectBindingSource.MoveFirst()
+                ' MoveFirst raises no PositionChanged when the first row is already current, so the
+                ' project now current is loaded as choosing it does.
+                ProjectBindingSource_PositionChanged(ProjectBindingSource, EventArgs.Empty)
             End If
         End If
     End Sub
@@ -433,7 +438,7 @@ Public Class fProject
         If DataGridViewTasks.Rows.Count <= 0 Then Return
 
         ' The column indices below count the hidden id columns in designer order: 3 task type, 5
-        ' rounding, 6 rate, 7 billing, 10 progress. Reordering the columns breaks these checks.
+        ' rounding, 6 rate, 7 billing, 11 done. Reordering the columns breaks these checks.
         Dim row As DataGridViewRow = DataGridViewTasks.Rows(e.RowIndex)
 
         ' if the value is on the "rate", "rateType" or "RoundidDataGrid" columns, recalculate
@@ -449,7 +454,7 @@ Public Class fProject
             row.Cells("icon").Value = taskRow.icon
         End If
 
-        If e.ColumnIndex = 10 Then
+        If e.ColumnIndex = 11 Then
             StrikeOutFinishedTask(row)
         End If
     End Sub
@@ -597,6 +602,8 @@ Public Class fProject
             Return
         End If
 
+        ' Mono's grid keeps editing a removed row (see SetProject), so the edit ends first.
+        DataGridViewTasks.EndEdit()
         Dim rowProjTask As DataRowView = ProjecttaskBindingSource.Current
         ' Only activity rows passing the binding source's current filter are removed. The loop
         ' runs backwards so indices stay valid.

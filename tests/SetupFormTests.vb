@@ -104,4 +104,82 @@ Public Class SetupFormTests
         Assert.Equal("N30", stored)
     End Sub
 
+    ' Issue 15. The strike-out of a finished task looked at column 10, the hidden progress combo,
+    ' instead of Done (11).
+    <Fact>
+    Public Sub TaskMarkedDoneIsStruckOut()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fProject
+        f.Show()
+
+        f.DataGridViewTasks.Rows(0).Cells("DataGridViewButtonColumn1").Value = 100
+        Dim struck As Boolean = f.DataGridViewTasks.Rows(0).Cells("taskName").Style.Font.Strikeout
+        f.Dispose()
+
+        Assert.True(struck)
+    End Sub
+
+    ' Issue 15. After a removal the project now current was not loaded: no tasks, the removed
+    ' project's title.
+    <Fact>
+    Public Sub RemovingAProjectLoadsTheOneNowCurrent()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project (project_id, status_id, cust_id, name, created_dt) values (2, 1, 1, 'Empty', '2026-01-01')", conn).ExecuteNonQuery()
+        Dim f As New fProject
+        f.Show()
+
+        ' "Empty" is listed first, so it is current.
+        AnswerMessageBoxes(f, DialogResult.Yes)
+        f.ButtonRemoveProject.PerformClick()
+        Dim title As String = f.LabelTitle.Text
+        Dim tasks As Integer = f.DataGridViewTasks.Rows.Count
+        f.Dispose()
+
+        Assert.Equal("Test", title)
+        Assert.Equal(1, tasks)
+    End Sub
+
+    ' Issue 15. Removing a task while one of its cells was in edit left Mono's grid editing the
+    ' removed row: the grid's error handler showed "Object reference not set to an instance of an
+    ' object" and the combo box stayed.
+    <Fact>
+    Public Sub RemovingATaskInEditEndsTheEdit()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fProject
+        f.Show()
+
+        AnswerMessageBoxes(f, DialogResult.OK)
+        f.DataGridViewTasks.CurrentCell = f.DataGridViewTasks.Rows(0).Cells("RoundidDataGridViewTextBoxColumn")
+        f.DataGridViewTasks.BeginEdit(False)
+        f.ButtonRemoveTask.PerformClick()
+        Dim editing As Boolean = f.DataGridViewTasks.EditingControl IsNot Nothing
+        f.Dispose()
+
+        Assert.False(editing)
+    End Sub
+
+    ''' <summary>
+    ''' Answers each message box shown while the form is open, on the program's thread as soon as
+    ''' the box waits, before any other test's closer can close it.
+    ''' </summary>
+    Private Shared Sub AnswerMessageBoxes(ByVal owner As Form, ByVal answer As DialogResult)
+        Dim handler As EventHandler = Nothing
+        handler = Sub(s, e)
+                      If owner.IsDisposed Then
+                          RemoveHandler Application.Idle, handler
+                          Return
+                      End If
+                      For Each box As Form In Application.OpenForms
+                          If box.GetType().Name = "MessageBoxForm" Then
+                              box.DialogResult = answer
+                              Exit For
+                          End If
+                      Next
+                  End Sub
+        AddHandler Application.Idle, handler
+    End Sub
+
 End Class
