@@ -161,6 +161,32 @@ Public Class SetupFormTests
         Assert.False(editing)
     End Sub
 
+    ' Issue 15. Mono's NumericUpDown took the first change of its text after the dialog set it for
+    ' its own, so hours typed in one keystroke were stored as none.
+    <Fact>
+    Public Sub HoursTypedInTheActivityDialogAreStored()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fProject
+        f.Show()
+        Dim dialog As fActivityUpdate = Global.stt.My.MyProject.Forms.fActivityUpdate
+        Dim enter As EventHandler = Sub(s, e)
+                                        dialog.DateTimePickerTime.Value = Today.AddHours(9)
+                                        dialog.NumericUpDownHours.Text = "2"
+                                        dialog.ButtonOk.PerformClick()
+                                    End Sub
+        AddHandler dialog.Shown, enter
+
+        f.ButtonAddActivity.PerformClick()
+        RemoveHandler dialog.Shown, enter
+        f.ButtonSaveProoject.PerformClick()
+        f.Dispose()
+        ' Shown is raised once per form: the next test that opens the dialog gets a new one.
+        dialog.Dispose()
+
+        Assert.Equal(7200L, New SQLiteCommand("select strftime('%s', end_dt) - strftime('%s', start_dt) from project_activity", conn).ExecuteScalar())
+    End Sub
+
     ''' <summary>
     ''' Answers each message box shown while the form is open, on the program's thread as soon as
     ''' the box waits, before any other test's closer can close it.
