@@ -8,14 +8,8 @@ Public Class InvoicerTests
     ' parameter name differed in case from its SQL, which this SQLite refuses.
     <Fact>
     Public Sub SavedInvoiceKeepsTheLineOrderAndMarksTheLinkedActivityUntilRemoved()
-        Dim conn As SQLiteConnection = StartProgram()
-        AddProjectTask(conn)
-        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
-        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
-
-        Dim f As New fInvoicer2
-        f.Show()
-        f.ButtonShowActivity.PerformClick()
+        Dim conn As SQLiteConnection = Nothing
+        Dim f As fInvoicer2 = OpenWithActivity(conn)
         f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
         f.ButtonAddActivty.PerformClick()
         f.ButtonAddEmpty.PerformClick()
@@ -50,14 +44,8 @@ Public Class InvoicerTests
     ' it, and the grid's editor wrote the removed line's text into the line that took its place.
     <Fact>
     Public Sub EachAddedLineAddsOneGridRow()
-        Dim conn As SQLiteConnection = StartProgram()
-        AddProjectTask(conn)
-        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
-        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
-
-        Dim f As New fInvoicer2
-        f.Show()
-        f.ButtonShowActivity.PerformClick()
+        Dim conn As SQLiteConnection = Nothing
+        Dim f As fInvoicer2 = OpenWithActivity(conn)
         f.ButtonAddEmpty.PerformClick()
         f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
         f.ButtonAddActivty.PerformClick()
@@ -76,14 +64,8 @@ Public Class InvoicerTests
     ' code sets; the grid's editor, moved onto the new line, wrote its empty text over it.
     <Fact>
     Public Sub LineLinkedWhileEditingDescriptionKeepsItsDescription()
-        Dim conn As SQLiteConnection = StartProgram()
-        AddProjectTask(conn)
-        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
-        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
-
-        Dim f As New fInvoicer2
-        f.Show()
-        f.ButtonShowActivity.PerformClick()
+        Dim conn As SQLiteConnection = Nothing
+        Dim f As fInvoicer2 = OpenWithActivity(conn)
         f.ButtonAddEmpty.PerformClick()
         f.DataGridViewInvoiceDetails.CurrentCell = f.DataGridViewInvoiceDetails.Rows(0).Cells(f.ItemdescDataGridViewTextBoxColumn.Index)
         f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
@@ -125,5 +107,19 @@ Public Class InvoicerTests
         Assert.Equal(False, rd(2))
         rd.Close()
     End Sub
+
+    ''' <summary>
+    ''' The invoicer opened on two hours of unbilled activity of project task 1, listed.
+    ''' </summary>
+    Private Shared Function OpenWithActivity(ByRef conn As SQLiteConnection) As fInvoicer2
+        conn = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 11:00:00')", conn).ExecuteNonQuery()
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+        Dim f As New fInvoicer2
+        f.Show()
+        f.ButtonShowActivity.PerformClick()
+        Return f
+    End Function
 
 End Class
