@@ -17,6 +17,7 @@ Public Class ucDataGridView
         MyBase.OnColumnAdded(e)
         If TypeOf e.Column Is DataGridViewComboBoxColumn Then e.Column.CellTemplate = New ValueComboBoxCell
         If TypeOf e.Column Is DataGridViewCheckBoxColumn Then e.Column.CellTemplate = New ValueCheckBoxCell
+        If TypeOf e.Column Is DataGridViewTextBoxColumn Then e.Column.CellTemplate = New NullTextBoxCell
     End Sub
 
     ''' <summary>
@@ -61,6 +62,19 @@ Public Class ucDataGridView
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
             If TrueValue Is Nothing Then Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
             Return If(CBool(formattedValue), TrueValue, FalseValue)
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' Mono's cell parses an empty text as a number (and fails) where .NET's stores null; Mono also
+    ''' commits a cell that was only entered, so an empty number cell showed its error endlessly.
+    ''' </summary>
+    Private Class NullTextBoxCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
+            If String.Empty.Equals(formattedValue) AndAlso ValueType IsNot GetType(String) Then Return DBNull.Value
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
     End Class
 

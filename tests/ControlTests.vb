@@ -82,6 +82,8 @@ Public Class ControlTests
         ' Add activity: fProject fills the dialog, shows it and keeps what it returns.
         GetType(fProject).GetMethod("UpdateActivity", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing})
         RemoveHandler dialog.Shown, enter
+        ' Shown is raised once per form: the next test that opens the dialog gets a new one.
+        dialog.Dispose()
 
         Assert.Equal(2, ds.project_activity.Rows.Count)
         Dim row As DataRow = ds.project_activity.Rows(1)

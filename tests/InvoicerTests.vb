@@ -108,6 +108,20 @@ Public Class InvoicerTests
         rd.Close()
     End Sub
 
+    ' Job 14: an empty line's quantity left empty stays null. Mono's cell parsed the empty text as a
+    ' number and failed, and as Mono commits a cell that was only entered, the grid's error message
+    ' came back endlessly.
+    <Fact>
+    Public Sub EmptyQuantityOfAnEmptyLineIsStoredAsNull()
+        Dim conn As SQLiteConnection = Nothing
+        Dim f As fInvoicer2 = OpenWithActivity(conn)
+        f.ButtonAddEmpty.PerformClick()
+        Dim cell As Windows.Forms.DataGridViewCell = f.DataGridViewInvoiceDetails.Rows(0).Cells(f.QtyDataGridViewTextBoxColumn.Index)
+        Dim parsed As Object = cell.ParseFormattedValue("", cell.InheritedStyle, Nothing, Nothing)
+        f.Close()
+        Assert.IsType(Of DBNull)(parsed)
+    End Sub
+
     ''' <summary>
     ''' The invoicer opened on two hours of unbilled activity of project task 1, listed.
     ''' </summary>
