@@ -5,11 +5,9 @@
 Public Class fActivityUpdate
 
     Private Sub fActivityUpdate_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Mono's NumericUpDown counts the first change of its text after it last set the text
-        ' itself (even to the same text) as its own, so a value typed in one keystroke never
-        ' reaches Value. Each box takes the value it shows, kept within its limits.
+        ' Enter closes the dialog without leaving a box, so each box takes the value it shows here.
         For Each box As NumericUpDown In New NumericUpDown() {NumericUpDownHours, NumericUpDownMin, NumericUpDownSec}
-            box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, Val(box.Text)))
+            gTakeShownValue(box)
         Next
     End Sub
 

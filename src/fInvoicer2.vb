@@ -807,6 +807,10 @@ Public Class fInvoicer2
         CalcTotals()
     End Sub
 
+    Private Sub NumericUpDownTax_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownTax1.Leave, NumericUpDownTax2.Leave
+        gTakeShownValue(sender)
+    End Sub
+
     Private Sub ButtonRemoveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemoveItem.Click
         RemoveItem()
     End Sub

@@ -227,4 +227,8 @@ Public Class fTask
 
     End Sub
 
+    Private Sub NumericUpDown_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownIdle.Leave, NumericUpDownDefaultRate.Leave
+        gTakeShownValue(sender)
+    End Sub
+
 End Class

@@ -164,6 +164,17 @@ Module mGlobal
         Return row
     End Function
 
+    ''' <summary>
+    ''' Mono's NumericUpDown counts the first change of its text after it last set the text itself
+    ''' (even to the same text) as its own, so a value typed in one keystroke never reaches Value.
+    ''' The box takes the value it shows, kept within its limits. Called as a box is left, before
+    ''' its binding stores Value, or before a dialog's values are read.
+    ''' </summary>
+    Public Sub gTakeShownValue(ByVal box As NumericUpDown)
+        Dim shown As Decimal
+        If Decimal.TryParse(box.Text, shown) Then box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, shown))
+    End Sub
+
     Public Sub gRun(ByVal path As String)
         ' Failures to start the process are ignored without any message.
         Try

@@ -128,6 +128,23 @@ Public Class ControlTests
         Assert.Equal(True, after)
     End Sub
 
+    ' Job 6. Mono's NumericUpDown took the first change of its text after it had set the text
+    ' itself for its own, so an idle time typed in one keystroke was lost when the box was left.
+    <Fact>
+    Public Sub IdleMinutesTypedInOneKeystrokeAreStored()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fTask
+        f.Show()
+        f.NumericUpDownIdle.Focus()
+        f.NumericUpDownIdle.Text = "3"
+        f.TextBoxName.Focus()
+        f.ButtonSave.PerformClick()
+        f.Dispose()
+
+        Assert.Equal(3L, New SQLiteCommand("select stop_if_idle_min from task", conn).ExecuteScalar())
+    End Sub
+
     Private Shared Function Friendly(ByVal owner As Object, ByVal name As String) As Object
         Return owner.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function

@@ -122,6 +122,30 @@ Public Class InvoicerTests
         Assert.IsType(Of DBNull)(parsed)
     End Sub
 
+    ' Job 14: a tax percent typed in one keystroke is the one the totals use and Save stores. Once
+    ' it had taken a typed percent, Mono's NumericUpDown took the next one for its own change of
+    ' text and kept the old rate.
+    <Fact>
+    Public Sub TaxPercentTypedInOneKeystrokeIsStored()
+        Dim conn As SQLiteConnection = Nothing
+        Global.stt.My.MySettings.Default.fInvoicerTaxPercent1 = 10
+        Dim f As fInvoicer2 = OpenWithActivity(conn)
+        f.CheckBoxTax1.Checked = True
+        f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
+        f.ButtonAddActivty.PerformClick()
+        f.NumericUpDownTax1.Focus()
+        f.NumericUpDownTax1.Text = "7"
+        f.NumericUpDownTax1.Text = "5"
+        f.TextBoxNotes.Focus()
+        Dim total As String = f.LabelTotal.Text
+        UpdaterTests.CloseNextMessageBox()
+        f.ButtonSave.PerformClick()
+        f.Close()
+
+        Assert.Equal(FormatCurrency(21), total)
+        Assert.Equal(5.0, New SQLiteCommand("select tax1_perc from invoice", conn).ExecuteScalar())
+    End Sub
+
     ''' <summary>
     ''' The invoicer opened on two hours of unbilled activity of project task 1, listed.
     ''' </summary>
