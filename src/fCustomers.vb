@@ -93,6 +93,15 @@ Public Class fCustomers
 
     End Sub
 
+    Private Sub DataGridViewCustomers_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewCustomers.RowLeave
+        ' Mono's grid commits the row it leaves with no DataError, so a refused blank name lost
+        ' every window; committed here first, the refusal restores the old name.
+        Try
+            Me.CustomerBindingSource.EndEdit()
+        Catch ex As System.Data.NoNullAllowedException
+        End Try
+    End Sub
+
     Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemove.Click
         Dim xrow As DataRowView
         Dim custId As Long

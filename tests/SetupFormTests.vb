@@ -40,6 +40,27 @@ Public Class SetupFormTests
         Assert.Equal("Test", New SQLiteCommand("select name from customer", conn).ExecuteScalar())
     End Sub
 
+    ' Job 8. Mono's grid commits the row it leaves with no DataError, so moving off a blank name
+    ' to another row threw NoNullAllowedException and lost every window.
+    <Fact>
+    Public Sub BlankCustomerNameThenAnotherRowKeepsTheName()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into customer (cust_id, name, is_active) values (2, 'Other', 1)", conn).ExecuteNonQuery()
+        Dim f As New fCustomers
+        f.Show()
+
+        f.DataGridViewCustomers.CurrentCell = f.DataGridViewCustomers.Rows(0).Cells(0)
+        f.DataGridViewCustomers.BeginEdit(True)
+        f.DataGridViewCustomers.EditingControl.Text = ""
+        f.DataGridViewCustomers.EndEdit()
+        f.DataGridViewCustomers.CurrentCell = f.DataGridViewCustomers.Rows(1).Cells(0)
+        f.ButtonSave.PerformClick()
+        f.Dispose()
+
+        Assert.Equal("Test", New SQLiteCommand("select name from customer where cust_id = 1", conn).ExecuteScalar())
+    End Sub
+
     ' Job 10. Under Mono, Validate is not implemented and the binding cleared the e-mail
     ' check's e.Cancel, so Save stored an address the check refused.
     <Fact>
