@@ -66,13 +66,12 @@ Public Class fFindInvoice
         ' The id is read before the invoicer opens and this window closes.
         invId = CType(InvoiceBindingSource.Current, DataRowView).Item("invoice_id")
 
-        If fInvoicer2.Visible Then
-            fInvoicer2.Dispose()
-        End If
-
-        fInvoicer2.Visible = False
         fInvoicer2.SelectedInvoiceId = invId
-        fInvoicer2.ShowDialog()
+        ' Opened from the invoicer's Find, that invoicer loads the invoice once this window has
+        ' closed; disposed inside its own ShowDialog, it left the main window disabled under Mono.
+        If Not fInvoicer2.Visible Then
+            fInvoicer2.ShowDialog()
+        End If
         ' Closed once the grid's double-click has returned: Mono's grid still uses itself after
         ' this handler, and a window disposed inside it leaves the main window disabled.
         BeginInvoke(New MethodInvoker(AddressOf Close))

@@ -816,8 +816,14 @@ Public Class fInvoicer2
     End Sub
 
     Private Sub ButtonFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFind.Click
+        Dim invId As Long = SelectedInvoiceId
         fFindInvoice.Visible = False
         fFindInvoice.ShowDialog()
+        ' A double-click in the list set the invoice to open; its lines replace these unasked.
+        If SelectedInvoiceId <> invId Then
+            DsMain.invoice_detail.Clear()
+            LoadInvoice()
+        End If
     End Sub
 
     Private Sub ButtonRemoveInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

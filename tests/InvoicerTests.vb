@@ -122,6 +122,34 @@ Public Class InvoicerTests
         Assert.IsType(Of DBNull)(parsed)
     End Sub
 
+    ' Jobs 14 and 15: an invoice double-clicked in the list that the invoicer's own Find opened is
+    ' loaded in that invoicer. It was disposed inside its own ShowDialog for a new one, which under
+    ' Mono left the main window disabled once that new one was closed.
+    <Fact>
+    Public Sub InvoiceChosenInTheInvoicersFindOpensInThatInvoicer()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into invoice (cust_id, invoice_nr, invoice_dt, due_dt) values (1, 7, '2026-01-05', '2026-01-05'); " & _
+            "insert into invoice_detail (invoice_id, item_desc, qty, unit_price, order_nr) values (1, 'Layout', 1, 40, 1)", conn).ExecuteNonQuery()
+        Global.stt.My.MySettings.Default.fDontShowMsg2 = True
+        Dim f As fInvoicer2 = Global.stt.My.MyProject.Forms.fInvoicer2
+        Dim find As fFindInvoice = Global.stt.My.MyProject.Forms.fFindInvoice
+        AddHandler find.Shown, Sub()
+                                   find.ButtonFind.PerformClick()
+                                   ' Closes the invoicer that the double-click opened instead, if any.
+                                   find.BeginInvoke(New Windows.Forms.MethodInvoker(Sub() If Global.stt.My.MyProject.Forms.fInvoicer2 IsNot f Then Global.stt.My.MyProject.Forms.fInvoicer2.Close()))
+                                   GetType(fFindInvoice).GetMethod("DataGridViewInvoices_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(find, New Object() {Nothing, EventArgs.Empty})
+                               End Sub
+        f.Show()
+        f.ButtonFind.PerformClick()
+        Dim disposed As Boolean = f.IsDisposed
+        Dim lines As Integer = f.InvoicedetailBindingSource.Count
+        f.Dispose()
+
+        Assert.False(disposed)
+        Assert.Equal(1, lines)
+    End Sub
+
     ''' <summary>
     ''' The invoicer opened on two hours of unbilled activity of project task 1, listed.
     ''' </summary>
