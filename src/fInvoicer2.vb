@@ -817,8 +817,12 @@ Public Class fInvoicer2
 
     Private Sub ButtonFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFind.Click
         Dim invId As Long = SelectedInvoiceId
-        fFindInvoice.Visible = False
-        fFindInvoice.ShowDialog()
+        Dim find As fFindInvoice = fFindInvoice
+        ' Opened from Invoicing > Find Invoice, this invoicer runs inside that Find's double-click,
+        ' which stays modal: a Find of its own serves here.
+        If find.Modal Then find = New fFindInvoice
+        find.Visible = False
+        find.ShowDialog()
         ' A double-click in the list set the invoice to open; its lines replace these unasked.
         If SelectedInvoiceId <> invId Then
             DsMain.invoice_detail.Clear()
