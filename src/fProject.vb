@@ -43,7 +43,12 @@ Public Class fProject
 
         SetMaxIds()
 
+        ' Mono maximizes the window only after Load, and a split container with no fixed panel
+        ' scaled the distances set here as it grew, so each opening saved larger ones. Panel 1 of each
+        ' is fixed in the designer. The task grid's distance is set before the details', which
+        ' shrinks its container.
         SplitContainer1.SplitterDistance = My.Settings.fProjectSplit1Distance
+        SplitContainer3.SplitterDistance = My.Settings.fProjectSplit3Distance
         SplitContainer2.SplitterDistance = My.Settings.fProjectSplit2Distance
         SplitContainer4.SplitterDistance = My.Settings.fProjectSplit4Distance
 
@@ -283,6 +288,18 @@ Public Class fProject
             End If
         End If
         mProjectCurrPosToSave = ProjectBindingSource.Position
+    End Sub
+
+    Private Sub ProjectBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles ProjectBindingSource.ListChanged
+        ' A new name moves the project in the name sort. Mono's currency manager stays at the old
+        ' index, where the next edits landed on another project; the position follows the row as
+        ' .NET's does, with no prompt or reload, since the same project stays shown.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = ProjectBindingSource.Position Then
+            RemoveHandler ProjectBindingSource.PositionChanged, AddressOf ProjectBindingSource_PositionChanged
+            ProjectBindingSource.Position = e.NewIndex
+            AddHandler ProjectBindingSource.PositionChanged, AddressOf ProjectBindingSource_PositionChanged
+            mProjectCurrPosToSave = e.NewIndex
+        End If
     End Sub
 
     Private Sub SetProject(ByVal prId As Long, ByVal prName As String)

@@ -259,4 +259,43 @@ Public Class SetupFormTests
         AddHandler Application.Idle, handler
     End Sub
 
+    ' Issue 19. The new project's name moved it in the name-sorted list and Mono's currency manager
+    ' stayed at the old index, so the description typed next was stored on the project listed there.
+    <Fact>
+    Public Sub ANewProjectKeepsItsEditsWhenItsNameMovesIt()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fProject
+        f.Show()
+
+        f.ButtonAddProject.PerformClick()
+        f.NameTextBox.Select()
+        f.NameTextBox.Text = "Zulu"
+        f.DescTextBox.Select()
+        f.DescTextBox.Text = "zulu desc"
+        f.ButtonSaveProoject.Select()
+        f.ButtonSaveProoject.PerformClick()
+        f.Dispose()
+
+        Assert.Equal("zulu desc", New SQLiteCommand("select desc2 from project where name = 'Zulu'", conn).ExecuteScalar())
+    End Sub
+
+    ' Issue 19. Mono maximizes the window after Load, and the split containers scaled the distances
+    ' restored there, so each opening grew the details pane; the task grid's was not restored.
+    <Fact>
+    Public Sub SplitterDistancesOutlastTheWindowGrowingAfterLoad()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Global.stt.My.Settings.fProjectSplit2Distance = 100
+        Global.stt.My.Settings.fProjectSplit3Distance = 150
+        Dim f As New fProject
+        f.Show()
+
+        f.Size = New Drawing.Size(1280, 1024)
+        Dim distances As Integer() = {f.SplitContainer2.SplitterDistance, f.SplitContainer3.SplitterDistance}
+        f.Dispose()
+
+        Assert.Equal({100, 150}, distances)
+    End Sub
+
 End Class
