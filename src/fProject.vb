@@ -249,8 +249,8 @@ Public Class fProject
             End If
             If MsgBox("Are you sure you want to delete the project " & Chr(34) & dvProject.Item("name") & Chr(34) & gNL & "This operation cannot be undone", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
-                ' Mono's grid keeps editing a removed row (see SetProject), so the edit ends first.
-                DataGridViewTasks.EndEdit()
+                ' The grid leaves its cell first, as RemoveTask does.
+                DataGridViewTasks.CurrentCell = Nothing
                 ' Rows are removed from the end so the remaining indices stay valid.
                 While ProjecttaskBindingSource.Count > 0
                     ProjecttaskBindingSource.RemoveAt(ProjecttaskBindingSource.Count - 1)
@@ -602,8 +602,9 @@ Public Class fProject
             Return
         End If
 
-        ' Mono's grid keeps editing a removed row (see SetProject), so the edit ends first.
-        DataGridViewTasks.EndEdit()
+        ' The grid leaves its cell first: under Mono it went on editing the next row with the removed
+        ' row's editing control, as fInvoicer2's Remove item found.
+        DataGridViewTasks.CurrentCell = Nothing
         Dim rowProjTask As DataRowView = ProjecttaskBindingSource.Current
         ' Only activity rows passing the binding source's current filter are removed. The loop
         ' runs backwards so indices stay valid.

@@ -13,6 +13,21 @@ Public Class ucDataGridView
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono ends the edit on leaving by removing the editing control, and the grid's container, which
+    ''' still held that control as active, then focused its next control instead of the one clicked:
+    ''' text typed there was lost and a combo picked there was never validated. The clicked control
+    ''' takes the focus back once the change of focus is over.
+    ''' </summary>
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        Dim entered As Control = FindForm()
+        Do While TypeOf entered Is ContainerControl AndAlso CType(entered, ContainerControl).ActiveControl IsNot Nothing
+            entered = CType(entered, ContainerControl).ActiveControl
+        Loop
+        MyBase.OnLeave(e)
+        If Not entered.Focused Then BeginInvoke(Sub() entered.Focus())
+    End Sub
+
     Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
         MyBase.OnColumnAdded(e)
         If TypeOf e.Column Is DataGridViewComboBoxColumn Then e.Column.CellTemplate = New ValueComboBoxCell
@@ -66,14 +81,18 @@ Public Class ucDataGridView
     End Class
 
     ''' <summary>
-    ''' Mono's cell parses an empty text as a number (and fails) where .NET's stores null; Mono also
-    ''' commits a cell that was only entered, so an empty number cell showed its error endlessly.
+    ''' Mono's cell parses an empty text as a number (and fails) where .NET's stores null, and it
+    ''' parses a number without its cell style, so a C2 cell's own currency text failed; Mono also
+    ''' commits a cell that was only entered, so an empty number cell showed its error endlessly and a
+    ''' currency cell at each click.
     ''' </summary>
     Private Class NullTextBoxCell
         Inherits DataGridViewTextBoxCell
 
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
             If String.Empty.Equals(formattedValue) AndAlso ValueType IsNot GetType(String) Then Return DBNull.Value
+            Dim number As Decimal
+            If cellStyle.Format <> "" AndAlso Decimal.TryParse(CStr(formattedValue), Globalization.NumberStyles.Currency, cellStyle.FormatProvider, number) Then Return Convert.ChangeType(number, ValueType)
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
     End Class

@@ -192,24 +192,71 @@ Public Class SetupFormTests
         Assert.Equal(1, tasks)
     End Sub
 
-    ' Issue 15. Removing a task while one of its cells was in edit left Mono's grid editing the
-    ' removed row: the grid's error handler showed "Object reference not set to an instance of an
-    ' object" and the combo box stayed.
+    ' Issues 15 and 19. Removing a task while its rate cell was in edit left Mono's grid editing the
+    ' task that took its place with the removed row's editing control: its rate was emptied at the
+    ' next click and stored as null, which stopped the program at each later start.
     <Fact>
-    Public Sub RemovingATaskInEditEndsTheEdit()
+    Public Sub RemovingATaskInEditChangesNoOtherTask()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Call New SQLiteCommand("insert into project_task (project_task_id, project_id, task_id, round_id, rate_type_id, rate, name, progress) values (2, 1, 1, 'N', 'HR', 20, 'Other', 0)", conn).ExecuteNonQuery()
+        Dim f As New fProject
+        f.Show()
+
+        AnswerMessageBoxes(f, DialogResult.OK)
+        f.DataGridViewTasks.CurrentCell = f.DataGridViewTasks.Rows(0).Cells("RateDataGridViewTextBoxColumn")
+        f.DataGridViewTasks.BeginEdit(False)
+        f.DataGridViewTasks.EditingControl.Text = "77"
+        f.ButtonRemoveTask.PerformClick()
+        f.DataGridViewTasks.EndEdit()
+        Dim editing As Boolean = f.DataGridViewTasks.EditingControl IsNot Nothing
+        Dim rate As Object = f.DsMain.project_task.FindByproject_task_id(2).Item("rate")
+        f.Dispose()
+
+        Assert.False(editing)
+        Assert.Equal(20.0F, rate)
+    End Sub
+
+    ' Issue 19. Leaving a task cell in edit, Mono's grid removed its editing control and the focus
+    ' went to the next control instead of the one clicked: text typed in the description was lost,
+    ' and a status picked was never validated, so the Save button stored the old one.
+    <Fact>
+    Public Sub ClickingOutOfATaskCellInEditFocusesTheClickedControl()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fProject
+        f.Show()
+
+        f.DataGridViewTasks.Select()
+        f.DataGridViewTasks.CurrentCell = f.DataGridViewTasks.Rows(0).Cells("taskName")
+        f.DataGridViewTasks.BeginEdit(False)
+        f.DescTextBox.Select()
+        Application.DoEvents()
+        Dim focused As Boolean = f.DescTextBox.Focused
+        f.Dispose()
+
+        Assert.True(focused)
+    End Sub
+
+    ' Issue 19. Mono's grid commits a cell that was only entered, and could not parse the rate
+    ' column's own currency text: entering and leaving a rate showed "... is not a valid value for
+    ' Single".
+    <Fact>
+    Public Sub RateCellEnteredAndLeftIsCommittedUnchanged()
         Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Dim f As New fProject
         f.Show()
 
         AnswerMessageBoxes(f, DialogResult.OK)
-        f.DataGridViewTasks.CurrentCell = f.DataGridViewTasks.Rows(0).Cells("RoundidDataGridViewTextBoxColumn")
+        f.DataGridViewTasks.CurrentCell = f.DataGridViewTasks.Rows(0).Cells("RateDataGridViewTextBoxColumn")
         f.DataGridViewTasks.BeginEdit(False)
-        f.ButtonRemoveTask.PerformClick()
-        Dim editing As Boolean = f.DataGridViewTasks.EditingControl IsNot Nothing
+        Dim committed As Boolean = f.DataGridViewTasks.EndEdit()
+        Dim rate As Object = f.DsMain.project_task(0).Item("rate")
         f.Dispose()
 
-        Assert.False(editing)
+        Assert.True(committed)
+        Assert.Equal(10.0F, rate)
     End Sub
 
     ' Issue 15. Mono's NumericUpDown took the first change of its text after the dialog set it for
