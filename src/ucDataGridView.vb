@@ -81,18 +81,17 @@ Public Class ucDataGridView
     End Class
 
     ''' <summary>
-    ''' Mono's cell parses an empty text as a number (and fails) where .NET's stores null, and it
-    ''' parses a number without its cell style, so a C2 cell's own currency text failed; Mono also
-    ''' commits a cell that was only entered, so an empty number cell showed its error endlessly and a
-    ''' currency cell at each click.
+    ''' Mono's cell parses an empty text as a number (and fails) where .NET's stores null; Mono also
+    ''' commits a cell that was only entered, so an empty number cell showed its error endlessly, a
+    ''' C2 cell failed on its own currency text and a new task's empty name became null. A text that
+    ''' is still the one shown keeps the cell's value.
     ''' </summary>
     Private Class NullTextBoxCell
         Inherits DataGridViewTextBoxCell
 
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As ComponentModel.TypeConverter, ByVal valueTypeConverter As ComponentModel.TypeConverter) As Object
+            If Equals(formattedValue, GetFormattedValue(Value, RowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, DataGridViewDataErrorContexts.Formatting)) Then Return Value
             If String.Empty.Equals(formattedValue) AndAlso ValueType IsNot GetType(String) Then Return DBNull.Value
-            Dim number As Decimal
-            If cellStyle.Format <> "" AndAlso Decimal.TryParse(CStr(formattedValue), Globalization.NumberStyles.Currency, cellStyle.FormatProvider, number) Then Return Convert.ChangeType(number, ValueType)
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
     End Class
