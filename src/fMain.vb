@@ -4,7 +4,7 @@ Public Class fMain
     Private mComboProjectPrevIndex As Integer = -1
     Private mCanStartTasks As Boolean = True
     Private WithEvents mToolStripComboBoxProject As New ToolStripComboBox
-    Private mIconTrayMenu As New ContextMenuStrip
+    Private WithEvents mIconTrayMenu As New ContextMenuStrip
     Private WithEvents mTimer As New Timer
 
 
@@ -120,6 +120,12 @@ Public Class fMain
         Me.SetProject(Me.ComboBoxProject.SelectedValue)
         Me.ChangeIconMenuProjectSelection(idx)
         Me.mComboProjectPrevIndex = Me.ComboBoxProject.SelectedIndex
+    End Sub
+
+    Private Sub mIconTrayMenu_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles mIconTrayMenu.Closed
+        ' Escape closes the tray menu but, under Mono, leaves the project combo's list open and
+        ' holding the pointer, and the next tray menu then crashed the message loop.
+        Me.mToolStripComboBoxProject.DroppedDown = False
     End Sub
 
     Private Sub ChangeIconMenuProjectSelection(ByVal idx As Integer)
@@ -354,7 +360,15 @@ Public Class fMain
 
 
         If bBackupFailed = False Then
+            ' Under Mono the quit that Exit posts inside an open dialog ends only that dialog's own
+            ' message loop, and the program ran on with no window: once every form has closed it is
+            ' ended as the updater ends it, the settings saved first as a normal end saves them.
+            Dim dialogOpen As Boolean = Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal)
             Application.Exit()
+            If dialogOpen AndAlso Application.OpenForms.Count = 0 Then
+                My.Settings.Save()
+                End
+            End If
         End If
 
     End Sub
