@@ -32,30 +32,16 @@ Public Class MainWindowTests
         f.RunWhenWindowsStartsUpToolStripMenuItem.PerformClick()
         Assert.True(gSystemCheck.RunWhenWindowsStartsUp)
 
-        Dim combo As ToolStripItem = menu.Items.OfType(Of ToolStripComboBox)().Single()
-        f.Dispose()
-        Assert.Null(f.NotifyIconMain.Icon)
-        Assert.True(combo.IsDisposed)
-    End Sub
-
-    ' Job 4 under Mono: Escape closed the tray menu but left its project combo's list open, holding
-    ' the pointer, and the next tray menu then crashed the message loop.
-    <Fact>
-    Public Sub ClosingTheTrayMenuClosesItsProjectList()
-        Dim conn As SQLiteConnection = StartProgram()
-        AddProjectTask(conn)
-        Global.stt.My.MySettings.Default.InitialProject = 1
-        gTaskRunner = New cTaskRunner()
-
-        Dim f As New fMain()
-        f.Show()
-        Dim menu As ContextMenuStrip = f.NotifyIconMain.ContextMenuStrip
+        ' Under Mono, Escape closed the tray menu but left its project list open, holding the
+        ' pointer, and the next tray menu then crashed the message loop.
         Dim combo As ToolStripComboBox = menu.Items.OfType(Of ToolStripComboBox)().Single()
         menu.Show(100, 100)
         combo.DroppedDown = True
         menu.Close(ToolStripDropDownCloseReason.Keyboard)
         Assert.False(combo.DroppedDown)
         f.Dispose()
+        Assert.Null(f.NotifyIconMain.Icon)
+        Assert.True(combo.IsDisposed)
     End Sub
 
 End Class

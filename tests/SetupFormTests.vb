@@ -21,44 +21,31 @@ Public Class SetupFormTests
     End Sub
 
     ' Job 8. Under Mono the grid stored a cleared name as '' after CellValidated had run, so Save
-    ' wrote it without the name prompt.
+    ' wrote it without the name prompt; and Mono's grid commits the row it leaves with no
+    ' DataError, so moving off the blank name to another row threw NoNullAllowedException and lost
+    ' every window.
     <Fact>
     Public Sub BlankCustomerNameIsNotSaved()
-        Dim conn As SQLiteConnection = StartProgram()
-        AddProjectTask(conn)
-        Dim f As New fCustomers
-        f.Show()
-
-        f.DataGridViewCustomers.CurrentCell = f.DataGridViewCustomers.Rows(0).Cells(0)
-        f.DataGridViewCustomers.BeginEdit(True)
-        f.DataGridViewCustomers.EditingControl.Text = ""
-        f.DataGridViewCustomers.EndEdit()
-        UpdaterTests.CloseNextMessageBox()
-        f.ButtonSave.PerformClick()
-        f.Dispose()
-
-        Assert.Equal("Test", New SQLiteCommand("select name from customer", conn).ExecuteScalar())
-    End Sub
-
-    ' Job 8. Mono's grid commits the row it leaves with no DataError, so moving off a blank name
-    ' to another row threw NoNullAllowedException and lost every window.
-    <Fact>
-    Public Sub BlankCustomerNameThenAnotherRowKeepsTheName()
         Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
         Call New SQLiteCommand("insert into customer (cust_id, name, is_active) values (2, 'Other', 1)", conn).ExecuteNonQuery()
         Dim f As New fCustomers
         f.Show()
 
-        f.DataGridViewCustomers.CurrentCell = f.DataGridViewCustomers.Rows(0).Cells(0)
-        f.DataGridViewCustomers.BeginEdit(True)
-        f.DataGridViewCustomers.EditingControl.Text = ""
-        f.DataGridViewCustomers.EndEdit()
+        Dim blank As Action = Sub()
+                                  f.DataGridViewCustomers.CurrentCell = f.DataGridViewCustomers.Rows(0).Cells(0)
+                                  f.DataGridViewCustomers.BeginEdit(True)
+                                  f.DataGridViewCustomers.EditingControl.Text = ""
+                                  f.DataGridViewCustomers.EndEdit()
+                              End Sub
+        blank()
         f.DataGridViewCustomers.CurrentCell = f.DataGridViewCustomers.Rows(1).Cells(0)
+        blank()
+        UpdaterTests.CloseNextMessageBox()
         f.ButtonSave.PerformClick()
         f.Dispose()
 
-        Assert.Equal("Test", New SQLiteCommand("select name from customer where cust_id = 1", conn).ExecuteScalar())
+        Assert.Equal(0L, New SQLiteCommand("select count(*) from customer where ifnull(name, '') = ''", conn).ExecuteScalar())
     End Sub
 
     ' Job 10. Under Mono, Validate is not implemented and the binding cleared the e-mail

@@ -75,9 +75,13 @@ Public Class UpdaterTests
     End Function
 
     Friend Shared Sub CloseNextMessageBox()
+        ' A closer left over from a test whose box never came stops once the next test has its own
+        ' database, or it would answer that test's box.
+        Dim db As String = gDBFile
         Dim closer As New Thread(Sub()
                                      For i = 1 To 200
                                          Thread.Sleep(100)
+                                         If gDBFile <> db Then Return
                                          Try
                                              For Each f As Form In Application.OpenForms
                                                  If f.GetType().Name = "MessageBoxForm" Then
