@@ -11,9 +11,22 @@ Public Class fBase
         If Me.Location.X < 0 Or Me.Location.Y < 0 Then
             Me.Location = New Point(0, 0)
         End If
+        ' Dialogs are reused. Mono's ShowDialog keeps the last use's result, so a close box returned
+        ' it (OK after an earlier OK); .NET starts each showing with None and returns Cancel.
+        Me.DialogResult = DialogResult.None
       
 
     End Sub
+
+    ''' <summary>
+    ''' Raises FormClosing as .NET's Application.Exit does for each open form before it closes any.
+    ''' True when the form cancels.
+    ''' </summary>
+    Friend Function CancelsExit() As Boolean
+        Dim e As New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)
+        Me.OnFormClosing(e)
+        Return e.Cancel
+    End Function
 
     ''' <summary>
     ''' Skips unknown setting names and properties that are already bound, since a second binding

@@ -44,6 +44,7 @@ Public Class fInvoicer2
 
         enableDisableTax1()
         enableDisableTax2()
+        gShowTextBesideArrows(NumericUpDownTax1, NumericUpDownTax2)
         prevCustSelection = 0
         SetToolTip()
 

@@ -345,6 +345,8 @@ Public Class fMain
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
 
+        ' A normal exit ends the running tasks' time, as a dialog, a backup or a patch install does.
+        gTaskRunner.PauseCurrentTasks()
         Dim bBackupFailed As Boolean = False
         ' With auto backup on, a failed silent backup shows the backup form and cancels the exit.
         ' Otherwise a True result from CheckLastBackup also cancels it.
@@ -360,12 +362,15 @@ Public Class fMain
 
 
         If bBackupFailed = False Then
-            ' Under Mono the quit that Exit posts inside an open dialog ends only that dialog's own
-            ' message loop, and the program ran on with no window: once every form has closed it is
-            ' ended as the updater ends it, the settings saved first as a normal end saves them.
-            Dim dialogOpen As Boolean = Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal)
-            Application.Exit()
-            If dialogOpen AndAlso Application.OpenForms.Count = 0 Then
+            ' Under Mono Application.Exit closes the main window before an open dialog can cancel,
+            ' and the quit it posts inside a dialog ends only that dialog's own message loop. So the
+            ' dialogs are asked first, the last opened first: a cancel keeps the program as it was,
+            ' as .NET's exit does; else it is ended as the updater ends it, the settings saved first
+            ' as a normal end saves them.
+            Dim dialogs As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).Reverse.ToList
+            If dialogs.Count = 0 Then
+                Application.Exit()
+            ElseIf Not dialogs.OfType(Of fBase).Any(Function(f) f.CancelsExit) Then
                 My.Settings.Save()
                 End
             End If

@@ -623,8 +623,9 @@ Public Class fProject
         ' row's editing control, as fInvoicer2's Remove item found.
         DataGridViewTasks.CurrentCell = Nothing
         Dim rowProjTask As DataRowView = ProjecttaskBindingSource.Current
-        ' Only activity rows passing the binding source's current filter are removed. The loop
+        ' The filter is set to all of the task's activity, whatever day is selected, and the loop
         ' runs backwards so indices stay valid.
+        ProjectActivityBindingSource.Filter = "project_task_id='" & rowProjTask.Item("project_task_id") & "'"
         For c As Integer = ProjectActivityBindingSource.Count - 1 To 0 Step -1
             ProjectActivityBindingSource.RemoveAt(c)
         Next

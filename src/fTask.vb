@@ -8,6 +8,7 @@ Public Class fTask
         Me.Round_timeTableAdapter.Connection = gGetConn()
         Me.Rate_typeTableAdapter.Connection = gGetConn()
         Me.TaskTableAdapter.Connection = gGetConn()
+        gShowTextBesideArrows(NumericUpDownIdle, NumericUpDownDefaultRate)
 
         ' Lookup tables are filled before tasks so the combos and icons can resolve the ids on the
         ' task rows.

@@ -143,12 +143,13 @@ Module mGlobal
     ''' <summary>
     ''' Mono's DataRowView starts a row edit at once where .NET waits for a value to change, so
     ''' EndEdit leaves rows Modified with their values unchanged. Such rows are accepted again here,
-    ''' before GetChanges decides whether to ask to save.
+    ''' before GetChanges decides whether to ask to save. A text box bound to a NULL writes "" back
+    ''' under Mono, so "" over a NULL counts as unchanged too.
     ''' </summary>
     Public Sub gAcceptUnchangedRows(ByVal table As DataTable)
         For Each r As DataRow In table.Rows
-            If r.RowState = DataRowState.Modified AndAlso _
-                    r.ItemArray.SequenceEqual(table.Columns.Cast(Of DataColumn).Select(Function(c) r(c, DataRowVersion.Original))) Then
+            If r.RowState = DataRowState.Modified AndAlso table.Columns.Cast(Of DataColumn).All(Function(c) _
+                    r(c).Equals(r(c, DataRowVersion.Original)) OrElse (IsDBNull(r(c, DataRowVersion.Original)) AndAlso "".Equals(r(c)))) Then
                 r.AcceptChanges()
             End If
         Next
@@ -173,6 +174,16 @@ Module mGlobal
     Public Sub gTakeShownValue(ByVal box As NumericUpDown)
         Dim shown As Decimal
         If Decimal.TryParse(box.Text, shown) Then box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, shown))
+    End Sub
+
+    ''' <summary>
+    ''' Mono docks a number box's text over its up/down arrows, so right-aligned text was drawn under
+    ''' them. Docked after the arrows, the text takes only the room beside them.
+    ''' </summary>
+    Public Sub gShowTextBesideArrows(ByVal ParamArray boxes() As NumericUpDown)
+        For Each box As NumericUpDown In boxes
+            box.Controls.OfType(Of TextBox).First.BringToFront()
+        Next
     End Sub
 
     Public Sub gRun(ByVal path As String)

@@ -1,4 +1,3 @@
-Imports System.Data.SQLite
 Imports System.Windows.Forms
 Imports Xunit
 Imports stt
@@ -11,13 +10,7 @@ Public Class MainWindowTests
     ' the tray menu's project combo.
     <Fact>
     Public Sub ProjectTaskShowsInThePanelAndTheTrayAndTheTrayIconGoesWithTheWindow()
-        Dim conn As SQLiteConnection = StartProgram()
-        AddProjectTask(conn)
-        Global.stt.My.MySettings.Default.InitialProject = 1
-        gTaskRunner = New cTaskRunner()
-
-        Dim f As New fMain()
-        f.Show()
+        Dim f As fMain = ShowMainWindowWithProjectTask()
         Assert.Equal(1, f.FlowLayoutPanelTasks.Controls.Count)
 
         Dim menu As ContextMenuStrip = f.NotifyIconMain.ContextMenuStrip
@@ -43,5 +36,44 @@ Public Class MainWindowTests
         Assert.Null(f.NotifyIconMain.Icon)
         Assert.True(combo.IsDisposed)
     End Sub
+
+    ' Issue 24. Exit left a running task's activity at its last one-minute save. And under Mono,
+    ' Exit closed the main window and its tray icon before an open dialog's "Save changes?" could
+    ' cancel: Cancel left the dialog alone, and the program ran on with no window once it closed.
+    <Fact>
+    Public Sub ExitEndsRunningTimeAndACancelInAnOpenDialogKeepsTheProgram()
+        Dim f As fMain = ShowMainWindowWithProjectTask()
+        gTaskRunner.StartTask(1)
+        Dim dialog As New fCustomers()
+        Dim running As Boolean = True, kept As Boolean = False
+        ' Exit is clicked inside the dialog's message loop, as the tray menu's Exit is.
+        AddHandler dialog.Shown, Sub(s, e) dialog.BeginInvoke(New MethodInvoker(Sub()
+                                     dialog.DsMain.customer(0).Item("address_city") = "Paris"
+                                     UpdaterTests.CloseNextMessageBox()
+                                     f.ExitToolStripMenuItem.PerformClick()
+                                     running = gTaskRunner.Tasks(1).IsRunning
+                                     kept = Not f.IsDisposed AndAlso f.NotifyIconMain.Icon IsNot Nothing AndAlso dialog.Visible
+                                     dialog.DsMain.customer.RejectChanges()
+                                     dialog.Close()
+                                 End Sub))
+
+        dialog.ShowDialog()
+        f.Dispose()
+
+        Assert.False(running)
+        Assert.True(kept)
+    End Sub
+
+    ''' <summary>
+    ''' The main window of a fresh program whose last project is project 1, with its task 1.
+    ''' </summary>
+    Private Shared Function ShowMainWindowWithProjectTask() As fMain
+        AddProjectTask(StartProgram())
+        Global.stt.My.MySettings.Default.InitialProject = 1
+        gTaskRunner = New cTaskRunner()
+        Dim f As New fMain()
+        f.Show()
+        Return f
+    End Function
 
 End Class

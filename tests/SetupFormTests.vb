@@ -84,6 +84,28 @@ Public Class SetupFormTests
         Assert.Equal(2L, New SQLiteCommand("select count(*) from task", conn).ExecuteScalar())
     End Sub
 
+    ' Issue 25. Mono's text box wrote "" over a task type's NULL description, so closing Task Types
+    ' asked "Save changes?" with nothing changed; and Mono docked the number boxes' text under their
+    ' up/down arrows, so right-aligned numbers were hidden.
+    <Fact>
+    Public Sub TaskTypesShowTheirNumbersAndCloseWithNothingChanged()
+        Dim conn As SQLiteConnection = StartProgram()
+        AddProjectTask(conn)
+        Dim f As New fTask
+        f.Show()
+
+        Dim text As TextBox = f.NumericUpDownIdle.Controls.OfType(Of TextBox).Single()
+        Dim arrows As Control = f.NumericUpDownIdle.Controls.Cast(Of Control).Single(Function(c) c IsNot text)
+        Dim beside As Boolean = text.Right <= arrows.Left
+        AnswerMessageBoxes(f, DialogResult.Cancel)
+        f.Close()
+        Dim closed As Boolean = f.IsDisposed
+        f.Dispose()
+
+        Assert.True(beside)
+        Assert.True(closed)
+    End Sub
+
     ' Job 8. Save read is_active from the removed (deleted) row and failed, so no removal was
     ' ever saved.
     <Fact>
@@ -202,12 +224,14 @@ Public Class SetupFormTests
 
     ' Issues 15 and 19. Removing a task while its rate cell was in edit left Mono's grid editing the
     ' task that took its place with the removed row's editing control: its rate was emptied at the
-    ' next click and stored as null, which stopped the program at each later start.
+    ' next click and stored as null, which stopped the program at each later start. Issue 25: with
+    ' no day selected none of the task's activity was removed, and the next task added took it.
     <Fact>
     Public Sub RemovingATaskInEditChangesNoOtherTask()
         Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
-        Call New SQLiteCommand("insert into project_task (project_task_id, project_id, task_id, round_id, rate_type_id, rate, name, progress) values (2, 1, 1, 'N', 'HR', 20, 'Other', 0)", conn).ExecuteNonQuery()
+        Call New SQLiteCommand("insert into project_task (project_task_id, project_id, task_id, round_id, rate_type_id, rate, name, progress) values (2, 1, 1, 'N', 'HR', 20, 'Other', 0); " & _
+            "insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-05 09:00:00', '2026-01-05 10:00:00'), (1, '2026-01-06 09:00:00', '2026-01-06 09:30:00')", conn).ExecuteNonQuery()
         Dim f As New fProject
         f.Show()
 
@@ -219,10 +243,12 @@ Public Class SetupFormTests
         f.DataGridViewTasks.EndEdit()
         Dim editing As Boolean = f.DataGridViewTasks.EditingControl IsNot Nothing
         Dim rate As Object = f.DsMain.project_task.FindByproject_task_id(2).Item("rate")
+        f.ButtonSaveProoject.PerformClick()
         f.Dispose()
 
         Assert.False(editing)
         Assert.Equal(20.0F, rate)
+        Assert.Equal(0L, New SQLiteCommand("select count(*) from project_activity", conn).ExecuteScalar())
     End Sub
 
     ' Issue 19. Leaving a task cell in edit, Mono's grid removed its editing control and the focus
@@ -268,7 +294,8 @@ Public Class SetupFormTests
     End Sub
 
     ' Issue 15. Mono's NumericUpDown took the first change of its text after the dialog set it for
-    ' its own, so hours typed in one keystroke were stored as none.
+    ' its own, so hours typed in one keystroke were stored as none. Issue 25: the reused dialog
+    ' closed with its close box returned the OK of its last use, and an activity was added.
     <Fact>
     Public Sub HoursTypedInTheActivityDialogAreStored()
         Dim conn As SQLiteConnection = StartProgram()
@@ -285,12 +312,16 @@ Public Class SetupFormTests
 
         f.ButtonAddActivity.PerformClick()
         RemoveHandler dialog.Shown, enter
+        Dim closeBox As EventHandler = Sub(s, e) dialog.BeginInvoke(New MethodInvoker(AddressOf dialog.Close))
+        AddHandler dialog.Load, closeBox
+        f.ButtonAddActivity.PerformClick()
+        RemoveHandler dialog.Load, closeBox
         f.ButtonSaveProoject.PerformClick()
         f.Dispose()
         ' Shown is raised once per form: the next test that opens the dialog gets a new one.
         dialog.Dispose()
 
-        Assert.Equal(7200L, New SQLiteCommand("select strftime('%s', end_dt) - strftime('%s', start_dt) from project_activity", conn).ExecuteScalar())
+        Assert.Equal("7200", New SQLiteCommand("select group_concat(strftime('%s', end_dt) - strftime('%s', start_dt)) from project_activity", conn).ExecuteScalar())
     End Sub
 
     ''' <summary>
