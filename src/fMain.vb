@@ -366,12 +366,16 @@ Public Class fMain
             ' and the quit it posts inside a dialog ends only that dialog's own message loop. So the
             ' dialogs are asked first, the last opened first: a cancel keeps the program as it was,
             ' as .NET's exit does; else it is ended as the updater ends it, the settings saved first
-            ' as a normal end saves them.
+            ' as a normal end saves them, and the forms disposed first as Exit disposes them: left
+            ' to their finalizers, the forms and the tray icon hung or crashed Mono's shutdown.
             Dim dialogs As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).Reverse.ToList
             If dialogs.Count = 0 Then
                 Application.Exit()
             ElseIf Not dialogs.OfType(Of fBase).Any(Function(f) f.CancelsExit) Then
                 My.Settings.Save()
+                For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
+                    f.Dispose()
+                Next
                 End
             End If
         End If

@@ -64,6 +64,35 @@ Public Class MainWindowTests
         Assert.True(kept)
     End Sub
 
+    ' Issue 28. Exit with a dialog open ends the program with End, which left the forms and the
+    ' tray icon to their finalizers: Mono's shutdown then hung for some 40 s or crashed in them.
+    ' End would end the test runner too, so the runner runs this test again in a process of its own.
+    <Fact>
+    Public Sub ExitWithADialogOpenEndsTheProgramAtOnceAndCleanly()
+        If Environment.GetEnvironmentVariable("STT_EXIT_TEST") IsNot Nothing Then
+            Dim f As fMain = ShowMainWindowWithProjectTask()
+            Dim dialog As New fAbout()
+            ' Nothing here runs after End but the process's exit, which tells what End left undisposed.
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Console.WriteLine("Disposed: " & (f.IsDisposed And dialog.IsDisposed))
+            AddHandler dialog.Shown, Sub(s, e) dialog.BeginInvoke(New MethodInvoker(AddressOf f.ExitToolStripMenuItem.PerformClick))
+            dialog.ShowDialog()
+            Exit Sub
+        End If
+        Dim info As New ProcessStartInfo("mono", """" & Environment.GetCommandLineArgs()(0) & """ """ & GetType(MainWindowTests).Assembly.Location & """ -noshadow -method Tests.MainWindowTests.ExitWithADialogOpenEndsTheProgramAtOnceAndCleanly")
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        info.RedirectStandardError = True
+        info.EnvironmentVariables("STT_EXIT_TEST") = "1"
+        Dim child As Process = Process.Start(info)
+        Dim output = child.StandardOutput.ReadToEndAsync(), errors = child.StandardError.ReadToEndAsync()
+        Dim ended As Boolean = child.WaitForExit(20000)
+        If Not ended Then child.Kill()
+
+        Assert.True(ended)
+        Assert.Contains("Disposed: True", output.Result)
+        Assert.DoesNotContain("FATAL", output.Result & errors.Result)
+    End Sub
+
     ''' <summary>
     ''' The main window of a fresh program whose last project is project 1, with its task 1.
     ''' </summary>
