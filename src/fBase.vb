@@ -29,6 +29,13 @@ Public Class fBase
     End Function
 
     ''' <summary>
+    ''' Raises FormClosed as .NET's Application.Exit does for each open form once none cancels.
+    ''' </summary>
+    Friend Sub ClosedOnExit()
+        Me.OnFormClosed(New FormClosedEventArgs(CloseReason.ApplicationExitCall))
+    End Sub
+
+    ''' <summary>
     ''' Skips unknown setting names and properties that are already bound, since a second binding
     ''' for the same property throws.
     ''' </summary>

@@ -351,7 +351,8 @@ Public Class fMain
         ' With auto backup on, a failed silent backup shows the backup form and cancels the exit.
         ' Otherwise a True result from CheckLastBackup also cancels it.
         If fBackup.IsAutoBackup Then
-            fBackup.RetrieveBackupFolder()
+            ' An open Backup window already shows the folder, maybe one chosen since.
+            If Not fBackup.Visible Then fBackup.RetrieveBackupFolder()
             If Not fBackup.RunBackupNoMsg() Then
                 bBackupFailed = True
                 Call fBackup.Show()
@@ -363,20 +364,23 @@ Public Class fMain
 
         If bBackupFailed = False Then
             ' Under Mono Application.Exit closes the main window before an open dialog can cancel,
-            ' and the quit it posts inside a dialog ends only that dialog's own message loop. So the
-            ' dialogs are asked first, the last opened first: a cancel keeps the program as it was,
-            ' as .NET's exit does; else it is ended as the updater ends it, the settings saved first
-            ' as a normal end saves them, and the forms disposed first as Exit disposes them: left
-            ' to their finalizers, the forms and the tray icon hung or crashed Mono's shutdown.
-            Dim dialogs As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).Reverse.ToList
-            If dialogs.Count = 0 Then
-                Application.Exit()
-            ElseIf Not dialogs.OfType(Of fBase).Any(Function(f) f.CancelsExit) Then
+            ' raises no FormClosed, and the quit it posts inside a dialog ends only that dialog's own
+            ' message loop. So the open forms are asked first, the last opened first: a cancel keeps
+            ' the program as it was, as .NET's exit does; else the settings are saved as a normal end
+            ' saves them, and each form is closed as .NET's exit closes it, so the Backup window
+            ' stores its settings, and disposed: left to their finalizers, the forms and the tray
+            ' icon hung or crashed Mono's shutdown. With a dialog open the program is then ended as
+            ' the updater ends it.
+            Dim forms As List(Of Form) = Application.OpenForms.Cast(Of Form).Reverse.ToList
+            Dim inDialog As Boolean = forms.Any(Function(f) f.Modal)
+            If Not forms.OfType(Of fBase).Any(Function(f) f.CancelsExit) Then
                 My.Settings.Save()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
+                For Each f As Form In forms
+                    If TypeOf f Is fBase Then CType(f, fBase).ClosedOnExit()
                     f.Dispose()
                 Next
-                End
+                If inDialog Then End
+                Application.Exit()
             End If
         End If
 

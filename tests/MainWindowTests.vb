@@ -1,3 +1,4 @@
+Imports System.Data.SQLite
 Imports System.Windows.Forms
 Imports Xunit
 Imports stt
@@ -64,17 +65,32 @@ Public Class MainWindowTests
         Assert.True(kept)
     End Sub
 
-    ' Issue 28. Exit with a dialog open ends the program with End, which left the forms and the
-    ' tray icon to their finalizers: Mono's shutdown then hung for some 40 s or crashed in them.
-    ' End would end the test runner too, so the runner runs this test again in a process of its own.
+    ' Issues 28, 31. Exit with a dialog open ends the program with End, which left the forms and the
+    ' tray icon to their finalizers (Mono's shutdown then hung for some 40 s or crashed in them) and
+    ' ran no FormClosed, so the open Backup window's untick and folder were lost. End would end the
+    ' test runner too, so the runner runs this test again in a process of its own.
     <Fact>
     Public Sub ExitWithADialogOpenEndsTheProgramAtOnceAndCleanly()
         If Environment.GetEnvironmentVariable("STT_EXIT_TEST") IsNot Nothing Then
             Dim f As fMain = ShowMainWindowWithProjectTask()
-            Dim dialog As New fAbout()
+            Dim chosen As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+            Dim cmd As New SQLiteCommand("update app_config set backup_auto = 1, backup_folder = @folder", gGetConn)
+            cmd.Parameters.Add(New SQLiteParameter("@folder", IO.Path.GetTempPath()))
+            cmd.ExecuteNonQuery()
+            Dim dialog As fBackup = Global.stt.My.MyProject.Forms.fBackup
             ' Nothing here runs after End but the process's exit, which tells what End left undisposed.
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Console.WriteLine("Disposed: " & (f.IsDisposed And dialog.IsDisposed))
-            AddHandler dialog.Shown, Sub(s, e) dialog.BeginInvoke(New MethodInvoker(AddressOf f.ExitToolStripMenuItem.PerformClick))
+            AddHandler AppDomain.CurrentDomain.ProcessExit,
+                Sub()
+                    Dim stored As SQLiteDataReader = New SQLiteCommand("select backup_auto, backup_folder from app_config", gGetConn).ExecuteReader()
+                    stored.Read()
+                    Console.WriteLine("Disposed: " & (f.IsDisposed And dialog.IsDisposed) & ", stored: " & (stored(0) = 0 And stored(1) = chosen))
+                End Sub
+            AddHandler dialog.Shown,
+                Sub(s, e)
+                    dialog.CheckBoxAutoBackup.Checked = False
+                    dialog.TextBoxTargetFolder.Text = chosen
+                    dialog.BeginInvoke(New MethodInvoker(AddressOf f.ExitToolStripMenuItem.PerformClick))
+                End Sub
             dialog.ShowDialog()
             Exit Sub
         End If
@@ -89,7 +105,7 @@ Public Class MainWindowTests
         If Not ended Then child.Kill()
 
         Assert.True(ended)
-        Assert.Contains("Disposed: True", output.Result)
+        Assert.Contains("Disposed: True, stored: True", output.Result)
         Assert.DoesNotContain("FATAL", output.Result & errors.Result)
     End Sub
 
