@@ -62,8 +62,8 @@ Public Class fBackup
                       "It is recomended to make backups to an external media once a week.", _
                 MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                 ' This returns True when the user agreed to open the dialog, whether or not a
-                ' backup was then made.
-                Me.ShowDialog()
+                ' backup was then made. A Backup window already shown is brought to the front instead.
+                If Me.Visible Then Me.Activate() Else Me.ShowDialog()
                 result = True
             End If
         End If

@@ -1,3 +1,4 @@
+Imports System.Data.SQLite
 Imports System.IO
 Imports Xunit
 Imports stt
@@ -18,6 +19,24 @@ Public Class BackupTests
         Assert.Single(Directory.GetFiles(folder, "STTBKP_*.BKP"))
         Assert.False(f.CheckLastBackup())
         f.Dispose()
+    End Sub
+
+    ' Issue 34. Yes to the 30-day reminder of an exit with the Backup window open showed that window
+    ' again, which threw and left the program running with no window. The exit is cancelled and the
+    ' open window stays.
+    <Fact>
+    Public Sub TheReminderKeepsAnOpenBackupWindow()
+        Call New SQLiteCommand("update app_config set last_backup_dt = null", StartProgram()).ExecuteNonQuery()
+        gTaskRunner = New cTaskRunner()
+        Dim f As New fBackup()
+        f.Show()
+        SetupFormTests.AnswerMessageBoxes(f, Windows.Forms.DialogResult.Yes)
+        Dim cancels As Boolean = f.CheckLastBackup()
+        Dim shown As Boolean = f.Visible
+        f.Dispose()
+
+        Assert.True(cancels)
+        Assert.True(shown)
     End Sub
 
 End Class

@@ -328,7 +328,7 @@ Public Class SetupFormTests
     ''' Answers each message box shown while the form is open, on the program's thread as soon as
     ''' the box waits, before any other test's closer can close it.
     ''' </summary>
-    Private Shared Sub AnswerMessageBoxes(ByVal owner As Form, ByVal answer As DialogResult)
+    Friend Shared Sub AnswerMessageBoxes(ByVal owner As Form, ByVal answer As DialogResult)
         Dim handler As EventHandler = Nothing
         handler = Sub(s, e)
                       If owner.IsDisposed Then
