@@ -18,8 +18,11 @@ Public Class cImageManger
         End If
 
         oMs.Write(data, 0, data.Length)
+        oMs.Position = 0
 
-        ByteToImage = New Bitmap(oMs)
+        Using bmpTmp As New Bitmap(oMs)
+            ByteToImage = New Bitmap(bmpTmp)
+        End Using
         oMs.Dispose()
     End Function
 
@@ -53,7 +56,9 @@ Public Class cImageManger
                     Throw New Exception("File extension not supported")
             End Select
 
-            oBitmap = New Bitmap(Image.FromFile(filePath))
+            Using imgSrc As Image = Image.FromFile(filePath)
+                oBitmap = New Bitmap(imgSrc)
+            End Using
 
             'Resize Bitmap
             i = CInt(IIf(oBitmap.Height >= oBitmap.Width, oBitmap.Height, oBitmap.Width))
@@ -103,40 +108,44 @@ Public Class cImageManger
         Dim numFiles As Integer = 0
         Dim cName As String
         Dim cId As Integer
-        For Each aFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchTopLevelOnly, "*.png")
-            numFiles += 1
-            cName = My.Computer.FileSystem.GetName(aFile)
-            ' For example, "page_next_48.png" becomes "pagenext".
-            cName = cName.Replace("_48", "")
-            cName = cName.Replace(".png", "")
-            cName = cName.Replace("_", "")
-            cId = numFiles
+        Try
+            For Each aFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchTopLevelOnly, "*.png")
+                numFiles += 1
+                cName = My.Computer.FileSystem.GetName(aFile)
+                ' For example, "page_next_48.png" becomes "pagenext".
+                cName = cName.Replace("_48", "")
+                cName = cName.Replace(".png", "")
+                cName = cName.Replace("_", "")
+                cId = numFiles
 
-            Select Case cName.ToLower
-                Case "page"
-                    cName = "open"
-                    cId = 1000
-                Case "pagenext"
-                    cName = "delivered"
-                    cId = 1001
-                Case "pageedit"
-                    cName = "billed"
-                    cId = 1002
-                Case "pagesearch"
-                    cName = "paid"
-                    cId = 1003
-                Case "pageaccept"
-                    cName = "closed"
-                    cId = 1004
-            End Select
+                Select Case cName.ToLower
+                    Case "page"
+                        cName = "open"
+                        cId = 1000
+                    Case "pagenext"
+                        cName = "delivered"
+                        cId = 1001
+                    Case "pageedit"
+                        cName = "billed"
+                        cId = 1002
+                    Case "pagesearch"
+                        cName = "paid"
+                        cId = 1003
+                    Case "pageaccept"
+                        cName = "closed"
+                        cId = 1004
+                End Select
 
-            cmd.Parameters.Add(New SQLite.SQLiteParameter("@iconId", cId))
-            cmd.Parameters.Add(New SQLite.SQLiteParameter("@name", cName))
-            cmd.Parameters.Add(New SQLite.SQLiteParameter("@icon", ImageToByte(aFile, 48)))
+                cmd.Parameters.Clear()
+                cmd.Parameters.Add(New SQLite.SQLiteParameter("@iconId", cId))
+                cmd.Parameters.Add(New SQLite.SQLiteParameter("@name", cName))
+                cmd.Parameters.Add(New SQLite.SQLiteParameter("@icon", ImageToByte(aFile, 48)))
 
-            cmd.ExecuteNonQuery()
-        Next
-        cmd.Dispose()
+                cmd.ExecuteNonQuery()
+            Next
+        Finally
+            cmd.Dispose()
+        End Try
 
     End Sub
 
