@@ -264,7 +264,7 @@ Public Class cTask
         If Me.IsRunning = True Then
             ' The current row is excluded above, so the live interval is counted only once here.
             spanSeconds += (Now() - StartPoint).TotalSeconds
-        Else
+        ElseIf EndPoint.Date = gGetNow().Date Then
             spanSeconds += (EndPoint - StartPoint).TotalSeconds
         End If
 
@@ -460,7 +460,7 @@ Public Class cTask
             startDt = dr.GetDateTime(1)
             endDt = dr.GetDateTime(2)
 
-            ' Only one split is made per call, and only DayOfYear is compared.
+            ' Only DayOfYear is compared. A row that spans more days is split again below.
             If startDt.DayOfYear <> endDt.DayOfYear Then
                 'have to split
                 Dim endDtPrevDay, startDtNextDay As Date
@@ -476,9 +476,10 @@ Public Class cTask
                 mCMDUpdateProjectActivity.ExecuteNonQuery()
 
 
-                ' Midnight of the end day. The interval 23:59:59–00:00:00 is not covered by either
-                ' row.
+                ' Midnight after the start day, or of the end day if that is earlier. The interval
+                ' 23:59:59–00:00:00 is not covered by either row.
                 startDtNextDay = New Date(endDt.Year, endDt.Month, endDt.Day)
+                If startDtNextDay > tmpDt.AddDays(1) Then startDtNextDay = tmpDt.AddDays(1)
                 'insert next time
                 mCMDAddProjectActivity.Parameters.Clear()
                 mCMDAddProjectActivity.Parameters.Add(New SQLiteParameter("@projectTaskId", dr("project_task_id")))
@@ -496,6 +497,11 @@ Public Class cTask
             End If
         End If
         dr.Close()
+
+        ' A row that still spans further days is split again.
+        If startDt.Date.AddDays(1) < endDt.Date Then
+            SplitCheck(activityId)
+        End If
 
     End Sub
 
@@ -710,8 +716,8 @@ Public Class cTask
 
         mCMDLoadTask = New SQLiteCommand(sqlStr, gGetConn)
 
-        ' "Old" means the row's end date differs from SQLite's date('now'), which is evaluated in
-        ' UTC.
+        ' "Old" means the row's end date differs from SQLite's date('now', 'localtime'), the local
+        ' date.
         sqlStr = "select " & _
                     " SUM(strftime('%s', end_dt) - strftime('%s', start_dt)) AS TimeSpanSeconds, project_task_id, strftime('%Y-%m-%d', start_dt) AS day " & _
                     " ,project_activity.start_dt ,project_activity.end_dt" & _
@@ -719,7 +725,7 @@ Public Class cTask
                     " project_activity " & _
                 " where " & _
                     "     project_activity.project_task_id = @projectTaskId " & _
-                    " and date(project_activity.end_dt) <> date('now') " & _
+                    " and date(project_activity.end_dt) <> date('now', 'localtime') " & _
                 " GROUP BY   " & _
                     " strftime('%Y-%m-%d', start_dt), project_task_id " & _
                 " order by  " & _
@@ -757,7 +763,7 @@ Public Class cTask
                 " where " & _
                     "     project_activity.project_task_id = @projectTaskId " & _
                     " and activity_id <> @actId " & _
-                    " and date(project_activity.end_dt) = date('now') " & _
+                    " and date(project_activity.end_dt) = date('now', 'localtime') " & _
                 " GROUP BY   " & _
                     " strftime('%Y-%m-%d', start_dt), project_task_id " & _
                 " order by  " & _
