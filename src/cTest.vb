@@ -39,6 +39,7 @@ Public Class LoadInicialIcons
             ' other extensions stay in the name.
             name = name.Replace("_48", "")
             name = name.Replace(".png", "")
+            cmd.Parameters.Clear()
             cmd.Parameters.Add(New SQLite.SQLiteParameter("@name", name))
             cmd.Parameters.Add(New SQLite.SQLiteParameter("@icon", cImageManger.ImageToByte(sFile, 48)))
             cmd.ExecuteNonQuery()
