@@ -73,6 +73,8 @@ Public Class cUpdater
 
         Catch ex As Exception
 
+            Return False
+
         Finally
 
         End Try
@@ -85,6 +87,8 @@ Public Class cUpdater
     ''' runPatch command will start it
     ''' </summary>
     Private Shared Sub DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+        If e.Error IsNot Nothing OrElse e.Cancelled Then Exit Sub
 
         IO.File.WriteAllText(mInstallInfoFile, fileDownloaded)
 
@@ -195,20 +199,22 @@ Public Class cUpdater
             Dim reqBody As Byte() = System.Text.Encoding.UTF8.GetBytes(params)
             request.ContentLength = reqBody.Length
 
-            Dim reqStream As Stream = request.GetRequestStream()
+            Using reqStream As Stream = request.GetRequestStream()
 
-            '' Send the request
-            reqStream.Write(reqBody, 0, reqBody.Length)
-            reqStream.Close()
+                '' Send the request
+                reqStream.Write(reqBody, 0, reqBody.Length)
+                reqStream.Close()
+            End Using
 
             '' Retrieve the response
-            Dim resp As WebResponse = request.GetResponse()
-            Dim respStream As Stream = resp.GetResponseStream()
-            Dim reader As New StreamReader(respStream, System.Text.Encoding.UTF8)
-            Results = reader.ReadToEnd()
-            resp.Close()
+            Using resp As WebResponse = request.GetResponse()
+                Dim respStream As Stream = resp.GetResponseStream()
+                Using reader As New StreamReader(respStream, System.Text.Encoding.UTF8)
+                    Results = reader.ReadToEnd()
+                End Using
+                resp.Close()
+            End Using
 
-        Catch ex As Exception
         Finally
             w.Dispose()
         End Try
@@ -282,7 +288,7 @@ Public Class cUpdater
 
 
         Dim q1 As String = "?s=" & serial
-        Dim q2 As String = "&c=" & comments
+        Dim q2 As String = "&c=" & Uri.EscapeDataString(comments)
         params = q1 & q2
 
         Try
