@@ -155,7 +155,7 @@ Namespace dsMainTableAdapters
                 "_invoice_items], [trans_inv_invoice_qty], [trans_inv_invoice_unit_price], [trans"& _ 
                 "_inv_invoice_amount], [trans_inv_invoice_subtotal], [trans_inv_invoice_total], ["& _ 
                 "trans_inv_invoice_notes], [trans_inv_invoice_page], [trans_inv_invoice_pageof], "& _ 
-                "[trans_inv_invoice_bill_to]) VALUES (@configId, @last_backup_dt, @installation_d"& _ 
+                "[trans_inv_invoice_bill_to], [trans_inv_invoice_days], [trans_inv_invoice_due_receipt]) VALUES (@configId, @last_backup_dt, @installation_d"& _ 
                 "t, @timezone, @last_run_dt, @last_internet_conn_dt, @dbversion, @user_company, @"& _ 
                 "user_profession, @user_name, @user_address_line1, @user_address_line2, @user_add"& _ 
                 "ress_city, @user_address_zipcode, @user_address_state_province, @user_address_co"& _ 
@@ -164,7 +164,7 @@ Namespace dsMainTableAdapters
                 " @trans_inv_invoice_po, @trans_inv_invoice_terms, @trans_inv_invoice_items, @tran"& _ 
                 "s_inv_invoice_qty, @trans_inv_invoice_unit_price, @trans_inv_invoice_amount, @tr"& _ 
                 "ans_inv_invoice_subtotal, @trans_inv_invoice_total, @trans_inv_invoice_notes, @t"& _ 
-                "rans_inv_invoice_page, @trans_inv_invoice_pageof, @trans_inv_invoice_bill_to)"
+                "rans_inv_invoice_page, @trans_inv_invoice_pageof, @trans_inv_invoice_bill_to, @trans_inv_invoice_days, @trans_inv_invoice_due_receipt)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@configId"
@@ -358,6 +358,16 @@ Namespace dsMainTableAdapters
             param.ParameterName = "@trans_inv_invoice_bill_to"
             param.DbType = Global.System.Data.DbType.String
             param.SourceColumn = "trans_inv_invoice_bill_to"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@trans_inv_invoice_days"
+            param.DbType = Global.System.Data.DbType.String
+            param.SourceColumn = "trans_inv_invoice_days"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@trans_inv_invoice_due_receipt"
+            param.DbType = Global.System.Data.DbType.String
+            param.SourceColumn = "trans_inv_invoice_due_receipt"
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
