@@ -121,9 +121,9 @@ Namespace dsMainTableAdapters
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO task"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      (task_id, icon_id, name, [d"& _ 
                 "esc], default_rate, default_rate_type_id, default_round_id, is_active, stop_if_"& _ 
-                "idle_min, order_nr)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES     (@tas"& _ 
+                "idle_min, order_nr, auto_resume_from_idle)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES     (@tas"& _ 
                 "k_id, @icon_id, @name, @desc, @default_rate, @default_rate_type_id, @default_rou"& _ 
-                "nd_id, @is_active, @stop_if_idle_min, @order_nr)"
+                "nd_id, @is_active, @stop_if_idle_min, @order_nr, @auto_resume_from_idle)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SQLite.SQLiteParameter()
             param.ParameterName = "@task_id"
@@ -190,6 +190,12 @@ Namespace dsMainTableAdapters
             param.DbType = Global.System.Data.DbType.Int64
             param.Size = 8
             param.SourceColumn = "order_nr"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@auto_resume_from_idle"
+            param.DbType = Global.System.Data.DbType.[Object]
+            param.Size = 1024
+            param.SourceColumn = "auto_resume_from_idle"
             Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
