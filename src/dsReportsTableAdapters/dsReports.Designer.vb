@@ -333,13 +333,14 @@ Namespace dsReportsTableAdapters
                 "                            GROUP BY strftime('%Y-%m-%d', start_dt), project_task_id) time_sum_1 ON "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      project_task_1.project_task_id = time_sum_1.project_task_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                          (SELECT     SUM(strftime('%s', end_dt) - strftime('%s', start_dt)) AS TotalTimeSpanSeconds, project_task_id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                            FROM          project_activity project_activity_1) total_time_sum ON project_task_1.project_task_id = total_time_sum.project_task_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                            FROM          project_activity project_activity_1"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                            GROUP BY project_task_id) total_time_sum ON project_task_1.project_task_id = total_time_sum.project_task_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      project project_1 ON project_task_1.project_id = project_1.project_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      customer customer_1 ON project_1.cust_id = customer_1.cust_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      task task_1 ON project_task_1.task_id = task_1.task_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      round_time round_time_1 ON project_task_1.round_id = round_time_1.round_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      rate_type rate_type_1 ON project_task_1.rate_type_id = rate_type_1.rate_type_id INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                      tmp_invoice tmp_invoice_1 ON project_task_1.project_task_id = tmp_invoice.project_task_id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                      tmp_invoice tmp_invoice_1 ON project_task_1.project_task_id = tmp_invoice_1.project_task_id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE     (project_task_1.rate_type_id = 'FX')"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY cust_name, proj_name, project_task.project_task_id"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
