@@ -8,9 +8,9 @@ Public Class fBackup
     Private Const mBackupFileNamePostfix As String = ".BKP"
     ''' <summary>
     ''' The name is fixed when the form is created, so the date comes from that moment. Month and
-    ''' day are not zero-padded: 7 March 2024 gives "STTBKP_202437.BKP".
+    ''' day are zero-padded: 7 March 2024 gives "STTBKP_20240307.BKP".
     ''' </summary>
-    Private mBackupFileName As String = mBackupFileNamePrefix & Now.Year.ToString & Now.Month.ToString & Now.Day.ToString & mBackupFileNamePostfix
+    Private mBackupFileName As String = mBackupFileNamePrefix & Now.ToString("yyyyMMdd") & mBackupFileNamePostfix
 
     Private Sub fBackup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FolderBrowserDialogTarget.Description = "Please, select the folder where the backup file will be stored"
@@ -136,6 +136,7 @@ Public Class fBackup
                 MsgBox("Backup file successfully created!", MsgBoxStyle.Information)
             End If
         Catch ex As Exception
+            If conn.State <> ConnectionState.Open Then conn.Open()
             MsgBox("Backup file could not be created." & gNL & "Error:" & ex.Message, MsgBoxStyle.Critical)
             Return False
         End Try
@@ -217,9 +218,15 @@ Public Class fBackup
         ' The last two characters are replaced: "stt.db" becomes "stt.bk1". Any earlier snapshot
         ' with that name is overwritten.
         Dim tmpFilename As String = gDBFile.Substring(0, gDBFile.Length - 2) & "bk1"
-        ' This snapshot of the current database is taken outside the Try. The Catch below copies
-        ' it back if the restore copy or the reopen fails.
-        File.Copy(gDBFile, tmpFilename, True)
+        ' This snapshot of the current database is taken before the restore copy. The Catch below
+        ' copies it back if the restore copy or the reopen fails.
+        Try
+            File.Copy(gDBFile, tmpFilename, True)
+        Catch ex As Exception
+            conn.Open()
+            MsgBox("Backup could not be restored", MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
 
         Try
             File.Copy(sourceFile, gDBFile, True)
@@ -237,6 +244,7 @@ Public Class fBackup
                     dbCheck.updateChangesToLastVersion()
                 End If
             Catch ex As Exception
+                MsgBox("The restored database could not be updated to the current version." & gNL & "Error:" & ex.Message, MsgBoxStyle.Critical)
             End Try
             cmd.Dispose()
         Catch ex As Exception
