@@ -99,7 +99,15 @@ Public Class fImagePicker
     Private Sub ButtonRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRemove.Click
         Me.RemoveCurrentImage()
         ' Runs even when removal was refused. Update then has no changed rows to send.
-        save()
+        Try
+            save()
+        Catch ex As Exception
+            For Each r As DataRow In fTask.DsMain.icon.Select("", "", DataViewRowState.Deleted)
+                r.RejectChanges()
+            Next
+            LoadImages()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+        End Try
     End Sub
     Private Sub RemoveCurrentImage()
         If Me.ListViewIcons.SelectedItems.Count = 0 Then
