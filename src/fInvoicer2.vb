@@ -232,8 +232,8 @@ Public Class fInvoicer2
             Exit Sub
         End If
 
-        'validate the activity is not linked to the invoice already
-        If isNewInvoice And InvoicedetailBindingSource.Find("ref_project_task_id", mSelectedTask.Task.ProjectTaskId) > -1 Then
+        'validate the activity is not linked to an unsaved line of the invoice already
+        If DsMain.invoice_detail.Select("ref_project_task_id = " & mSelectedTask.Task.ProjectTaskId, "", DataViewRowState.Added).Length > 0 Then
             MsgBox("The selected activity is already linked to the invoice." & gNL & "Please, select another activity from the list", _
                 MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
             Exit Sub
@@ -669,11 +669,11 @@ Public Class fInvoicer2
             'if we're adding existing tasks, let's update the task as billed
             refTaskId = CType(gIfDBNull(drv("ref_project_task_id"), Nothing), Long)
             ' Not binds looser than "=", so this test is simply refTaskId <> 0.
-            If Not refTaskId = Nothing = True Then
+            If Not refTaskId = Nothing = True AndAlso drv.Row.RowState = DataRowState.Added Then
                 'Ok we're attaching an existing task to this line detail. 
                 'This operation should flag all the tasks linked as invoiced 
                 detailId = CType(drv("invoice_detail_id"), Long)
-                ' Runs for every linked line on every save, not only newly added ones.
+                ' Runs only for the lines added since the last save.
                 refFromDt = CDate(drv("ref_from_dt"))
                 refToDt = CDate(drv("ref_to_dt"))
                 'set the task as billed in the database
@@ -912,12 +912,12 @@ Public Class fInvoicer2
 
         mCMDGetProjects = New SQLiteCommand(stmt, gGetConn())
 
-        ' Links every activity row of the task whose end date lies in the range (any date when
-        ' @fromDt is null) to the detail line.
+        ' Links every not yet invoiced activity row of the task whose end date lies in the range
+        ' (any date when @fromDt is null) to the detail line.
         stmt = " update project_activity " + _
             " set invoice_detail_id = @invoiceDetailId " + _
             " where " + _
-            "   project_task_id = @projecTaskId and ( " + _
+            "   project_task_id = @projecTaskId and invoice_detail_id is null and ( " + _
             "       date(project_activity.end_dt) between date(@fromDt) and date(@toDt) " + _
             "      or " + _
             "       @fromDt is null " + _
@@ -937,8 +937,9 @@ Public Class fInvoicer2
         mCMDGetInvoiceByNr = New SQLiteCommand(stmt, gGetConn())
 
 
-        ' No WHERE clause, so every app_config row gets the number.
-        stmt = "update app_config set last_invoice_nr = @invoiceNr"
+        ' Every app_config row holding a lower (or no) number gets the number.
+        stmt = "update app_config set last_invoice_nr = @invoiceNr " + _
+            " where coalesce(cast(last_invoice_nr as integer), 0) < cast(@invoiceNr as integer)"
         mCMDUpdateLastInvoiceNr = New SQLiteCommand(stmt, gGetConn())
 
         stmt = "select count(activity_id) from project_activity " + _
