@@ -9,9 +9,10 @@ Public Class fMain
 
 
     Private Sub fMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Only Application.Exit really closes the main form. The close box and other close reasons
-        ' minimize it instead, which hides it to the tray through the Resize handler.
-        If e.CloseReason <> CloseReason.ApplicationExitCall Then
+        ' Only Application.Exit and Windows shutdown or logoff really close the main form. The close
+        ' box and other close reasons minimize it instead, which hides it to the tray through the
+        ' Resize handler.
+        If e.CloseReason <> CloseReason.ApplicationExitCall AndAlso e.CloseReason <> CloseReason.WindowsShutDown Then
             Me.WindowState = FormWindowState.Minimized
             e.Cancel = True
         End If
@@ -140,13 +141,16 @@ Public Class fMain
 
         ' Panels are cleared before the lookup, so a missing or deleted project leaves an empty
         ' task list.
+        For i As Integer = Me.FlowLayoutPanelTasks.Controls.Count - 1 To 0 Step -1
+            Me.FlowLayoutPanelTasks.Controls(i).Dispose()
+        Next
         Me.FlowLayoutPanelTasks.Controls.Clear()
+        Me.mSelectedPanel = Nothing
 
         If Me.DsMain.project.FindByproject_id(projectId) Is Nothing Then ' or deleted
+            Me.SetPicturePlayButton()
             Exit Sub
         End If
-
-        Me.mSelectedPanel = Nothing
         gTaskRunner.LoadProjectTasks(projectId)
 
         Dim task As cTask
