@@ -71,9 +71,13 @@ Public Class fTask
         ' These ids must exist in rate_type and round_time, or the bound combos show no selection.
         rowView.Item("default_rate_type_id") = "HR"
         rowView.Item("default_round_id") = "N"
-        ' AddNew has already put the new row in the list, so Count includes it: with 3 existing
-        ' rows the new one gets 4 and sorts last.
-        rowView.Item("order_nr") = TaskBindingSource.Count
+        ' The new row gets one more than the highest order number in the list: with existing
+        ' rows numbered 1 to 3 the new one gets 4 and sorts last.
+        Dim maxOrder As Integer = 0
+        For Each rv As DataRowView In TaskBindingSource.List
+            If Not rv Is rowView AndAlso Not IsDBNull(rv.Item("order_nr")) Then maxOrder = Math.Max(maxOrder, CInt(rv.Item("order_nr")))
+        Next
+        rowView.Item("order_nr") = maxOrder + 1
         rowView.Item("icon_id") = rowTemplateTask.Item("icon_id")
         rowView.Item("icon") = CType(rowTemplateTask.Item("icon"), Byte())
         Me.IconPictureBox.Image = cImageManger.ByteToImage(rowTemplateTask.Item("icon"))
@@ -144,6 +148,7 @@ Public Class fTask
                 End If
             End If
         Catch ex As Exception
+            MsgBox("The image could not be changed." & gNL & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub TaskBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaskBindingSource.CurrentChanged
