@@ -10,7 +10,7 @@ Module mGlobal
     Private WithEvents gConnection As SQLiteConnection
     Public gSystemCheck As cSystemCheck
     Public gLicense As cLicense
-    Public gNL As String = vbLf & vbCr
+    Public gNL As String = vbCr & vbLf
     Public gConfgId As Integer = 1
 
 
