@@ -36,6 +36,20 @@ Public Class InvoicerTests
         f.Close()
         Assert.Equal(0L, New SQLiteCommand("select count(*) from invoice", conn).ExecuteScalar())
         Assert.Equal(0L, New SQLiteCommand("select count(*) from project_activity where invoice_detail_id is not null", conn).ExecuteScalar())
+
+        ' A later line of the same task links only the activity that no line has yet.
+        f = New fInvoicer2
+        f.Show()
+        For Each day As String In {"2026-01-06", "2026-01-07"}
+            f.ButtonShowActivity.PerformClick()
+            f.TaskClicked(CType(f.FlowLayoutPanelTasks.Controls(0), ucTaskPanel))
+            f.ButtonAddActivty.PerformClick()
+            UpdaterTests.CloseNextMessageBox()
+            f.ButtonSave.PerformClick()
+            Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '" & day & " 09:00:00', '" & day & " 10:00:00')", conn).ExecuteNonQuery()
+        Next
+        f.Close()
+        Assert.Equal(2L, New SQLiteCommand("select count(distinct invoice_detail_id) from project_activity", conn).ExecuteScalar())
     End Sub
 
     ' Job 14: an empty line, a linked line and an empty line give three grid rows; removing the

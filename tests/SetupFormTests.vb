@@ -82,6 +82,7 @@ Public Class SetupFormTests
         f.Dispose()
 
         Assert.Equal(2L, New SQLiteCommand("select count(*) from task", conn).ExecuteScalar())
+        Assert.Equal(1L, New SQLiteCommand("select count(*) from task where auto_resume_from_idle = 1", conn).ExecuteScalar())
     End Sub
 
     ' Issue 25. Mono's text box wrote "" over a task type's NULL description, so closing Task Types
