@@ -5,7 +5,7 @@ Imports stt
 
 Public Class BackupTests
 
-    ' Job 17: the backup of the exit copies the database into the chosen folder and stamps the
+    ' The backup of the exit copies the database into the chosen folder and stamps the
     ' date, so the 30-day reminder stays quiet.
     <Fact>
     Public Sub BackupCopiesTheDatabaseAndStopsTheReminder()
@@ -21,7 +21,7 @@ Public Class BackupTests
         f.Dispose()
     End Sub
 
-    ' Issue 34. Yes to the 30-day reminder of an exit with the Backup window open showed that window
+    ' Yes to the 30-day reminder of an exit with the Backup window open showed that window
     ' again, which threw and left the program running with no window. The exit is cancelled and the
     ' open window stays.
     <Fact>

@@ -97,7 +97,7 @@ Public Class ControlTests
     ''' <summary>
     ''' A designer control or component, which the designer declares Friend.
     ''' </summary>
-    ' Jobs 8, 9, 14. Mono's check box cell matched only Boolean values: the projects' Done (100 over
+    ' Mono's check box cell matched only Boolean values: the projects' Done (100 over
     ' progress) showed unticked and stored 1, the customers' Active ("1") and the invoice's Linked
     ' Item (a task id) never showed ticked. ucDataGridView's cell maps them as .NET's does.
     <Fact>
@@ -128,7 +128,7 @@ Public Class ControlTests
         Assert.Equal(True, after)
     End Sub
 
-    ' Job 6. Mono's NumericUpDown took the first change of its text after it had set the text
+    ' Mono's NumericUpDown took the first change of its text after it had set the text
     ' itself for its own, so an idle time typed in one keystroke was lost when the box was left.
     <Fact>
     Public Sub IdleMinutesTypedInOneKeystrokeAreStored()

@@ -14,7 +14,7 @@ Public Class DatasetTests
         Return table.Rows.Cast(Of DataRow)().Sum(Function(r) CDbl(r(column)))
     End Function
 
-    ' Jobs 11 and 12: the report tables sum the logged time per task, rounded per day, and price it.
+    ' The report tables sum the logged time per task, rounded per day, and price it.
     <Fact>
     Public Sub ReportAdapters_FillTheReportTablesWithTheSumsOfTheActivity()
         Dim db = StartProgram()
@@ -61,7 +61,7 @@ Public Class DatasetTests
         Assert.Equal({-1L, 1L, 5L}, ds.ProjectStatus.Rows.Cast(Of DataRow)().Select(Function(r) CLng(r("status_id"))).OrderBy(Function(id) id).ToArray())
     End Sub
 
-    ' Jobs 8 and 9: the customer and project adapters write new and edited rows back.
+    ' The customer and project adapters write new and edited rows back.
     <Fact>
     Public Sub Update_WritesACustomerAndAProjectBack()
         Dim db = StartProgram()

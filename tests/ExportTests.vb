@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class ExportTests
 
-    ' Job 13: the export window starts on "(All)" customers; the CSV has a line per day and task.
+    ' The export window starts on "(All)" customers; the CSV has a line per day and task.
     <Fact>
     Public Sub ExportActivity_WritesALinePerDayAndTask()
         AddActivity(StartProgram())
@@ -24,7 +24,7 @@ Public Class ExportTests
         Assert.Contains(",2,Globex,2,App,2,Design: Backend,", lines(2))
     End Sub
 
-    ' Job 15: find by customer and dates, export the list, and open the found invoice in the invoicer.
+    ' Find by customer and dates, export the list, and open the found invoice in the invoicer.
     ' The list names the customer (Mono's plain combo box cell showed its id).
     <Fact>
     Public Sub FindInvoice_ExportsTheFoundInvoiceAndTheInvoicerShowsIt()
@@ -61,7 +61,7 @@ Public Class ExportTests
         Assert.Equal("Acme", customer)
     End Sub
 
-    ' Job 13: the first customer picked is the one exported. The "(All)" row was left uncommitted,
+    ' The first customer picked is the one exported. The "(All)" row was left uncommitted,
     ' so the first pick committed it and the sort moved it above the pick.
     <Fact>
     Public Sub ExportActivity_FirstCustomerPickedIsExported()

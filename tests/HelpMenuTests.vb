@@ -3,7 +3,7 @@ Imports System.Threading
 
 Public Class HelpMenuTests
 
-    ' Job 21: Help and Contact Us open the vendor's pages with this machine's serial, through
+    ' Help and Contact Us open the vendor's pages with this machine's serial, through
     ' xdg-open and the browser stand-in (stubs/browser), which lists what it is given.
     <Fact>
     Public Sub HelpAndContactUsOpenTheVendorsPagesWithTheSerial()
@@ -29,7 +29,7 @@ Public Class HelpMenuTests
         Assert.Contains("http://www.vendor-site.example/FeedBack.aspx?s=" & serial & "&c=", pages)
     End Sub
 
-    ' Job 22: About shows the product, its version and the copyright.
+    ' About shows the product, its version and the copyright.
     <Fact>
     Public Sub AboutShowsTheProductAndItsVersion()
         Dim f As New fAbout()

@@ -9,7 +9,7 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class IdleTests
 
-    ' Job 5: a task of a type that stops after 1 idle minute pauses by itself and input resumes it.
+    ' A task of a type that stops after 1 idle minute pauses by itself and input resumes it.
     <Fact>
     Public Sub RunningTaskPausesAfterAnIdleMinuteAndInputResumesIt()
         Dim conn As SQLiteConnection = StartProgram()

@@ -2,7 +2,7 @@ Imports System.Data.SQLite
 
 Public Class InvoicerTests
 
-    ' Job 14: an activity linked as a line and an empty line moved above it are saved; the activity
+    ' An activity linked as a line and an empty line moved above it are saved; the activity
     ' is marked with its line; removing the invoice frees it. Mono's AddNew left Position on the
     ' first line, so both lines got order_nr 0 and moving one changed nothing; the removal's
     ' parameter name differed in case from its SQL, which this SQLite refuses.
@@ -52,7 +52,7 @@ Public Class InvoicerTests
         Assert.Equal(2L, New SQLiteCommand("select count(distinct invoice_detail_id) from project_activity", conn).ExecuteScalar())
     End Sub
 
-    ' Job 14: an empty line, a linked line and an empty line give three grid rows; removing the
+    ' An empty line, a linked line and an empty line give three grid rows; removing the
     ' first while its Description is edited keeps the linked line's description. Mono's DataView
     ' told of each committed line as added again, so the grid added an empty row with nothing behind
     ' it, and the grid's editor wrote the removed line's text into the line that took its place.
@@ -74,7 +74,7 @@ Public Class InvoicerTests
         Assert.Equal("(Test) Test: Test|", descs)
     End Sub
 
-    ' Job 14: a line linked while the grid edits a Description cell keeps the description that the
+    ' A line linked while the grid edits a Description cell keeps the description that the
     ' code sets; the grid's editor, moved onto the new line, wrote its empty text over it.
     <Fact>
     Public Sub LineLinkedWhileEditingDescriptionKeepsItsDescription()
@@ -90,7 +90,7 @@ Public Class InvoicerTests
         Assert.Equal("(Test) Test: Test", New SQLiteCommand("select item_desc from invoice_detail where ref_project_task_id = 1", conn).ExecuteScalar())
     End Sub
 
-    ' Job 14: New after a save starts a blank invoice: no purchase order, today's date, not paid,
+    ' New after a save starts a blank invoice: no purchase order, today's date, not paid,
     ' no totals. Mono refreshed no bound control from the new invoice row.
     <Fact>
     Public Sub NewInvoiceAfterASaveKeepsNoneOfItsValues()
@@ -122,7 +122,7 @@ Public Class InvoicerTests
         rd.Close()
     End Sub
 
-    ' Job 14: an empty line's quantity left empty stays null. Mono's cell parsed the empty text as a
+    ' An empty line's quantity left empty stays null. Mono's cell parsed the empty text as a
     ' number and failed, and as Mono commits a cell that was only entered, the grid's error message
     ' came back endlessly.
     <Fact>
@@ -136,7 +136,7 @@ Public Class InvoicerTests
         Assert.IsType(Of DBNull)(parsed)
     End Sub
 
-    ' Job 14: a tax percent typed in one keystroke is the one the totals use and Save stores. Once
+    ' A tax percent typed in one keystroke is the one the totals use and Save stores. Once
     ' it had taken a typed percent, Mono's NumericUpDown took the next one for its own change of
     ' text and kept the old rate.
     <Fact>
@@ -160,7 +160,7 @@ Public Class InvoicerTests
         Assert.Equal(5.0, New SQLiteCommand("select tax1_perc from invoice", conn).ExecuteScalar())
     End Sub
 
-    ' Jobs 14 and 15: an invoice double-clicked in the list that the invoicer's own Find opened is
+    ' An invoice double-clicked in the list that the invoicer's own Find opened is
     ' loaded in that invoicer. It was disposed inside its own ShowDialog for a new one, which under
     ' Mono left the main window disabled once that new one was closed.
     <Fact>

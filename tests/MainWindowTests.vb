@@ -5,7 +5,7 @@ Imports stt
 
 Public Class MainWindowTests
 
-    ' Jobs 2, 4, 23, 24: the last project's unfinished task gets a panel and a tray item that starts
+    ' The last project's unfinished task gets a panel and a tray item that starts
     ' it and fills the tooltip; the start-up menu item writes the registry; closing the window
     ' disposes the tray icon (Mono's NotifyIcon does not join the form's container by itself) and
     ' the tray menu's project combo.
@@ -38,7 +38,7 @@ Public Class MainWindowTests
         Assert.True(combo.IsDisposed)
     End Sub
 
-    ' Issue 24. Exit left a running task's activity at its last one-minute save. And under Mono,
+    ' Exit left a running task's activity at its last one-minute save. And under Mono,
     ' Exit closed the main window and its tray icon before an open dialog's "Save changes?" could
     ' cancel: Cancel left the dialog alone, and the program ran on with no window once it closed.
     <Fact>

@@ -3,7 +3,7 @@ Imports ICSharpCode.SharpZipLib.Zip
 
 Public Class PatchInstallTests
 
-    ' Job 20: a patch pending at start is unpacked, its updt.exe started, and the program ends so
+    ' A patch pending at start is unpacked, its updt.exe started, and the program ends so
     ' the updater can replace it. Under Mono the quit that ApplicationContext.ExitThread posts was
     ' eaten and the program stayed open. The program runs from a copy of the test output, with a
     ' copy of VendorServer.exe as the patch's updt.exe (any program will do).

@@ -2,7 +2,7 @@ Imports System.Reflection
 
 Public Class ReportTests
 
-    ' Job 16: the invoice print window loads a saved invoice and Save as PDF writes its lines.
+    ' The invoice print window loads a saved invoice and Save as PDF writes its lines.
     <Fact>
     Public Sub ExportReportAsPDF_WritesTheInvoiceLines()
         Dim db = StartProgram()

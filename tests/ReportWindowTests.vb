@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class ReportWindowTests
 
-    ' Job 11: Go shows the chosen customer's tasks with their amounts, and the filter as text.
+    ' Go shows the chosen customer's tasks with their amounts, and the filter as text.
     <Fact>
     Public Sub TimeSpentReport_ShowsTheChosenCustomersTasks()
         AddActivity(StartProgram())
@@ -23,7 +23,7 @@ Public Class ReportWindowTests
         Assert.DoesNotContain("Backend", report)
     End Sub
 
-    ' Job 12: a custom range reaches the query and the report's parameter; February is left out.
+    ' A custom range reaches the query and the report's parameter; February is left out.
     <Fact>
     Public Sub TasksBetweenDatesReport_SumsTheChosenRange()
         AddActivity(StartProgram())

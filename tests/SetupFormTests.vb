@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class SetupFormTests
 
-    ' Job 6. Reordering is not offered; shown, Up and Down left the fields on the old row.
+    ' Reordering is not offered; shown, Up and Down left the fields on the old row.
     <Fact>
     Public Sub TaskTypesShowNoUpAndDownButtons()
         StartProgram()
@@ -20,7 +20,7 @@ Public Class SetupFormTests
         Assert.False(shown)
     End Sub
 
-    ' Job 8. Under Mono the grid stored a cleared name as '' after CellValidated had run, so Save
+    ' Under Mono the grid stored a cleared name as '' after CellValidated had run, so Save
     ' wrote it without the name prompt; and Mono's grid commits the row it leaves with no
     ' DataError, so moving off the blank name to another row threw NoNullAllowedException and lost
     ' every window.
@@ -48,7 +48,7 @@ Public Class SetupFormTests
         Assert.Equal(0L, New SQLiteCommand("select count(*) from customer where ifnull(name, '') = ''", conn).ExecuteScalar())
     End Sub
 
-    ' Job 10. Under Mono, Validate is not implemented and the binding cleared the e-mail
+    ' Under Mono, Validate is not implemented and the binding cleared the e-mail
     ' check's e.Cancel, so Save stored an address the check refused.
     <Fact>
     Public Sub InvalidCompanyEmailIsNotSaved()
@@ -67,7 +67,7 @@ Public Class SetupFormTests
         Assert.IsType(Of DBNull)(New SQLiteCommand("select user_email from app_config", conn).ExecuteScalar())
     End Sub
 
-    ' Job 6. Under Mono, AddNew left the old row current, so the new task type was not the one
+    ' Under Mono, AddNew left the old row current, so the new task type was not the one
     ' shown and Save did not write it.
     <Fact>
     Public Sub NewTaskTypeBecomesTheCurrentRowAndIsSaved()
@@ -85,7 +85,7 @@ Public Class SetupFormTests
         Assert.Equal(1L, New SQLiteCommand("select count(*) from task where auto_resume_from_idle = 1", conn).ExecuteScalar())
     End Sub
 
-    ' Issue 25. Mono's text box wrote "" over a task type's NULL description, so closing Task Types
+    ' Mono's text box wrote "" over a task type's NULL description, so closing Task Types
     ' asked "Save changes?" with nothing changed; and Mono docked the number boxes' text under their
     ' up/down arrows, so right-aligned numbers were hidden.
     <Fact>
@@ -107,7 +107,7 @@ Public Class SetupFormTests
         Assert.True(closed)
     End Sub
 
-    ' Job 8. Save read is_active from the removed (deleted) row and failed, so no removal was
+    ' Save read is_active from the removed (deleted) row and failed, so no removal was
     ' ever saved.
     <Fact>
     Public Sub RemovedAndAddedCustomersAreSaved()
@@ -126,7 +126,7 @@ Public Class SetupFormTests
         Assert.Equal("New Customer", New SQLiteCommand("select group_concat(name) from customer", conn).ExecuteScalar())
     End Sub
 
-    ' Job 9. A new project has no status icon until saved; Mono's image cell threw on it and the
+    ' A new project has no status icon until saved; Mono's image cell threw on it and the
     ' project list stopped painting.
     <Fact>
     Public Sub NewProjectIsListedWithoutAnIcon()
@@ -144,7 +144,7 @@ Public Class SetupFormTests
         Assert.Null(shown)
     End Sub
 
-    ' Job 9. Under Mono the saved projects were not listed (PositionChanged read Current at
+    ' Under Mono the saved projects were not listed (PositionChanged read Current at
     ' position -1 and the exception cut the list's reset short), and opening asked to save task
     ' rows that Mono's EndEdit had marked Modified with no value changed.
     <Fact>
@@ -163,7 +163,7 @@ Public Class SetupFormTests
         Assert.Null(changes)
     End Sub
 
-    ' Job 9. Mono's combo box cell showed the stored id and stored the picked item's name, which
+    ' Mono's combo box cell showed the stored id and stored the picked item's name, which
     ' the rounding column refused; ucDataGridView maps between them as .NET does.
     <Fact>
     Public Sub TaskGridShowsTheRoundingByNameAndStoresThePickedId()
@@ -186,7 +186,7 @@ Public Class SetupFormTests
         Assert.Equal("N30", stored)
     End Sub
 
-    ' Issue 15. The strike-out of a finished task looked at column 10, the hidden progress combo,
+    ' The strike-out of a finished task looked at column 10, the hidden progress combo,
     ' instead of Done (11).
     <Fact>
     Public Sub TaskMarkedDoneIsStruckOut()
@@ -202,7 +202,7 @@ Public Class SetupFormTests
         Assert.True(struck)
     End Sub
 
-    ' Issue 15. After a removal the project now current was not loaded: no tasks, the removed
+    ' After a removal the project now current was not loaded: no tasks, the removed
     ' project's title.
     <Fact>
     Public Sub RemovingAProjectLoadsTheOneNowCurrent()
@@ -225,7 +225,7 @@ Public Class SetupFormTests
 
     ' Issues 15 and 19. Removing a task while its rate cell was in edit left Mono's grid editing the
     ' task that took its place with the removed row's editing control: its rate was emptied at the
-    ' next click and stored as null, which stopped the program at each later start. Issue 25: with
+    ' next click and stored as null, which stopped the program at each later start. With
     ' no day selected none of the task's activity was removed, and the next task added took it.
     <Fact>
     Public Sub RemovingATaskInEditChangesNoOtherTask()
@@ -252,7 +252,7 @@ Public Class SetupFormTests
         Assert.Equal(0L, New SQLiteCommand("select count(*) from project_activity", conn).ExecuteScalar())
     End Sub
 
-    ' Issue 19. Leaving a task cell in edit, Mono's grid removed its editing control and the focus
+    ' Leaving a task cell in edit, Mono's grid removed its editing control and the focus
     ' went to the next control instead of the one clicked: text typed in the description was lost,
     ' and a status picked was never validated, so the Save button stored the old one.
     <Fact>
@@ -273,7 +273,7 @@ Public Class SetupFormTests
         Assert.True(focused)
     End Sub
 
-    ' Issue 19. Mono's grid commits a cell that was only entered, and could not parse the rate
+    ' Mono's grid commits a cell that was only entered, and could not parse the rate
     ' column's own currency text: entering and leaving a rate showed "... is not a valid value for
     ' Single".
     <Fact>
@@ -294,8 +294,8 @@ Public Class SetupFormTests
         Assert.Equal(10.0F, rate)
     End Sub
 
-    ' Issue 15. Mono's NumericUpDown took the first change of its text after the dialog set it for
-    ' its own, so hours typed in one keystroke were stored as none. Issue 25: the reused dialog
+    ' Mono's NumericUpDown took the first change of its text after the dialog set it for
+    ' its own, so hours typed in one keystroke were stored as none. The reused dialog
     ' closed with its close box returned the OK of its last use, and an activity was added.
     <Fact>
     Public Sub HoursTypedInTheActivityDialogAreStored()
@@ -346,7 +346,7 @@ Public Class SetupFormTests
         AddHandler Application.Idle, handler
     End Sub
 
-    ' Issue 19. The new project's name moved it in the name-sorted list and Mono's currency manager
+    ' The new project's name moved it in the name-sorted list and Mono's currency manager
     ' stayed at the old index, so the description typed next was stored on the project listed there.
     <Fact>
     Public Sub ANewProjectKeepsItsEditsWhenItsNameMovesIt()
@@ -367,7 +367,7 @@ Public Class SetupFormTests
         Assert.Equal("zulu desc", New SQLiteCommand("select desc2 from project where name = 'Zulu'", conn).ExecuteScalar())
     End Sub
 
-    ' Issue 19. Mono maximizes the window after Load, and the split containers scaled the distances
+    ' Mono maximizes the window after Load, and the split containers scaled the distances
     ' restored there, so each opening grew the details pane; the task grid's was not restored.
     <Fact>
     Public Sub SplitterDistancesOutlastTheWindowGrowingAfterLoad()

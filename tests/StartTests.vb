@@ -3,7 +3,7 @@ Imports stt
 
 Public Class StartTests
 
-    ' Job 1: the splash shows the program's version in an opaque colour (Mono draws a colour of
+    ' The splash shows the program's version in an opaque colour (Mono draws a colour of
     ' alpha 0 as nothing).
     <Fact>
     Public Sub SplashShowsTheVersionInAVisibleColour()

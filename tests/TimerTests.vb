@@ -4,7 +4,7 @@ Imports stt
 
 Public Class TimerTests
 
-    ' Job 3: a run that started before midnight is split into one row per day when it pauses, and
+    ' A run that started before midnight is split into one row per day when it pauses, and
     ' the part before midnight is counted once.
     <Fact>
     Public Sub RunPastMidnightIsSplitAtTheDayBoundary()

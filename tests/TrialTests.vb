@@ -3,7 +3,7 @@ Imports System.IO
 
 Public Class TrialTests
 
-    ' Job 19: once the 30 trial days are over, the activity export keeps its columns but hides the
+    ' Once the 30 trial days are over, the activity export keeps its columns but hides the
     ' times.
     <Fact>
     Public Sub ExportAfterTheTrialHidesTheTimes()

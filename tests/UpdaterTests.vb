@@ -10,7 +10,7 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class UpdaterTests
 
-    ' Job 20: no patch on the server, then a patch that lands in the patch folder, named in run.inst.
+    ' No patch on the server, then a patch that lands in the patch folder, named in run.inst.
     <Fact>
     Public Sub PatchOfTheServerIsDownloadedToThePatchFolderAndNamedInRunInst()
         Dim folder = CStr(GetType(cUpdater).GetField("mIntallFolder", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
@@ -38,7 +38,7 @@ Public Class UpdaterTests
         Assert.Equal("patch", File.ReadAllText(folder & "\stt-patch-test.zip"))
     End Sub
 
-    ' Job 18: the server refuses the key with a <Message>; no licence file is written.
+    ' The server refuses the key with a <Message>; no licence file is written.
     <Fact>
     Public Sub RefusedKeyDownloadLeavesNoLicenceFile()
         StartProgram()
