@@ -143,8 +143,7 @@ Public Class cUpdater
             fz.ExtractZip(pFilseToZip, mIntallFolder, "")
 
             If IO.File.Exists(mInstallExeFile) Then
-                Dim p As Process
-                p = Process.Start(mInstallExeFile, curVer)
+                Process.Start(mInstallExeFile, curVer)
                 End
             End If
 
