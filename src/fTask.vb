@@ -73,11 +73,7 @@ Public Class fTask
         rowView.Item("default_round_id") = "N"
         ' The new row gets one more than the highest order number in the list: with existing
         ' rows numbered 1 to 3 the new one gets 4 and sorts last.
-        Dim maxOrder As Integer = 0
-        For Each rv As DataRowView In TaskBindingSource.List
-            If Not rv Is rowView AndAlso Not IsDBNull(rv.Item("order_nr")) Then maxOrder = Math.Max(maxOrder, CInt(rv.Item("order_nr")))
-        Next
-        rowView.Item("order_nr") = maxOrder + 1
+        rowView.Item("order_nr") = CInt(gIfDBNull(DsMain.task.Compute("Max(order_nr)", ""), 0)) + 1
         rowView.Item("icon_id") = rowTemplateTask.Item("icon_id")
         rowView.Item("icon") = CType(rowTemplateTask.Item("icon"), Byte())
         Me.IconPictureBox.Image = cImageManger.ByteToImage(rowTemplateTask.Item("icon"))
