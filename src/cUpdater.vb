@@ -148,7 +148,7 @@ Public Class cUpdater
             End If
 
         Catch ex As Exception
-
+            MsgBox("The update could not be installed." & gNL & "Error:" & ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

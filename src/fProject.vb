@@ -99,7 +99,7 @@ Public Class fProject
         My.Settings.fProjectSplit4Distance = SplitContainer4.SplitterDistance
         My.Settings.Save()
 
-        ' CheckPendingChanges returns True only on Cancel, which keeps the form open.
+        ' CheckPendingChanges returns True on Cancel or a failed save, which keeps the form open.
         e.Cancel = CheckPendingChanges()
     End Sub
 
@@ -171,7 +171,7 @@ Public Class fProject
         Save()
     End Sub
 
-    Private Sub Save()
+    Private Function Save() As Boolean
         Try
             Dim statusChanged As Boolean = False
 
@@ -195,7 +195,7 @@ Public Class fProject
                 ' An empty name stops the whole save, and nothing is written.
                 If CStr(projectRow.Item("name")).Trim.Length = 0 Then
                     MsgBox("Please, enter a valid name for the project", MsgBoxStyle.Exclamation)
-                    Return
+                    Exit Function
                 End If
 
                 ' Any status other than working forces every loaded task to 100. At this point the
@@ -232,10 +232,11 @@ Public Class fProject
             If statusChanged Then MsgBox("Since the project's status is " & Chr(34) & "Close" & Chr(34) & ", all its were marked as " & Chr(34) & "Done" & Chr(34), MsgBoxStyle.Exclamation)
 
         Catch ex As Exception
-
+            MsgBox("There was a problem saving the data" & gNL & "Error:" & ex.Message, MsgBoxStyle.Critical)
+            Save = True
         End Try
 
-    End Sub
+    End Function
 
     Private Sub ButtonRemoveProject_Click(sender As System.Object, e As System.EventArgs) Handles ButtonRemoveProject.Click
         remove()
@@ -340,7 +341,8 @@ Public Class fProject
             ' why the cases test Yes, No and Cancel.
             Select Case MsgBox("Save changes?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore)
                 Case MsgBoxResult.Yes
-                    Save()
+                    ' A failed save keeps the changes and counts as Cancel.
+                    cancel = Save()
                 Case MsgBoxResult.No
                     ' No discards unsaved edits in all three tables, not just the current
                     ' project's.
@@ -509,15 +511,14 @@ Public Class fProject
         dayLast = New Date(432000000000L)
         taskDuration = New TimeSpan(0)
 
-        For Each rowProjectActivity As DataRow In DsMain.project_activity
+        For Each rowProjectActivity As DataRow In DsMain.project_activity.Select("", "start_dt")
             If CInt(rowProjectActivity.Item("project_task_id")) = taskId Then
                 dayCurr = CType(rowProjectActivity.Item("start_dt"), Date)
 
                 ' Rounding runs on the running total when the day changes, not on each day alone.
                 ' With a mode that rounds up to 30 minutes: day 1 has 10 + 25 = 35 minutes, giving
-                ' 60; day 2 adds 5, giving 65, which becomes 90. This relies on each task's rows
-                ' arriving grouped by day in start order. A day split by another day's rows is
-                ' rounded as two days.
+                ' 60; day 2 adds 5, giving 65, which becomes 90. The rows are taken in start order,
+                ' so each day's rows come together, whatever order they were loaded or added in.
                 If dayLast = New Date(432000000000L) Or (dayLast.Day = dayCurr.Day And dayLast.Month = dayCurr.Month And dayLast.Year = dayCurr.Year) Then
                     ' nothing
                 Else

@@ -169,6 +169,9 @@ Public Class SetupFormTests
     Public Sub TaskGridShowsTheRoundingByNameAndStoresThePickedId()
         Dim conn As SQLiteConnection = StartProgram()
         AddProjectTask(conn)
+        ' Activity for the 5th added after the 6th's: 10 minutes on the 5th, 20 on the 6th.
+        Call New SQLiteCommand("insert into project_activity (project_task_id, start_dt, end_dt) values (1, '2026-01-06 09:00:00', '2026-01-06 09:10:00'), " & _
+            "(1, '2026-01-05 09:00:00', '2026-01-05 09:10:00'), (1, '2026-01-06 10:00:00', '2026-01-06 10:10:00')", conn).ExecuteNonQuery()
         Dim f As New fProject
         UpdaterTests.CloseNextMessageBox()
         f.Show()
@@ -180,10 +183,13 @@ Public Class SetupFormTests
         CType(f.DataGridViewTasks.EditingControl, ComboBox).Text = "Nearest 30 min"
         f.DataGridViewTasks.EndEdit()
         Dim stored As String = f.DsMain.project_task(0).round_id
+        Dim hours As Double = CDbl(f.DataGridViewTasks.Rows(0).Cells("time_spent").Value)
         f.Dispose()
 
         Assert.Equal("No rounding", shown)
         Assert.Equal("N30", stored)
+        ' Each day's rows are rounded together: 10 minutes give 0, 20 give 30 minutes.
+        Assert.Equal(0.5, hours)
     End Sub
 
     ' The strike-out of a finished task looked at column 10, the hidden progress combo,
@@ -362,9 +368,20 @@ Public Class SetupFormTests
         f.DescTextBox.Text = "zulu desc"
         f.ButtonSaveProoject.Select()
         f.ButtonSaveProoject.PerformClick()
+
+        ' A save that fails (here task id 2 is taken in the database meanwhile) is shown, and
+        ' closing with Yes keeps the window and the unsaved task.
+        f.ButtonAddTask.PerformClick()
+        Call New SQLiteCommand("insert into project_task (project_task_id, project_id, task_id, round_id, rate_type_id, rate, name, progress) values (2, 1, 1, 'N', 'HR', 20, 'Other', 0)", conn).ExecuteNonQuery()
+        AnswerMessageBoxes(f, DialogResult.Yes)
+        f.Close()
+        Dim keptOpen As Boolean = Not f.IsDisposed
+        Dim unsaved As DataRowState = f.DsMain.project_task.FindByproject_task_id(2).RowState
         f.Dispose()
 
         Assert.Equal("zulu desc", New SQLiteCommand("select desc2 from project where name = 'Zulu'", conn).ExecuteScalar())
+        Assert.True(keptOpen)
+        Assert.Equal(DataRowState.Added, unsaved)
     End Sub
 
     ' Mono maximizes the window after Load, and the split containers scaled the distances

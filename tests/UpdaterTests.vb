@@ -10,11 +10,33 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class UpdaterTests
 
-    ' No patch on the server, then a patch that lands in the patch folder, named in run.inst.
+    ' A pending patch that cannot be unpacked is reported. No patch on the server, then a patch
+    ' that lands in the patch folder, named in run.inst.
     <Fact>
     Public Sub PatchOfTheServerIsDownloadedToThePatchFolderAndNamedInRunInst()
         Dim folder = CStr(GetType(cUpdater).GetField("mIntallFolder", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
         If Directory.Exists(folder) Then Directory.Delete(folder, True)
+
+        StartProgram()
+        gTaskRunner = New cTaskRunner()
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(folder & "\run.inst", "broken.zip")
+        File.WriteAllText(folder & "\broken.zip", "not a zip")
+        Dim reported As Boolean = False
+        Dim closeBox As EventHandler = Sub(s, e)
+                                           For Each box As Form In Application.OpenForms
+                                               If box.GetType().Name = "MessageBoxForm" Then
+                                                   reported = True
+                                                   box.Close()
+                                                   Exit For
+                                               End If
+                                           Next
+                                       End Sub
+        AddHandler Application.Idle, closeBox
+        cUpdater.RunPendingUpdate(False)
+        RemoveHandler Application.Idle, closeBox
+        Directory.Delete(folder, True)
+        Assert.True(reported)
 
         Dim server = StartVendorServer("")
         Dim checked = cUpdater.DownloadAvailablePatch("STT3-1", "3.0.0.0", "", Today, "", "")
@@ -33,9 +55,13 @@ Public Class UpdaterTests
             Thread.Sleep(100)
         Loop
         server.Kill()
+        ' The patch is no zip: left pending, each later start would report it.
+        Dim named = File.ReadAllText(folder & "\run.inst")
+        Dim downloaded = File.ReadAllText(folder & "\stt-patch-test.zip")
+        Directory.Delete(folder, True)
         Assert.True(checked)
-        Assert.Equal("stt-patch-test.zip", File.ReadAllText(folder & "\run.inst"))
-        Assert.Equal("patch", File.ReadAllText(folder & "\stt-patch-test.zip"))
+        Assert.Equal("stt-patch-test.zip", named)
+        Assert.Equal("patch", downloaded)
     End Sub
 
     ' The server refuses the key with a <Message>; no licence file is written.
